@@ -1,0 +1,57 @@
+Partial Class Form2
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btnI As System.Windows.Forms.Button
+    Friend WithEvents Label74 As System.Windows.Forms.Label
+    Friend WithEvents btnTPK6 As System.Windows.Forms.Button
+    Friend WithEvents btnTPK5 As System.Windows.Forms.Button
+    Friend WithEvents btnTPK4 As System.Windows.Forms.Button
+    Friend WithEvents btnTPK3 As System.Windows.Forms.Button
+    Friend WithEvents btnTPK2 As System.Windows.Forms.Button
+    Friend WithEvents btnTPK1 As System.Windows.Forms.Button
+    Friend WithEvents Label73 As System.Windows.Forms.Label
+    Friend WithEvents btnViewOkolotok As System.Windows.Forms.Button
+    Friend WithEvents btnViewDay As System.Windows.Forms.Button
+    Friend WithEvents btnViewMonth As System.Windows.Forms.Button
+    Friend WithEvents btnReport As System.Windows.Forms.Button
+    Friend WithEvents Label72 As System.Windows.Forms.Label
+    Friend WithEvents btnFind As System.Windows.Forms.Button
+    Friend WithEvents btnDayTP As System.Windows.Forms.Button
+    Friend WithEvents btnYearTP As System.Windows.Forms.Button
+    Friend WithEvents btnBasaUstr As System.Windows.Forms.Button
+    Friend WithEvents btnTempTP As System.Windows.Forms.Button
+    Friend WithEvents Label66 As System.Windows.Forms.Label
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents Label69 As System.Windows.Forms.Label
+    Friend WithEvents Label68 As System.Windows.Forms.Label
+    Friend WithEvents Label67 As System.Windows.Forms.Label
+    Friend WithEvents btnKolTP As System.Windows.Forms.Button
+    Friend WithEvents btnC3 As System.Windows.Forms.Button
+    Friend WithEvents btnC2 As System.Windows.Forms.Button
+    Friend WithEvents btnC1 As System.Windows.Forms.Button
+    Friend WithEvents btnC6 As System.Windows.Forms.Button
+    Friend WithEvents btnC5 As System.Windows.Forms.Button
+    Friend WithEvents btnC4 As System.Windows.Forms.Button
+    Friend WithEvents ToolStripMenuItem9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsmi_PasteTPa As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cbtnPaste As System.Windows.Forms.CheckBox
+    Friend WithEvents TimerMouse As System.Windows.Forms.Timer
+    Friend WithEvents cbtnCopy As System.Windows.Forms.CheckBox
+    Friend WithEvents cbtnCut As System.Windows.Forms.CheckBox
+    Friend WithEvents ContextMenuBtnCut As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents tsmi_CutSM As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsmi_CutTP As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextMenuBtnCopy As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents tsmi_CopySM As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsmi_CopyTP As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextMenuBtnPrint As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents tsmi_Print_G_W As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmi_Print_G_E As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PanelSmen As System.Windows.Forms.Panel
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents rbtnDel As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtnB As System.Windows.Forms.RadioButton
+End Class

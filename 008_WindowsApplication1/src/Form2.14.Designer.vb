@@ -1,0 +1,49 @@
+Partial Class Form2
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents rbtnMO As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtnOTR As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtnOTK As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtnOTU As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtnE As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtn20_8k As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtnDN As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtn20_8 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtn23_11 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtn23_10 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtn23_9 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtn23_8 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtn23_7 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtn23_6 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtnPD As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtn8_20k As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtnDD As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtn8_20 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtn8_19 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtn8_18 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtn8_17 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtn8_16 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtn8_15 As System.Windows.Forms.RadioButton
+    Friend WithEvents ContextMenuBtnDD As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents tsmi7_ As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmi8_ As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextMenuBtnDN As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextMenuBtnPD As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents tsmi8_14_5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsmi8_15_ As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PanelMetki As System.Windows.Forms.Panel
+    Friend WithEvents rbtnDelm As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtnBm As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtnGm As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtnYm As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtnKm As System.Windows.Forms.RadioButton
+    Friend WithEvents SBLDate As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents SBLTime As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents SBLCaps As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents TSSL_TK As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents SBLName As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents SBLabelSM As System.Windows.Forms.ToolStripStatusLabel
+End Class
