@@ -174,7 +174,7 @@ Public Class D_Brigada2
                 ' Column 1 becomes the surname plus initials: surname "A", name "B", patronymic
                 ' "C" give "A B.C.". List item i-1 shows row i as column 10, column 12, then this
                 ' short name.
-                T_RU(kk, 1) = Trim(T_RU(kk, 2)) + " " + Trim(Left(T_RU(kk, 3), 1)) + "." + Trim(Left(T_RU(kk, 4), 1)) + "."
+                T_RU(kk, 1) = Trim(T_RU(kk, 2)) + " " + Trim(Strings.Left(T_RU(kk, 3), 1)) + "." + Trim(Strings.Left(T_RU(kk, 4), 1)) + "."
             End If
             Dim ITMES As String = T_RU(kk, 10) + "  " + T_RU(kk, 12) + "  " + T_RU(kk, 1)
 
@@ -403,7 +403,7 @@ Public Class D_Brigada2
             T_RU(i2, 50) = Trim(TBoxDolg1.Text)
             T_RU(i2, 51) = Trim(CBoxKOD.Text)
             ' Column 53 is the initials-first form, "B.C. A" for the example in LIST_Load.
-            T_RU(i2, 53) = Trim(Left(T_RU(i2, 3), 1)) + "." + Trim(Left(T_RU(i2, 4), 1)) + ". " + Trim(T_RU(i2, 2))
+            T_RU(i2, 53) = Trim(Strings.Left(T_RU(i2, 3), 1)) + "." + Trim(Strings.Left(T_RU(i2, 4), 1)) + ". " + Trim(T_RU(i2, 2))
 
             ' Columns 11 and 13 copy columns 10 and 12.
             T_RU(i2, 11) = Trim(CBoxDolg.Text)

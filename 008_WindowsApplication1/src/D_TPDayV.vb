@@ -48,7 +48,7 @@ Public Class D_TPDayV
 
         ' Clearing first lets Load and every Activated call rebuild the grid without duplicate
         ' rows.
-        D_TPdayV.DataGridViewD.Rows.Clear()
+        Me.DataGridViewD.Rows.Clear()
         ' Two-digit month, e.g. 3 becomes "03", so the date cell reads like "05.03.".
         If intMonth < 10 Then sMounth = "0" & Trim(Str(intMonth)) Else sMounth = Trim(Str(intMonth))
         ' Column 7 is shown only when RUTPTmp(40, 1) is above 1.
@@ -67,7 +67,7 @@ Public Class D_TPDayV
                         isot1 = Val(M_TP(i1, jjr, i2, 6))
                         ' A value of 31 takes the code from BD_U(1, 12); any other value takes it
                         ' from RUTPTmp. Only the first two characters go into hidden column 7.
-                        If isot1 = 31 Then sommm = Left(BD_U(1, 12), 2) Else sommm = Left(RUTPTmp(isot1, 2), 2)
+                        If isot1 = 31 Then sommm = Strings.Left(BD_U(1, 12), 2) Else sommm = Strings.Left(RUTPTmp(isot1, 2), 2)
                         ' Columns 7 and 8 of the slot both zero mean the worker's own task. Column
                         ' 7 non-zero with column 8 zero is handled below as a task covered by the
                         ' worker in BD_RU row Val(column 7).
@@ -89,11 +89,11 @@ Public Class D_TPDayV
                             ' The 13 values must follow the grid's column order cN through ip. The
                             ' Boolean iden1 lands in the check box column cV.
                             Arr = New String() {sizp, szapt & "." & sMounth & ".", TP(ide, 8), TP(ide, 2), sFamilia1, TP(ide, 4), si, sommm, TP(ide, 5), iSost, od, iden1, TP(ide, 0)}
-                            D_TPdayV.DataGridViewD.Rows.Add(Arr)
+                            Me.DataGridViewD.Rows.Add(Arr)
                             If iden1 = True Then
-                                D_TPdayV.DataGridViewD.Rows(D_TPdayV.DataGridViewD.Rows.Count - 1).Cells(9).Style.BackColor = Color.LightGreen
+                                Me.DataGridViewD.Rows(Me.DataGridViewD.Rows.Count - 1).Cells(9).Style.BackColor = Color.LightGreen
                             Else
-                                D_TPdayV.DataGridViewD.Rows(D_TPdayV.DataGridViewD.Rows.Count - 1).Cells(9).Style.BackColor = Color.White
+                                Me.DataGridViewD.Rows(Me.DataGridViewD.Rows.Count - 1).Cells(9).Style.BackColor = Color.White
                             End If
 
                         End If
@@ -110,17 +110,17 @@ Public Class D_TPDayV
                             If tpTXT_(ide, 0) <> "" Then : scha = tpTXT_(ide, 0) : Else : scha = TP(ide, 3)
                             End If
                             Arr = New String() {sizp, szapt & "." & sMounth & ".", TP(ide, 8), TP(ide, 2), scha, TP(ide, 4), si, sommm, "На околотке:" & BD_RU(i1, 39) & " - " & BD_RU(i1, 40) & "  " & TP(ide, 5), iSost, od, iden1, TP(ide, 0)}
-                            D_TPdayV.DataGridViewD.Rows.Add(Arr)
+                            Me.DataGridViewD.Rows.Add(Arr)
                             ' Covered rows get a yellow number and chiffon cells 6 to 8. Cell 8
                             ' also carries the scanned worker's BD_RU columns 39 and 40.
-                            D_TPdayV.DataGridViewD.Rows(D_TPdayV.DataGridViewD.Rows.Count - 1).Cells(0).Style.BackColor = Color.LightYellow
-                            D_TPdayV.DataGridViewD.Rows(D_TPdayV.DataGridViewD.Rows.Count - 1).Cells(6).Style.BackColor = Color.LemonChiffon
-                            D_TPdayV.DataGridViewD.Rows(D_TPdayV.DataGridViewD.Rows.Count - 1).Cells(7).Style.BackColor = Color.LemonChiffon
-                            D_TPdayV.DataGridViewD.Rows(D_TPdayV.DataGridViewD.Rows.Count - 1).Cells(8).Style.BackColor = Color.LemonChiffon
+                            Me.DataGridViewD.Rows(Me.DataGridViewD.Rows.Count - 1).Cells(0).Style.BackColor = Color.LightYellow
+                            Me.DataGridViewD.Rows(Me.DataGridViewD.Rows.Count - 1).Cells(6).Style.BackColor = Color.LemonChiffon
+                            Me.DataGridViewD.Rows(Me.DataGridViewD.Rows.Count - 1).Cells(7).Style.BackColor = Color.LemonChiffon
+                            Me.DataGridViewD.Rows(Me.DataGridViewD.Rows.Count - 1).Cells(8).Style.BackColor = Color.LemonChiffon
                             If iden1 = True Then
-                                D_TPdayV.DataGridViewD.Rows(D_TPdayV.DataGridViewD.Rows.Count - 1).Cells(9).Style.BackColor = Color.LightGreen
+                                Me.DataGridViewD.Rows(Me.DataGridViewD.Rows.Count - 1).Cells(9).Style.BackColor = Color.LightGreen
                             Else
-                                D_TPdayV.DataGridViewD.Rows(D_TPdayV.DataGridViewD.Rows.Count - 1).Cells(9).Style.BackColor = Color.White
+                                Me.DataGridViewD.Rows(Me.DataGridViewD.Rows.Count - 1).Cells(9).Style.BackColor = Color.White
                             End If
                         End If
                         ii = 0 : si = ""
@@ -150,31 +150,31 @@ Public Class D_TPDayV
                                 ' and green marks set above. Cell 1 is LightCoral rather than
                                 ' LightPink, and the checks after the loop and in Activated test
                                 ' for these exact colours.
-                                D_TPdayV.DataGridViewD.Rows(D_TPdayV.DataGridViewD.Rows.Count - 1).Cells(0).Style.BackColor = Color.LightPink
-                                D_TPdayV.DataGridViewD.Rows(D_TPdayV.DataGridViewD.Rows.Count - 1).Cells(1).Style.BackColor = Color.LightCoral
-                                D_TPdayV.DataGridViewD.Rows(D_TPdayV.DataGridViewD.Rows.Count - 1).Cells(2).Style.BackColor = Color.LightPink
-                                D_TPdayV.DataGridViewD.Rows(D_TPdayV.DataGridViewD.Rows.Count - 1).Cells(3).Style.BackColor = Color.LightPink
-                                D_TPdayV.DataGridViewD.Rows(D_TPdayV.DataGridViewD.Rows.Count - 1).Cells(4).Style.BackColor = Color.LightPink
-                                D_TPdayV.DataGridViewD.Rows(D_TPdayV.DataGridViewD.Rows.Count - 1).Cells(5).Style.BackColor = Color.LightPink
-                                D_TPdayV.DataGridViewD.Rows(D_TPdayV.DataGridViewD.Rows.Count - 1).Cells(6).Style.BackColor = Color.LightPink
-                                D_TPdayV.DataGridViewD.Rows(D_TPdayV.DataGridViewD.Rows.Count - 1).Cells(7).Style.BackColor = Color.LightPink
-                                D_TPdayV.DataGridViewD.Rows(D_TPdayV.DataGridViewD.Rows.Count - 1).Cells(8).Style.BackColor = Color.LightPink
-                                D_TPdayV.DataGridViewD.Rows(D_TPdayV.DataGridViewD.Rows.Count - 1).Cells(9).Style.BackColor = Color.LightPink
-                                D_TPdayV.DataGridViewD.Rows(D_TPdayV.DataGridViewD.Rows.Count - 1).Cells(10).Style.BackColor = Color.LightPink
+                                Me.DataGridViewD.Rows(Me.DataGridViewD.Rows.Count - 1).Cells(0).Style.BackColor = Color.LightPink
+                                Me.DataGridViewD.Rows(Me.DataGridViewD.Rows.Count - 1).Cells(1).Style.BackColor = Color.LightCoral
+                                Me.DataGridViewD.Rows(Me.DataGridViewD.Rows.Count - 1).Cells(2).Style.BackColor = Color.LightPink
+                                Me.DataGridViewD.Rows(Me.DataGridViewD.Rows.Count - 1).Cells(3).Style.BackColor = Color.LightPink
+                                Me.DataGridViewD.Rows(Me.DataGridViewD.Rows.Count - 1).Cells(4).Style.BackColor = Color.LightPink
+                                Me.DataGridViewD.Rows(Me.DataGridViewD.Rows.Count - 1).Cells(5).Style.BackColor = Color.LightPink
+                                Me.DataGridViewD.Rows(Me.DataGridViewD.Rows.Count - 1).Cells(6).Style.BackColor = Color.LightPink
+                                Me.DataGridViewD.Rows(Me.DataGridViewD.Rows.Count - 1).Cells(7).Style.BackColor = Color.LightPink
+                                Me.DataGridViewD.Rows(Me.DataGridViewD.Rows.Count - 1).Cells(8).Style.BackColor = Color.LightPink
+                                Me.DataGridViewD.Rows(Me.DataGridViewD.Rows.Count - 1).Cells(9).Style.BackColor = Color.LightPink
+                                Me.DataGridViewD.Rows(Me.DataGridViewD.Rows.Count - 1).Cells(10).Style.BackColor = Color.LightPink
                             End If
                         Else
                             If TP(ide, 8) = TIi And (nFind = 0 And TP(ide, 2) = sFind) Or nFind = 1 And Val(iFun2) = Val(sFind) Then
-                                D_TPdayV.DataGridViewD.Rows(D_TPdayV.DataGridViewD.Rows.Count - 1).Cells(0).Style.BackColor = Color.LightPink
-                                D_TPdayV.DataGridViewD.Rows(D_TPdayV.DataGridViewD.Rows.Count - 1).Cells(1).Style.BackColor = Color.LightCoral
-                                D_TPdayV.DataGridViewD.Rows(D_TPdayV.DataGridViewD.Rows.Count - 1).Cells(2).Style.BackColor = Color.LightPink
-                                D_TPdayV.DataGridViewD.Rows(D_TPdayV.DataGridViewD.Rows.Count - 1).Cells(3).Style.BackColor = Color.LightPink
-                                D_TPdayV.DataGridViewD.Rows(D_TPdayV.DataGridViewD.Rows.Count - 1).Cells(4).Style.BackColor = Color.LightPink
-                                D_TPdayV.DataGridViewD.Rows(D_TPdayV.DataGridViewD.Rows.Count - 1).Cells(5).Style.BackColor = Color.LightPink
-                                D_TPdayV.DataGridViewD.Rows(D_TPdayV.DataGridViewD.Rows.Count - 1).Cells(6).Style.BackColor = Color.LightPink
-                                D_TPdayV.DataGridViewD.Rows(D_TPdayV.DataGridViewD.Rows.Count - 1).Cells(7).Style.BackColor = Color.LightPink
-                                D_TPdayV.DataGridViewD.Rows(D_TPdayV.DataGridViewD.Rows.Count - 1).Cells(8).Style.BackColor = Color.LightPink
-                                D_TPdayV.DataGridViewD.Rows(D_TPdayV.DataGridViewD.Rows.Count - 1).Cells(9).Style.BackColor = Color.LightPink
-                                D_TPdayV.DataGridViewD.Rows(D_TPdayV.DataGridViewD.Rows.Count - 1).Cells(10).Style.BackColor = Color.LightPink
+                                Me.DataGridViewD.Rows(Me.DataGridViewD.Rows.Count - 1).Cells(0).Style.BackColor = Color.LightPink
+                                Me.DataGridViewD.Rows(Me.DataGridViewD.Rows.Count - 1).Cells(1).Style.BackColor = Color.LightCoral
+                                Me.DataGridViewD.Rows(Me.DataGridViewD.Rows.Count - 1).Cells(2).Style.BackColor = Color.LightPink
+                                Me.DataGridViewD.Rows(Me.DataGridViewD.Rows.Count - 1).Cells(3).Style.BackColor = Color.LightPink
+                                Me.DataGridViewD.Rows(Me.DataGridViewD.Rows.Count - 1).Cells(4).Style.BackColor = Color.LightPink
+                                Me.DataGridViewD.Rows(Me.DataGridViewD.Rows.Count - 1).Cells(5).Style.BackColor = Color.LightPink
+                                Me.DataGridViewD.Rows(Me.DataGridViewD.Rows.Count - 1).Cells(6).Style.BackColor = Color.LightPink
+                                Me.DataGridViewD.Rows(Me.DataGridViewD.Rows.Count - 1).Cells(7).Style.BackColor = Color.LightPink
+                                Me.DataGridViewD.Rows(Me.DataGridViewD.Rows.Count - 1).Cells(8).Style.BackColor = Color.LightPink
+                                Me.DataGridViewD.Rows(Me.DataGridViewD.Rows.Count - 1).Cells(9).Style.BackColor = Color.LightPink
+                                Me.DataGridViewD.Rows(Me.DataGridViewD.Rows.Count - 1).Cells(10).Style.BackColor = Color.LightPink
                             End If
                         End If
                     Next i2
@@ -182,17 +182,17 @@ Public Class D_TPDayV
             Next i1
         Next jjr
         Dim ifn, wifn As Integer
-        ifn = D_TPdayV.DataGridViewD.Rows.Count : wifn = Me.DataGridViewD.VerticalScrollingOffset
+        ifn = Me.DataGridViewD.Rows.Count : wifn = Me.DataGridViewD.VerticalScrollingOffset
         DataGridViewD.Columns(0).ReadOnly = True
         For i2 = 0 To Me.DataGridViewD.RowCount - 1
             ' Cells not highlighted get their base colours here. If the highlight colours above
             ' change, these checks must change with them.
-            If DataGridViewD.Item(1, i2).Style.BackColor <> Color.LightCoral Then D_TPdayV.DataGridViewD.Item(1, i2).Style.BackColor = Color.Gainsboro
-            If Me.DataGridViewD.Item(2, i2).Style.BackColor <> Color.LightPink Then D_TPdayV.DataGridViewD.Item(2, i2).Style.BackColor = Color.Beige
-            If Me.DataGridViewD.Item(3, i2).Style.BackColor <> Color.LightPink Then D_TPdayV.DataGridViewD.Item(3, i2).Style.BackColor = Color.Beige
-            If Me.DataGridViewD.Item(4, i2).Style.BackColor <> Color.LightPink Then D_TPdayV.DataGridViewD.Item(4, i2).Style.BackColor = Color.Beige
+            If DataGridViewD.Item(1, i2).Style.BackColor <> Color.LightCoral Then Me.DataGridViewD.Item(1, i2).Style.BackColor = Color.Gainsboro
+            If Me.DataGridViewD.Item(2, i2).Style.BackColor <> Color.LightPink Then Me.DataGridViewD.Item(2, i2).Style.BackColor = Color.Beige
+            If Me.DataGridViewD.Item(3, i2).Style.BackColor <> Color.LightPink Then Me.DataGridViewD.Item(3, i2).Style.BackColor = Color.Beige
+            If Me.DataGridViewD.Item(4, i2).Style.BackColor <> Color.LightPink Then Me.DataGridViewD.Item(4, i2).Style.BackColor = Color.Beige
         Next
-        D_TPdayV.DataGridViewD.Focus() : D_TPdayV.DataGridViewD.ClearSelection()
+        Me.DataGridViewD.Focus() : Me.DataGridViewD.ClearSelection()
     End Sub
     Private Sub D_TPdayV_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
     End Sub

@@ -384,7 +384,7 @@ Partial Class D_TPTemp
         '
         'Column7
         '
-        Me.Column7.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.Column7.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Column7.HeaderText = "V"
         Me.Column7.Name = "Column7"
         Me.Column7.Resizable = System.Windows.Forms.DataGridViewTriState.[False]
@@ -399,7 +399,7 @@ Partial Class D_TPTemp
         '
         'Column10
         '
-        Me.Column10.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.Column10.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Column10.HeaderText = "Т"
         Me.Column10.Name = "Column10"
         Me.Column10.ReadOnly = True

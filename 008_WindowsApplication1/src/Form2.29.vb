@@ -86,7 +86,7 @@ Partial Public Class Form2
 
 
                 isMousePTP = v64
-                dt = DataGridView1.Rows(e.RowIndex).Cells(13).FormattedValue
+                riv = e.RowIndex
                 ' 40 px right of the split container's left edge and 150 px above the bottom of
                 ' its first pane.
                 Panel01.Left = SplitContainer3.Left + 40

@@ -3,7 +3,6 @@ Imports System.IO
 Imports System.Management
 Imports System.Diagnostics
 Imports System.Threading
-Imports WindowsApplication1.ClipboardMonitor
 Imports System.Drawing
 Imports System.Drawing.Drawing2D
 

@@ -27,6 +27,9 @@ Module Mod_Base1
     ''' Win32 fills 256 bytes starting at the byte passed, so callers must pass the first element of
     ''' a Byte array with at least 256 elements.
     ''' </summary>
+    Public Declare Function ReleaseCapture Lib "user32" () As Boolean
+    Public Const WM_NCLBUTTONDOWN As Integer = &HA1
+    Public Const HT_CAPTION As Integer = &H2
     Public Declare Function GetKeyboardState Lib "user32" (ByRef pbKeyState As Byte) As Integer
     ''' <summary>
     ''' This Declare has no Auto or Unicode, so strings are marshalled as ANSI. The timeout is in
@@ -45,6 +48,7 @@ Module Mod_Base1
 
     Public AUTO_SM, T_G_P As String
     Public colorWT As Drawing.Color
+    Public colorBcC, colorMChac, colorWw, colorPS, colorPS2, colorMF, colorMB, colorIND As Drawing.Color
     Public FO, PO, Debil, Debil24, UHK, SHx, SSx, TIi As String
     Public CIi As Short
     Public SKLZ(10, 12, 4) As String

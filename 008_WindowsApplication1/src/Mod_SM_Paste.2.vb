@@ -25,8 +25,8 @@ Partial Module Mod_SM_Paste
         '-------------------------------------Сц - 1-------------------------------------------------------
 98:     If col1 = LearnMonth(intMonth) Then 
             ''''''''''''''' Добавил защиту от затирания 28_12U.ico'''''''''''''''''''''''''''''''''
-100:         GetKeyboardState(k(0))
-101:         If k(20) <> 0 Then 
+100:         GetKeyboardState(kState(0))
+101:         If kState(20) <> 0 Then 
 102:             If (GR(row1, col1, 1) = 0 Or (GR(row1, col1, 1) > 0)) And (GR(row1, col1, 2) = 0 Or (GR(row1, col1, 2) > 12)) And (GR(row1, col1, 3) > 0 Or (GR(row1, col1, 3) = 0)) Then 
                         'и вставляемая смена с 5:00 до 23:59
 104:                     GR(row1, col1, 1) = 0

@@ -1,0 +1,3 @@
+Public Class AboutBox1
+
+End Class

@@ -1,0 +1,3 @@
+Public Class D_Norma
+
+End Class

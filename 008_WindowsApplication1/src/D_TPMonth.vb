@@ -1,0 +1,3 @@
+Public Class D_TPMonth
+
+End Class

@@ -1,0 +1,3 @@
+Public Class D_TPYear
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Form_Info
+
+End Class

@@ -1,0 +1,3 @@
+Public Class I_template_TP
+
+End Class
