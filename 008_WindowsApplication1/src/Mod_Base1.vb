@@ -33,9 +33,10 @@ Module Mod_Base1
     Public Declare Function GetKeyboardState Lib "user32" (ByRef pbKeyState As Byte) As Integer
     ''' <summary>
     ''' This Declare has no Auto or Unicode, so strings are marshalled as ANSI. The timeout is in
-    ''' milliseconds.
+    ''' milliseconds. The texts are passed in only (LPStr): Mono copies a plain ByVal String of a
+    ''' Declare back after the call and fails on Cyrillic text.
     ''' </summary>
-    Public Declare Function MessageBoxTimeOut Lib "user32" Alias "MessageBoxTimeoutA" (ByVal hWnd As Integer, ByVal lpText As String, ByVal lpCaption As String, ByVal uType As MsgBoxStyle, ByVal wLanguageId As Integer, ByVal dwMilliseconds As Integer) As Integer
+    Public Declare Function MessageBoxTimeOut Lib "user32" Alias "MessageBoxTimeoutA" (ByVal hWnd As Integer, <Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPStr)> ByVal lpText As String, <Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPStr)> ByVal lpCaption As String, ByVal uType As MsgBoxStyle, ByVal wLanguageId As Integer, ByVal dwMilliseconds As Integer) As Integer
     ''' <summary>
     ''' There are two SendMessage overloads. An IntPtr handle selects this one and an Integer handle
     ''' selects the ANSI one below.
