@@ -310,6 +310,7 @@ Partial Class Form2
         '
         'Label48
         '
+        Me.Label48.AutoSize = True
         Me.Label48.BackColor = System.Drawing.Color.Transparent
         Me.Label48.ForeColor = System.Drawing.Color.DarkSlateGray
         Me.Label48.Location = New System.Drawing.Point(347, 105)
@@ -320,6 +321,7 @@ Partial Class Form2
         '
         'Label47
         '
+        Me.Label47.AutoSize = True
         Me.Label47.BackColor = System.Drawing.Color.Transparent
         Me.Label47.ForeColor = System.Drawing.Color.DarkSlateGray
         Me.Label47.Location = New System.Drawing.Point(350, 50)
@@ -341,6 +343,7 @@ Partial Class Form2
         '
         'Label45
         '
+        Me.Label45.AutoSize = True
         Me.Label45.BackColor = System.Drawing.Color.Transparent
         Me.Label45.ForeColor = System.Drawing.Color.DarkSlateGray
         Me.Label45.Location = New System.Drawing.Point(196, 53)
@@ -351,6 +354,7 @@ Partial Class Form2
         '
         'Label44
         '
+        Me.Label44.AutoSize = True
         Me.Label44.BackColor = System.Drawing.Color.Transparent
         Me.Label44.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Label44.ForeColor = System.Drawing.Color.MediumVioletRed
@@ -362,6 +366,7 @@ Partial Class Form2
         '
         'Label42
         '
+        Me.Label42.AutoSize = True
         Me.Label42.BackColor = System.Drawing.Color.Transparent
         Me.Label42.ForeColor = System.Drawing.Color.DarkSlateGray
         Me.Label42.Location = New System.Drawing.Point(15, 36)
@@ -372,6 +377,7 @@ Partial Class Form2
         '
         'Label53
         '
+        Me.Label53.AutoSize = True
         Me.Label53.BackColor = System.Drawing.Color.Transparent
         Me.Label53.ForeColor = System.Drawing.Color.DarkSlateGray
         Me.Label53.Location = New System.Drawing.Point(29, 126)
@@ -406,14 +412,13 @@ Partial Class Form2
         '
         'TSCBox_Year
         '
-        Me.TSCBox_Year.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.TSCBox_Year.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.TSCBox_Year.ForeColor = System.Drawing.Color.DarkSlateGray
         Me.TSCBox_Year.FormattingEnabled = True
         Me.TSCBox_Year.Items.AddRange(New Object() {"2019", "2020", "2021", "2022", "2023", "2024", "2025", "2026", "2027", "2028", "2029"})
-        Me.TSCBox_Year.Location = New System.Drawing.Point(5, 32)
+        Me.TSCBox_Year.Location = New System.Drawing.Point(40, 31)
         Me.TSCBox_Year.Name = "TSCBox_Year"
-        Me.TSCBox_Year.Size = New System.Drawing.Size(85, 21)
+        Me.TSCBox_Year.Size = New System.Drawing.Size(53, 21)
         Me.TSCBox_Year.TabIndex = 2
         Me.ToolTip1.SetToolTip(Me.TSCBox_Year, "год графика")
         '
@@ -425,14 +430,13 @@ Partial Class Form2
         Me.TSTBox_NormaHour1.Location = New System.Drawing.Point(56, 59)
         Me.TSTBox_NormaHour1.Name = "TSTBox_NormaHour1"
         Me.TSTBox_NormaHour1.ReadOnly = True
-        Me.TSTBox_NormaHour1.Size = New System.Drawing.Size(34, 13)
+        Me.TSTBox_NormaHour1.Size = New System.Drawing.Size(37, 13)
         Me.TSTBox_NormaHour1.TabIndex = 3
         Me.TSTBox_NormaHour1.TabStop = False
         Me.TSTBox_NormaHour1.Visible = False
         '
         'TSCBox_Monht
         '
-        Me.TSCBox_Monht.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.TSCBox_Monht.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.TSCBox_Monht.ForeColor = System.Drawing.Color.DarkSlateGray
         Me.TSCBox_Monht.FormattingEnabled = True
@@ -440,7 +444,7 @@ Partial Class Form2
         Me.TSCBox_Monht.Location = New System.Drawing.Point(5, 7)
         Me.TSCBox_Monht.MaxDropDownItems = 12
         Me.TSCBox_Monht.Name = "TSCBox_Monht"
-        Me.TSCBox_Monht.Size = New System.Drawing.Size(85, 21)
+        Me.TSCBox_Monht.Size = New System.Drawing.Size(88, 21)
         Me.TSCBox_Monht.TabIndex = 1
         Me.ToolTip1.SetToolTip(Me.TSCBox_Monht, "месяц графика")
         '
@@ -492,11 +496,11 @@ Partial Class Form2
         Me.cbtnboxFYearPlan.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(194, Byte), Integer), CType(CType(213, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.cbtnboxFYearPlan.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.cbtnboxFYearPlan.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.cbtnboxFYearPlan.Location = New System.Drawing.Point(92, 5)
+        Me.cbtnboxFYearPlan.Location = New System.Drawing.Point(6, 49)
         Me.cbtnboxFYearPlan.Margin = New System.Windows.Forms.Padding(0, 3, 0, 3)
         Me.cbtnboxFYearPlan.Name = "cbtnboxFYearPlan"
         Me.cbtnboxFYearPlan.Size = New System.Drawing.Size(83, 17)
-        Me.cbtnboxFYearPlan.TabIndex = 4
+        Me.cbtnboxFYearPlan.TabIndex = 3
         Me.cbtnboxFYearPlan.Text = "годовой план"
         Me.ToolTip1.SetToolTip(Me.cbtnboxFYearPlan, "Открыть годовой план техпроцесса" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "после вывода на печать")
         Me.cbtnboxFYearPlan.UseVisualStyleBackColor = False
@@ -511,11 +515,11 @@ Partial Class Form2
         Me.cbtnboxFRJ.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(194, Byte), Integer), CType(CType(213, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.cbtnboxFRJ.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.cbtnboxFRJ.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.cbtnboxFRJ.Location = New System.Drawing.Point(6, 49)
+        Me.cbtnboxFRJ.Location = New System.Drawing.Point(92, 5)
         Me.cbtnboxFRJ.Margin = New System.Windows.Forms.Padding(0, 3, 0, 3)
         Me.cbtnboxFRJ.Name = "cbtnboxFRJ"
         Me.cbtnboxFRJ.Size = New System.Drawing.Size(68, 17)
-        Me.cbtnboxFRJ.TabIndex = 3
+        Me.cbtnboxFRJ.TabIndex = 4
         Me.cbtnboxFRJ.Text = "журналы"
         Me.ToolTip1.SetToolTip(Me.cbtnboxFRJ, "Открыть рабочие журналы ШУ-ВР" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "после вывода на печать")
         Me.cbtnboxFRJ.UseVisualStyleBackColor = False
@@ -698,7 +702,6 @@ Partial Class Form2
         '
         'TSCB_KU
         '
-        Me.TSCB_KU.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.TSCB_KU.DropDownWidth = 200
         Me.TSCB_KU.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.TSCB_KU.FormattingEnabled = True
@@ -758,7 +761,6 @@ Partial Class Form2
         'CBin
         '
         Me.CBin.BackColor = System.Drawing.Color.White
-        Me.CBin.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.CBin.DropDownWidth = 400
         Me.CBin.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.CBin.ForeColor = System.Drawing.Color.Black
