@@ -194,9 +194,10 @@ Partial Public Class Form2
             End Using
         Catch ex As Exception
             ' Any failure, whether a missing file or an unreadable image, shows the placeholder.
-            ' If the placeholder is missing too, the exception leaves this sub.
-            PictureBox_1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\GData\Photo\" & "test_no_delet.jpg")
-            PictureBox1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\GData\Photo\" & "test_no_delet.jpg")
+            ' If the placeholder is missing too, the exception leaves this sub. It is read through File,
+            ' which maps the "\" path under Mono; Image.FromFile hands the path to GDI+ unmapped.
+            PictureBox_1.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(My.Application.Info.DirectoryPath & "\GData\Photo\" & "test_no_delet.jpg")))
+            PictureBox1.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(My.Application.Info.DirectoryPath & "\GData\Photo\" & "test_no_delet.jpg")))
         End Try
     End Sub
 End Class
