@@ -29,7 +29,13 @@ Public Module Behind
             ElseIf OnDialog IsNot Nothing Then
                 Dim act = OnDialog
                 OnDialog = Nothing
+                ' Mono does not tick a timer again while its Tick runs, so boxes that act opens
+                ' are answered by a ticker of their own.
+                Dim inner As New Timer() With {.Interval = 150}
+                AddHandler inner.Tick, AddressOf Tick
+                inner.Start()
                 act(f)
+                inner.Dispose()
                 If f.Visible Then f.Close()
             Else
                 Shown.Add("dialog: " & f.GetType().Name)

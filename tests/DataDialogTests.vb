@@ -1,0 +1,93 @@
+Imports Xunit
+Imports WindowsApplication1
+
+' The dialogs of data, report and activation, behind the licence check: each is opened the way
+' its button opens it, filled as a user fills it, and its result read back from the program's
+' own files, arrays, registry and main window.
+<Collection("UI")>
+Public Class DataDialogTests
+    ' The dialogs' default instances, which the program's buttons open.
+    Private ReadOnly Forms As WindowsApplication1.My.MyProject.MyForms = WindowsApplication1.My.MyProject.Forms
+
+    <Fact>
+    Public Sub TheDefaultHolidayListIsSavedAndFillsAnotherYear()
+        Behind.Watch()
+        Dim keep = CType(ArrayHoliday2.Clone(), String(,))
+        Try
+            Dim shown As String = Nothing
+            Behind.OnDialog = Sub(f)
+                                  Dim d = CType(f, D_Holidays)
+                                  d.CBoxYear.SelectedIndex = 0
+                                  d.DataGridView1.Item(0, 50).Value = "31.12"
+                                  d.DataGridView1.Item(3, 50).Value = "пост"
+                                  d.BtnSaveDefault.PerformClick()
+                                  d.CBoxYear.SelectedIndex = 1
+                                  d.DataGridView1.Item(0, 50).Value = ""
+                                  d.BtnDefault.PerformClick()
+                                  shown = d.DataGridView1.Item(0, 50).Value
+                                  d.Cancel_Button.PerformClick()
+                              End Sub
+            Forms.D_Holidays.ShowDialog()
+            ArrayHoliday2(50, 0) = ""
+            Load_DefaultHoliday()
+            Assert.Equal("31.12", ArrayHoliday2(50, 0))
+            Assert.Equal("пост", ArrayHoliday2(50, 3))
+            Assert.Equal("31.12", shown)
+        Finally
+            Array.Copy(keep, ArrayHoliday2, keep.Length) : Write_DefaultHoliday()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub TheInstructionListCountsTheItemsReferringToEach()
+        Behind.Watch()
+        Dim keep(2, 32) As String
+        For i = 0 To 2 : For k = 0 To 32 : keep(i, k) = TP(1022 + i, k) : Next : Next
+        Try
+            TP(1022, 1) = "1" : TP(1022, 8) = "ПроИн-1"
+            TP(1023, 1) = "2" : TP(1023, 8) = "ПроИн-2"
+            TP(1024, 1) = "3" : TP(1024, 8) = "ПроИн-1"
+            Dim rows As New Dictionary(Of String, Object)
+            Behind.OnDialog = Sub(f)
+                                  Dim d = CType(f, D_SI)
+                                  For Each r As DataGridViewRow In d.DataGridView1.Rows
+                                      rows(CStr(r.Cells(0).Value)) = r.Cells(1).Value
+                                  Next
+                              End Sub
+            Forms.D_SI.ShowDialog()
+            Assert.Equal(2, CInt(rows("ПроИн-1")))
+            Assert.Equal(1, CInt(rows("ПроИн-2")))
+        Finally
+            For i = 0 To 2 : For k = 0 To 32 : TP(1022 + i, k) = keep(i, k) : Next : Next
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub TheActivationCodeIsStoredWherePROReadsIt()
+        Behind.Watch()
+        ' What PRO wrote on its start is shown; a disk chosen in the list is the one it reads next.
+        PRO_RegS_A("02", "987654321")
+        PRO_RegS_A("09", "#00DEMO")
+        Forms.D_Akt.сBoxDisk.Items.Clear()
+        Forms.D_Akt.сBoxDisk.Items.AddRange({"0 - диск A", "1 - диск B"})
+        Dim codes As String = Nothing
+        Behind.OnDialog = Sub(f)
+                              Dim d = CType(f, D_Akt)
+                              codes = d.TBoxCodes.Text
+                              d.сBoxDisk.SelectedIndex = 1
+                              d.TBoxKod.Text = " 123456789 "
+                              d.OK_Button.PerformClick()
+                          End Sub
+        Forms.D_Akt.ShowDialog()
+        Assert.Contains("987654321", codes)
+        Assert.Contains("#00DEMO", codes)
+        Assert.Equal(1, DI)
+        Assert.Equal("123456789", PRO_Reg_A("105-ВКА"))
+        Assert.Contains(Behind.Shown, Function(s) s.Contains("Код активации сохранён"))
+        ' Closing without a code keeps the stored one.
+        Behind.OnDialog = Sub(f) CType(f, D_Akt).OK_Button.PerformClick()
+        Forms.D_Akt.ShowDialog()
+        Assert.Equal("123456789", PRO_Reg_A("105-ВКА"))
+        DI = 0
+    End Sub
+End Class
