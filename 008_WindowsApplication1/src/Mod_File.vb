@@ -1296,6 +1296,24 @@ L0:
     End Sub
 
     ''' <summary>
+    ''' Report data for helper 004 (OrToWord), in the order its open_OR reads Resurse\GOT.tgr: 31
+    ''' lines of Oth, then OthTU row by row, 31 × 11 lines.
+    ''' </summary>
+    Public Sub write_OR()
+        Dim i, j As Short
+        Using SW As New StreamWriter(My.Application.Info.DirectoryPath & "\Resurse\GOT.tgr", False, System.Text.Encoding.GetEncoding(1251))
+            For i = 0 To 30
+                SW.WriteLine(Oth(i))
+            Next
+            For i = 0 To 30
+                For j = 0 To 10
+                    SW.WriteLine(OthTU(i, j))
+                Next
+            Next
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' No header line and no Try, so a missing file throws to the caller. Lines past the end of the
     ''' file leave entries Nothing.
     ''' </summary>
