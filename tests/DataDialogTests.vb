@@ -10,6 +10,68 @@ Public Class DataDialogTests
     Private ReadOnly Forms As WindowsApplication1.My.MyProject.MyForms = WindowsApplication1.My.MyProject.Forms
 
     <Fact>
+    Public Sub NormHoursAreSavedReadBackAndShownInTheMainWindow()
+        Behind.Watch()
+        Dim w = Behind.OpenMainWindow()
+        Dim y = intYear - 2019, m = intMonth
+        Dim keep = CType(FD_NH.Clone(), String(,,))
+        Try
+            ' An edit in another year stays when the year list moves on before OK.
+            Behind.OnDialog = Sub(f)
+                                  Dim d = CType(f, D_Norma)
+                                  d.DataGridView1.Item(1, m - 1).Value = "151.2"
+                                  d.DataGridView1.Item(2, m - 1).Value = "144"
+                                  d.CBoxYear.SelectedIndex = If(y = 0, 1, 0)
+                                  d.DataGridView1.Item(1, 0).Value = "136"
+                                  d.OK_Button.PerformClick()
+                              End Sub
+            Forms.D_Norma.ShowDialog()
+            FD_NH(y, m, 0) = "" : FD_NH(y, m, 1) = "" : FD_NH(If(y = 0, 1, 0), 1, 0) = ""
+            Load_MyNHData()
+            Assert.Equal("151.2", FD_NH(y, m, 0))
+            Assert.Equal("144", FD_NH(y, m, 1))
+            Assert.Equal("136", FD_NH(If(y = 0, 1, 0), 1, 0))
+            Assert.Equal("151.2", w.TSTBox_NormaHour.Text)
+        Finally
+            Array.Copy(keep, FD_NH, keep.Length) : Write_MyNHData()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub HolidaysAreSavedReadBackAndColourTheGrid()
+        Behind.Watch()
+        Dim w = Behind.OpenMainWindow()
+        Dim y = intYear - 2019
+        Dim keep = CType(ArrayHoliday.Clone(), String(,,))
+        Try
+            ' A weekday of the open month, so only the holiday can colour it.
+            Dim day = 1
+            While LearnDay(day) > 5 : day += 1 : End While
+            Dim j = 0
+            While ArrayHoliday(y, j, 0) <> "" : j += 1 : End While
+            Dim dm = Format(day, "00") & "." & Format(CInt(intMonth), "00")
+            Behind.OnDialog = Sub(f)
+                                  Dim d = CType(f, D_Holidays)
+                                  d.DataGridView1.Item(0, j).Value = dm
+                                  d.DataGridView1.Item(1, j).Value = "Проба"
+                                  d.DataGridView1.Item(2, j).Value = "1"
+                                  d.DataGridView1.Item(3, j).Value = Trim(strYear)
+                                  d.OK_Button.PerformClick()
+                              End Sub
+            Forms.D_Holidays.ShowDialog()
+            ArrayHoliday(y, j, 0) = ""
+            Load_MyHoliday()
+            Assert.Equal(dm, ArrayHoliday(y, j, 0))
+            Assert.Equal("1", ArrayHoliday(y, j, 2))
+            Assert.Equal(1, HolMonth(day))
+            Assert.Equal(Color.Red, w.dgv1.Columns(day).HeaderCell.Style.BackColor)
+        Finally
+            Array.Copy(keep, ArrayHoliday, keep.Length) : Write_MyHoliday()
+            w.WeekEndDays()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub TheDefaultHolidayListIsSavedAndFillsAnotherYear()
         Behind.Watch()
         Dim keep = CType(ArrayHoliday2.Clone(), String(,))
