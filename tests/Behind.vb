@@ -44,6 +44,7 @@ Public Module Behind
             End If
         Next
     End Sub
+
     ' The main window behind the licence check. Form2_Load calls starT, whose first step PRO ends
     ' the process here, so the Load handler is detached and its steps after PRO are run in their
     ' order: starT's settings from the registry, data files and the schedule named by setting "10"
@@ -56,7 +57,7 @@ Public Module Behind
         If main IsNot Nothing Then Return main
         Watch()
         Dim f As Form2 = WindowsApplication1.My.MyProject.Forms.Form2
-        RemoveHandler f.Load, CType([Delegate].CreateDelegate(GetType(EventHandler), f, Member(f, "Form2_Load")), EventHandler)
+        RemoveHandler f.Load, CType([Delegate].CreateDelegate(GetType(EventHandler), f, Member("Form2_Load")), EventHandler)
         Dim activated As Boolean
         AddHandler f.Activated, Sub() activated = True
         f.CreateControl()
@@ -64,16 +65,16 @@ Public Module Behind
         AfterStarT(f)
         f.Show()
         Application.DoEvents()
-        If Not activated Then Member(f, "Form2_Activated").Invoke(f, New Object() {f, EventArgs.Empty})
+        If Not activated Then Member("Form2_Activated").Invoke(f, New Object() {f, EventArgs.Empty})
         main = f
         Return f
     End Function
 
-    Private Function Member(f As Form2, name As String) As MethodInfo
+    Private Function Member(name As String) As MethodInfo
         Return GetType(Form2).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance)
     End Function
 
-    Private Function Field(f As Form2, name As String) As FieldInfo
+    Private Function Field(name As String) As FieldInfo
         Return GetType(Form2).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance)
     End Function
 
@@ -154,12 +155,12 @@ Public Module Behind
     Private Sub AfterStarT(f As Form2)
         Dim i, j As Short
         f.ToolTip1.InitialDelay = 500 : f.ToolTip1.ReshowDelay = 100 : f.ToolTip1.AutoPopDelay = 15000
-        Member(f, "ColorTheme").Invoke(f, New Object() {CInt(TcGR)})
+        Member("ColorTheme").Invoke(f, New Object() {CInt(TcGR)})
         For Each m In {"m_FIL", "m_TPR", "m_DAT", "m_SET", "m_HLP"}
-            Field(f, m).SetValue(f, 0S)
+            Field(m).SetValue(f, 0S)
         Next
-        Field(f, "m_EDT").SetValue(f, 1S)
-        Dim tint = Function(name As String) CType(Field(f, name).GetValue(f), Color)
+        Field("m_EDT").SetValue(f, 1S)
+        Dim tint = Function(name As String) CType(Field(name).GetValue(f), Color)
         f.RBtnMENU_EDIT.Checked = True
         f.RBtnMENU_EDIT.ForeColor = tint("colorALL")
         f.RBtnMENU_EDIT.FlatAppearance.MouseOverBackColor = tint("colorMHall")
@@ -189,8 +190,8 @@ Public Module Behind
             If PRO_Reg_A("37-X") <> vbNullString Then f.Left = Val(PRO_Reg_A("37-X"))
             If PRO_Reg_A("36-W") <> vbNullString Then f.Width = Val(PRO_Reg_A("36-W"))
             If PRO_Reg_A("35-H") <> vbNullString Then f.Height = Val(PRO_Reg_A("35-H"))
-            Dim full = f.Width = CInt(Field(f, "wx").GetValue(f)) And f.Height >= CInt(Field(f, "wy").GetValue(f))
-            Field(f, "bcl").SetValue(f, If(full, 1S, 0S))
+            Dim full = f.Width = CInt(Field("wx").GetValue(f)) And f.Height >= CInt(Field("wy").GetValue(f))
+            Field("bcl").SetValue(f, If(full, 1S, 0S))
             f.cbtnMAX.Image = If(full, WindowsApplication1.My.Resources.Resources.bmid2, WindowsApplication1.My.Resources.Resources.bmax)
         Else
             f.cbtnboxWHL.CheckState = CheckState.Unchecked
@@ -198,7 +199,7 @@ Public Module Behind
             f.StartPosition = FormStartPosition.CenterScreen
             If Screen.PrimaryScreen.Bounds.Height > 900 Then f.Top = 80 : f.Height = 880
         End If
-        Field(f, "firstZ").SetValue(f, 1)
+        Field("firstZ").SetValue(f, 1)
         SM0 = 100 : colorMet = -1
         Dim widths = {0, 40, 25, 40, 40, 80, 100, 400, 165}
         For k = 1 To 8
@@ -243,6 +244,6 @@ Public Module Behind
         f.CBin.Enabled = f.btnT2.CheckState <> CheckState.Checked
         f.dgv1.Focus()
         f.view_Plan()
-        Member(f, "NAME_WIN_G").Invoke(f, Nothing)
+        Member("NAME_WIN_G").Invoke(f, Nothing)
     End Sub
 End Module

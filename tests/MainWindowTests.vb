@@ -34,4 +34,18 @@ Public Class MainWindowTests
         Assert.Equal(31, Cstate)
         Assert.NotNull(f.PictureBox_1.Image)
     End Sub
+
+    ' Saving the settings writes each choice to the registry and ends with the self-closing
+    ' message (MessageBoxTimeOut, Cyrillic texts), which returns on its own: no box to answer.
+    <Fact>
+    Public Sub SavingTheSettingsEndsWithTheSelfClosingMessage()
+        Dim f = Behind.OpenMainWindow()
+        Dim before = Behind.Shown.Count
+        GetType(Form2).GetMethod("btnSetSAVE_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.btnSetSAVE, EventArgs.Empty})
+        Assert.Equal("0", PRO_Reg_A("10-загрузка графика"))
+        Assert.Equal("0", PRO_Reg_A("23-edit/view"))
+        Assert.Equal("0", PRO_Reg_A("26-при печати (OFFICE)"))
+        Assert.Equal(before, Behind.Shown.Count)
+        Assert.Equal("основной", f.TSCB_KU.SelectedItem)
+    End Sub
 End Class

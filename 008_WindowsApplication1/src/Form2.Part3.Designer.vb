@@ -716,7 +716,6 @@ Partial Class Form2
         Me.findText.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.findText.ForeColor = System.Drawing.Color.DarkSlateGray
         Me.findText.Location = New System.Drawing.Point(65, 58)
-        Me.findText.MaxLength = 12
         Me.findText.Name = "findText"
         Me.findText.Size = New System.Drawing.Size(70, 20)
         Me.findText.TabIndex = 21
