@@ -7,7 +7,7 @@ Partial Public Class Form2
 
 #Region "!! ~SB сетка График !~ 2"
 
-    Private Sub ContextMenuStrip1_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs)
+    Private Sub ContextMenuStrip1_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles ContextMenuStrip1.ItemClicked
         'контестное меню таблицы
 
         Call GetSelectInfoC(dgv1)

@@ -213,11 +213,7 @@ Partial Public Class Form2
         SBLabelSM.Text = "СМЕНА: " & Trim(Str(SM1)) & "-" & Trim(Str(SM2))
     End Sub
 
-    ''' <summary>
-    ''' Unlike the other menu handlers, this one has no Handles clause, so it runs only if attached
-    ''' with AddHandler.
-    ''' </summary>
-    Private Sub tsmi8_16__DropDownItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs)
+    Private Sub tsmi8_16__DropDownItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles tsmi8_16_.DropDownItemClicked
         Dim ua As Int16 = tsmi8_16_.DropDownItems.IndexOf(e.ClickedItem)
 
         Select Case ua
@@ -237,10 +233,7 @@ Partial Public Class Form2
         SBLabelSM.Text = "СМЕНА: " & Trim(Str(SM1)) & "-" & Trim(Str(SM2))
     End Sub
 
-    ''' <summary>
-    ''' This also has no Handles clause and runs only if attached with AddHandler.
-    ''' </summary>
-    Private Sub tsmi8_17__DropDownItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs)
+    Private Sub tsmi8_17__DropDownItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles tsmi8_17_.DropDownItemClicked
         Dim ua As Int16 = tsmi8_17_.DropDownItems.IndexOf(e.ClickedItem)
 
         Select Case ua

@@ -14,7 +14,7 @@ Partial Public Class Form2
 
 
 #Region "Пакет сменных зеленых пометок"
-    Private Sub tsmi8_18__DropDownItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs)
+    Private Sub tsmi8_18__DropDownItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles tsmi8_18_.DropDownItemClicked
         ' Item k gives code 601 + k and end value 18 + (k + 1) / 10. Item 3, for example, gives
         ' 604 and 18.4. An item not in the list gives index -1, which leaves SM values and the
         ' label unchanged.
@@ -44,7 +44,7 @@ Partial Public Class Form2
         SBLabelSM.Text = "СМЕНА: " & Trim(Str(SM1)) & "-" & Trim(Str(SM2))
     End Sub
 
-    Private Sub tsmi8_19__DropDownItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs)
+    Private Sub tsmi8_19__DropDownItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles tsmi8_19_.DropDownItemClicked
         ' Item k gives code 901 + k and end value 19 + (k + 1) / 10.
         Dim index As Short = tsmi8_19_.DropDownItems.IndexOf(e.ClickedItem)
         Select Case index

@@ -396,7 +396,7 @@ Partial Public Class Form2
         skyochis()
     End Sub
 
-    Private Sub btnT2_MouseClick(sender As Object, e As MouseEventArgs)
+    Private Sub btnT2_MouseClick(sender As Object, e As MouseEventArgs) Handles btnT2.MouseClick
         If btnT2.CheckState = CheckState.Checked Then
             btnT2.Text = "TД"
             ToolTip1.SetToolTip(btnT2, "при нажатии кнопки выбирается:" & vbLf + "TД - ввод номера техкарты" & vbLf + "ИТО - ввод пункта техпроцесса")
@@ -410,7 +410,7 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub btnT1_MouseClick(sender As Object, e As MouseEventArgs)
+    Private Sub btnT1_MouseClick(sender As Object, e As MouseEventArgs) Handles btnT1.MouseClick
         If btnT1.Checked = True Then
             avTP1 = 1
         Else

@@ -207,7 +207,7 @@ Partial Public Class Form2
     ''' Exactly one m_ flag is set to 1, marking the process ribbon as active; the DATA and SET
     ''' handlers follow the same one-of-six rule.
     ''' </summary>
-    Private Sub RBtnMENU_TP_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RBtnMENU_TP_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RBtnMENU_TP.Click
         m_FIL = 0
         m_EDT = 0
         m_TPR = 1
@@ -243,7 +243,7 @@ Partial Public Class Form2
         Panel_HLP.Dock = DockStyle.None
     End Sub
 
-    Private Sub RBtnMENU_TP_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub RBtnMENU_TP_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles RBtnMENU_TP.MouseDown
         RBtnMENU_TP.ForeColor = colorALL
     End Sub
 
@@ -296,7 +296,7 @@ Partial Public Class Form2
         btnTPK6.FlatAppearance.BorderSize = 1
     End Sub
 
-    Private Sub RBtnMENU_DATA_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RBtnMENU_DATA_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RBtnMENU_DATA.Click
         m_FIL = 0
         m_EDT = 0
         m_TPR = 0
@@ -331,7 +331,7 @@ Partial Public Class Form2
         Panel_HLP.Dock = DockStyle.None
     End Sub
 
-    Private Sub RBtnMENU_DATA_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub RBtnMENU_DATA_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles RBtnMENU_DATA.MouseDown
         RBtnMENU_DATA.ForeColor = colorALL
     End Sub
 
@@ -381,7 +381,7 @@ Partial Public Class Form2
     End Sub
     'настройки приложения
 
-    Private Sub RBtnMENU_SET_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RBtnMENU_SET_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RBtnMENU_SET.Click
         m_FIL = 0
         m_EDT = 0
         m_TPR = 0
@@ -414,7 +414,7 @@ Partial Public Class Form2
         Panel_HLP.Dock = DockStyle.None
     End Sub
 
-    Private Sub RBtnMENU_SET_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub RBtnMENU_SET_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles RBtnMENU_SET.MouseDown
         RBtnMENU_SET.ForeColor = colorALL
     End Sub
 
@@ -509,7 +509,7 @@ Partial Public Class Form2
         End If
     End Sub
 
-    Private Sub ContextMenuBtnColor_Closed(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripDropDownClosedEventArgs)
+    Private Sub ContextMenuBtnColor_Closed(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripDropDownClosedEventArgs) Handles ContextMenuBtnColor.Closed
 
         btnCOLOR.FlatAppearance.BorderSize = 0
     End Sub

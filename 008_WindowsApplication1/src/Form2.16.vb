@@ -1,7 +1,7 @@
 Partial Public Class Form2
     Inherits System.Windows.Forms.Form
 
-    Private Sub ContextMenuBtnColor_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs)
+    Private Sub ContextMenuBtnColor_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles ContextMenuBtnColor.ItemClicked
         ' Item 0 of the menu is not a theme entry, so theme entries sit at indexes 1 to 6 and map
         ' to themes 0 to 5 through the minus one below. For example, the third item (index 2)
         ' selects theme 1.
@@ -47,7 +47,7 @@ Partial Public Class Form2
     ''' This hides TabPage1 of D_Settings before showing it modally, so that page is not offered
     ''' from this entry point. ShowDialog blocks until the dialog closes.
     ''' </summary>
-    Private Sub btnSet_dop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSet_dop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSet_dop.Click
         D_Settings.TabShow(D_Settings.TabControl1, D_Settings.TabPage1, False, 0)
         D_Settings.Button4.Visible = True
         D_Settings.ShowDialog()
@@ -388,7 +388,7 @@ Partial Public Class Form2
     ''' <summary>
     ''' Exactly one m_ flag is set, which marks Help as the active menu section.
     ''' </summary>
-    Private Sub RBtnMENU_HELP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RBtnMENU_HELP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBtnMENU_HELP.Click
         m_FIL = 0
         m_EDT = 0
         m_TPR = 0

@@ -3,7 +3,7 @@ Partial Public Class Form2
 
     Friend WithEvents TSSL_massiv As System.Windows.Forms.ToolStripStatusLabel
 
-    Private Sub RBtnMENU_HELP_MouseDown(sender As Object, e As MouseEventArgs)
+    Private Sub RBtnMENU_HELP_MouseDown(sender As Object, e As MouseEventArgs) Handles RBtnMENU_HELP.MouseDown
         RBtnMENU_HELP.ForeColor = colorALL
     End Sub
 

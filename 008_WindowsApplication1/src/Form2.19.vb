@@ -79,10 +79,10 @@ Partial Public Class Form2
                 Write_TempMyGRAFIC2()
                 Dim zl As String = ""
                 res = 0
-                ' LRK(cnt) = 0 marks a worker as chosen. The loop runs over the first Int(BD_U(1,
+                ' LRK(cnt) <> 0 marks a worker as chosen. The loop runs over the first Int(BD_U(1,
                 ' 13)) workers; if that count is 0, res stays 0 and the warning below is shown.
                 For cnt = 1 To Int(BD_U(1, 13))
-                    If LRK(cnt) = 0 Then
+                    If LRK(cnt) <> 0 Then
                         res = 1
                         zl = zl & BD_RU(cnt, 1) & vbLf
                     End If
@@ -115,7 +115,7 @@ Partial Public Class Form2
                 ' Same selection rule and prompt as the Word journal above, differing only in the
                 ' helper started.
                 For cnt = 1 To Int(BD_U(1, 13))
-                    If LRK(cnt) = 0 Then
+                    If LRK(cnt) <> 0 Then
                         res = 1
                         zl = zl & BD_RU(cnt, 1) & vbLf
                     End If
@@ -317,8 +317,8 @@ Partial Public Class Form2
                         If BD_RU(cnt1, 1) <> "Вакансия" And BD_RU(cnt1, 1) <> "вакансия" And BD_RU(cnt1, 1) <> "ВАКАНСИЯ" Then
                             dgv1.Rows(cnt1 - 1).Cells(33).Value = GR(cnt1, 33, 2)
                         End If
-                        ' Every worker is marked chosen after loading, so the journal prints
-                        ' include all workers until the selection is changed.
+                        ' No worker is marked chosen after loading: the journal prints take the
+                        ' workers marked afterwards in the grid's first column.
                         LRK(cnt1) = 0
                         F_Load3(cnt1)
                         ' Per-worker progress starts at 60 and adds 1 per worker with Maximum 100,

@@ -715,5 +715,13 @@ Partial Public Class Form2
 
     End Sub
 
+    Private Sub BtnEXIT_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnEXIT.MouseLeave
+
+    End Sub
+
+    Private Sub BtnEXIT_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles BtnEXIT.MouseMove
+
+    End Sub
+
 
 End Class

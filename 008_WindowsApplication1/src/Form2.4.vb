@@ -548,4 +548,11 @@ Partial Public Class Form2
 
     End Sub
 
+    ''' <summary>
+    ''' Blinks the demo label while the demo branches above keep Timer2 running.
+    ''' </summary>
+    Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
+        LabV.Visible = Not LabV.Visible
+    End Sub
+
 End Class

@@ -290,6 +290,43 @@ Partial Public Class Form2
         ' every resize.
         LabelNAME_WIN.Left = Me.Width / 2 - LabelNAME_WIN.Width / 2 + 40
     End Sub
+
+    ''' <summary>
+    ''' Status bar clock, started in Form2_Load: date, time and a lit CAPS while Caps Lock is on.
+    ''' </summary>
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        SBLDate.Text = Format(Now, "dd.MM.yyyy")
+        SBLTime.Text = Format(Now, "HH:mm:ss")
+        If My.Computer.Keyboard.CapsLock Then SBLCaps.ForeColor = Color.WhiteSmoke Else SBLCaps.ForeColor = Color.DimGray
+    End Sub
+
+    ''' <summary>
+    ''' Offers to save a changed schedule (edcls = 1; Cancel keeps the window open), then stores the
+    ''' geometry that Form2_Load restores: "29-WHXY2" for a maximized window and "35-H" to "38-Y"
+    ''' from its normal bounds.
+    ''' </summary>
+    Private Sub Form2_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        Try
+            If edcls = 1 And (sSer10 = "OWNER" Or demoR = 0) Then
+                Select Case MsgBox("График работы изменен." & vbLf & "Сохранить изменения?", MsgBoxStyle.Question + MsgBoxStyle.YesNoCancel, "Программа Grafik+")
+                    Case MsgBoxResult.Yes
+                        cbtnSAVE_Click(sender, e)
+                    Case MsgBoxResult.Cancel
+                        e.Cancel = True
+                        Exit Sub
+                End Select
+            End If
+            Dim b As Rectangle = Me.Bounds
+            If Me.WindowState <> FormWindowState.Normal Then b = Me.RestoreBounds
+            If Me.WindowState = FormWindowState.Maximized Then PRO_RegS_A("29-WHXY2", "1") Else PRO_RegS_A("29-WHXY2", "0")
+            PRO_RegS_A("35-H", Trim(Str(b.Height)))
+            PRO_RegS_A("36-W", Trim(Str(b.Width)))
+            PRO_RegS_A("37-X", Trim(Str(b.X)))
+            PRO_RegS_A("38-Y", Trim(Str(b.Y)))
+        Catch ex As Exception
+            Logi("Событие: " & Format(Now, "yyyy-MM-dd HH-mm-ss") & " sub=Form2_FormClosing " & vbLf & "Ошибка: " & vbLf & ex.ToString & vbLf & " ------------------------------------------" & vbLf)
+        End Try
+    End Sub
 #End Region
 
 #Region " Resize win "
@@ -301,6 +338,15 @@ Partial Public Class Form2
         Call ResizeMenu()
         Call ResizeWin()
 
+    End Sub
+
+    ''' <summary>
+    ''' The window has no border of its own: a one-pixel frame in the theme's title colour.
+    ''' </summary>
+    Private Sub Form2_Paint(sender As Object, e As PaintEventArgs) Handles Me.Paint
+        Using p As New Pen(colorWT)
+            e.Graphics.DrawRectangle(p, 0, 0, Me.Width - 1, Me.Height - 1)
+        End Using
     End Sub
 
     Private Sub ResizeMenu()

@@ -203,7 +203,7 @@ Partial Public Class Form2
     ''' <summary>
     ''' Opens the file panel. Only m_FIL is raised among the menu flags.
     ''' </summary>
-    Private Sub RBtnMENU_FILE_MouseClick(sender As Object, e As MouseEventArgs)
+    Private Sub RBtnMENU_FILE_MouseClick(sender As Object, e As MouseEventArgs) Handles RBtnMENU_FILE.MouseClick
         m_FIL = 1
         m_EDT = 0
         m_TPR = 0
@@ -342,7 +342,7 @@ Partial Public Class Form2
         End With
     End Sub
 
-    Private Sub RBtnMENU_FILE_MouseDown(sender As Object, e As MouseEventArgs)
+    Private Sub RBtnMENU_FILE_MouseDown(sender As Object, e As MouseEventArgs) Handles RBtnMENU_FILE.MouseDown
         RBtnMENU_FILE.ForeColor = colorALL
     End Sub
 
@@ -365,7 +365,7 @@ Partial Public Class Form2
     ''' Makes Windows treat a drag here as a drag on the title bar, so the window moves. bcl = 1
     ''' turns this off.
     ''' </summary>
-    Private Sub Panel_file_Info_MOVE_MouseDown(sender As Object, e As MouseEventArgs)
+    Private Sub Panel_file_Info_MOVE_MouseDown(sender As Object, e As MouseEventArgs) Handles Panel_file_Info_MOVE.MouseDown
         If bcl = 1 Then Exit Sub
         ReleaseCapture()
         SendMessage(Handle, WM_NCLBUTTONDOWN, HT_CAPTION, 0)
@@ -386,6 +386,74 @@ Partial Public Class Form2
         ReleaseCapture()
         SendMessage(Handle, WM_NCLBUTTONDOWN, HT_CAPTION, 0)
     End Sub
+    Private Sub PanelSML_MouseDown(sender As Object, e As MouseEventArgs) Handles PanelSML.MouseDown
+        If bcl = 1 Then Exit Sub
+        ReleaseCapture()
+        SendMessage(Handle, WM_NCLBUTTONDOWN, HT_CAPTION, 0)
+    End Sub
+
+#Region " Кнопки заголовка окна"
+    Private Sub cbtnCLOSE_Click(sender As Object, e As EventArgs) Handles cbtnCLOSE.Click
+        Me.Close()
+    End Sub
+
+    Private Sub cbtnMIN_Click(sender As Object, e As EventArgs) Handles cbtnMIN.Click
+        Me.WindowState = FormWindowState.Minimized
+    End Sub
+
+    ''' <summary>
+    ''' Fills the screen's working area (wx by wy) with bcl = 1, the state Form2_Load recognises from
+    ''' the stored size; a second click goes back to the minimum size, centred, with bcl = 0.
+    ''' </summary>
+    Private Sub cbtnMAX_Click(sender As Object, e As EventArgs) Handles cbtnMAX.Click
+        Me.WindowState = FormWindowState.Normal
+        If bcl = 1 Then
+            bcl = 0
+            cbtnMAX.Image = My.Resources.Resources.bmax
+            Me.Size = Me.MinimumSize
+            Me.CenterToScreen()
+        Else
+            bcl = 1
+            cbtnMAX.Image = My.Resources.Resources.bmid2
+            Me.Location = Screen.PrimaryScreen.WorkingArea.Location
+            Me.Size = New Size(wx, wy)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Hides or shows the statistics panel; SplitContainer3 takes over or gives back its height.
+    ''' </summary>
+    Private Sub cbtnSTA__Click(sender As Object, e As EventArgs) Handles cbtnSTA_.Click
+        PanelSTA.Visible = Not PanelSTA.Visible
+        If PanelSTA.Visible Then
+            SplitContainer3.Top = PanelSTA.Top + PanelSTA.Height
+        Else
+            SplitContainer3.Top = PanelSTA.Top
+        End If
+        SplitContainer3.Height = StatusStrip1.Top - SplitContainer3.Top - 2
+        ResizeWin()
+    End Sub
+
+    Private Sub cbtnICON_WIN_Click(sender As Object, e As EventArgs) Handles cbtnICON_WIN.Click
+        ContextMenuWin.Show(cbtnICON_WIN, New Point(0, cbtnICON_WIN.Height))
+    End Sub
+
+    ''' <summary>
+    ''' Window menu items: 0 minimum size, 1 minimise, 2 full screen, 3 separator, 4 close.
+    ''' </summary>
+    Private Sub ContextMenuWin_ItemClicked(sender As Object, e As ToolStripItemClickedEventArgs) Handles ContextMenuWin.ItemClicked
+        Select Case ContextMenuWin.Items.IndexOf(e.ClickedItem)
+            Case 0
+                bcl = 1 : cbtnMAX_Click(sender, e)
+            Case 1
+                cbtnMIN_Click(sender, e)
+            Case 2
+                bcl = 0 : cbtnMAX_Click(sender, e)
+            Case 4
+                Me.Close()
+        End Select
+    End Sub
+#End Region
 
     Private Sub btnFileInfo_MouseClick(sender As Object, e As MouseEventArgs) Handles btnFileInfo.MouseClick
         bfi()

@@ -434,7 +434,7 @@ Partial Public Class Form2
 
         Process.Start(My.Application.Info.DirectoryPath & "\" & "Resurse\" & "oXTPprint.exe")
     End Sub
-    Private Sub btnRJ_W_MouseClick(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub btnRJ_W_MouseClick(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles btnRJ_W.MouseClick
 
         Write_TempMyGRAFIC2()
         Dim row As Int16
@@ -479,7 +479,7 @@ Partial Public Class Form2
     End Sub
 
 
-    Private Sub btnRJ_E_MouseClick(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub btnRJ_E_MouseClick(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles btnRJ_E.MouseClick
 
         Write_TempMyGRAFIC2()
         Dim row As Int16
@@ -523,7 +523,7 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub btnGT_W_MouseClick(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub btnGT_W_MouseClick(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles btnGT_W.MouseClick
 
         Write_TempMyGRAFIC2()
         iniB(0) = NameFiGrT

@@ -10,7 +10,7 @@ Partial Public Class Form2
     ''' Fills the settings array and writes it with write_base_ini before starting mxGRprint.exe, so
     ''' the external program starts with current values. Slot 3 is never set here.
     ''' </summary>
-    Private Sub btnGT_E_MouseClick(sender As Object, e As MouseEventArgs)
+    Private Sub btnGT_E_MouseClick(sender As Object, e As MouseEventArgs) Handles btnGT_E.MouseClick
 
         findSKLZ()
         Write_TempMyGRAFIC2()
@@ -84,13 +84,13 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub rbtnEND_MouseClick(sender As Object, e As MouseEventArgs)
+    Private Sub rbtnEND_MouseClick(sender As Object, e As MouseEventArgs) Handles rbtnEND.MouseClick
         Me.Close()
     End Sub
 
 #Region " Выбор Режимов МЕНЮ Старой версии"
 
-    Private Sub RBtnMENU_EDIT_Click(sender As Object, e As EventArgs)
+    Private Sub RBtnMENU_EDIT_Click(sender As Object, e As EventArgs) Handles RBtnMENU_EDIT.Click
         m_FIL = 0 : m_EDT = 1 : m_TPR = 0 : m_DAT = 0 : m_SET = 0 : m_HLP = 0
         RBtnMENU_EDIT.ForeColor = colorALL : RBtnMENU_EDIT.FlatAppearance.MouseOverBackColor = colorMHall : RBtnMENU_EDIT.FlatAppearance.CheckedBackColor = colorMHall : RBtnMENU_EDIT.FlatAppearance.MouseDownBackColor = colorMHall
         RBtnMENU_TP.ForeColor = colorCALM : RBtnMENU_DATA.ForeColor = colorCALM
@@ -105,7 +105,7 @@ Partial Public Class Form2
         Panel_HLP.Visible = False : Panel_HLP.Dock = DockStyle.None
     End Sub
 
-    Private Sub RBtnMENU_EDIT_MouseDown(sender As Object, e As MouseEventArgs)
+    Private Sub RBtnMENU_EDIT_MouseDown(sender As Object, e As MouseEventArgs) Handles RBtnMENU_EDIT.MouseDown
         RBtnMENU_EDIT.ForeColor = colorALL
     End Sub
 
