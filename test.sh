@@ -7,5 +7,7 @@ export ALSA_CONFIG_PATH="$PWD/stubs/alsa-null.conf"
 dotnet build Grafik.sln -nologo -v q
 # The update server's host names point at this machine, where stubs/UpdateServer stands in for it.
 grep -q 'updates\.example' /etc/hosts || echo '127.0.0.1 updates.example www.updates.example' >> /etc/hosts
+# The virtual printer (.ci/run sets it up) needs the CUPS scheduler running.
+pgrep -x cupsd >/dev/null || ! command -v cupsd >/dev/null || cupsd
 # A fresh HOME per run: Mono keeps the registry (HKCU) under it, so runs do not share settings.
 HOME="$(mktemp -d)" xvfb-run -a -s "-screen 0 1280x1024x24" dotnet test tests/Tests.vbproj --no-build --blame-hang-timeout 4m

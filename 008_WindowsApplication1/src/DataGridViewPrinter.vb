@@ -30,6 +30,11 @@ Public Class DataGridViewPrinter
     ''' </summary>
     Public Shared Sub StartPrint(ByVal grid As DataGridView, ByVal centerOnPage As Boolean, ByVal withTitle As Boolean, ByVal title As String, ByVal docName As String)
         Try
+            ' The preview is laid out for the printer's page, so it too needs one installed.
+            If PrinterSettings.InstalledPrinters.Count = 0 Then
+                MessageBox.Show("Не установлен ни один принтер.", docName, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                Exit Sub
+            End If
             Dim p As New DataGridViewPrinter(grid, centerOnPage, withTitle, title)
             Using doc As New PrintDocument(), dlg As New PrintPreviewDialog()
                 doc.DocumentName = docName
