@@ -1505,8 +1505,9 @@ L0:
     End Sub
     ' Новая версия графика
     Public Sub Write_TempMyGRAFIC3()
-        ' Writes the FD_ header fields in place of BD_U, the year from D_TPYear.CboxY instead of
-        ' strYear, and tY_TP instead of Y_TP. No Try, so errors reach the caller.
+        ' The layout of Write_TempMyGRAFIC2, which Open_tempMyGRAFIC2 of the helpers reads, with the
+        ' year from D_TPYear.CboxY instead of strYear and tY_TP instead of Y_TP. No Try, so errors
+        ' reach the caller.
         Dim u, n, d, g, i, j As Short
 
         NameFiGrC = My.Application.Info.DirectoryPath & "\графики в печать\"
@@ -1517,21 +1518,11 @@ L0:
             SW.WriteLine(Trim("9250119"))
             SW.WriteLine(Trim(strMonth))
             SW.WriteLine(Trim(D_TPYear.CboxY.Text)) 'Выходной файл
-            SW.WriteLine(FD_NaS)
-            SW.WriteLine(FD_KC)
-            SW.WriteLine(FD_KP)
-            SW.WriteLine(FD_ND)
-            SW.WriteLine(FD_Boss)
-            SW.WriteLine(FD_As1)
-            SW.WriteLine(FD_As2)
-            SW.WriteLine(FD_TUL)
-            SW.WriteLine(FD_Ing)
-            SW.WriteLine(FD_IDoc)
-            SW.WriteLine(FD_NBr)
-            SW.WriteLine(FD_NaB)
-            SW.WriteLine(FD_NoU)
-            SW.WriteLine(FD_NaU)
-            SW.WriteLine(FD_Kol)
+            For u = 0 To 30
+                For n = 0 To 300
+                    SW.WriteLine(BD_U(u, n)) 'Выходной файл
+                Next
+            Next
             For u = 0 To 10
                 For d = 0 To 12
                     For g = 0 To 2
