@@ -228,6 +228,8 @@ Partial Public Class Form1
 
             NotifyIcon1.Text = "процесс близится к завершению"
 
+            ' With no printed work coded above 35 there is no monthly part and no header for it.
+            If toep > 0 Then
             .Rows(toep).Insert(Excel.XlDirection.xlUp)
 
             .Cells(toep, 1) = "п/п ИТО"
@@ -256,6 +258,7 @@ Partial Public Class Form1
             .Rows(toep).Insert(Excel.XlDirection.xlUp)
 
             .Range("A" & toep & ":R" & toep).MergeCells = True
+            End If
 
             ' Above the monthly table, column E holds no year value, so "оформление" spans D:E.
             For i = 9 To toep - 1

@@ -175,6 +175,8 @@ Partial Public Class Form1
                 NotifyIcon1.Text = "идет процесс..." + Str(408 + r)
             Next
             NotifyIcon1.Text = "процесс близится к завершению"
+            ' With no printed work coded above 35 there is no monthly part and no header for it.
+            If toEP > 0 Then
             ' This column-title row pushes that group header down; the next insert at toEP adds a
             ' merged spacer row above it, leaving the titles at toEP+1.
             .Rows(toEP).Insert(excel.XlDirection.xlUp)
@@ -200,6 +202,7 @@ Partial Public Class Form1
             Next
             .Rows(toEP).Insert(excel.XlDirection.xlUp)
             .Range("A" + CStr(toEP) + ":R" + CStr(toEP)).MergeCells = True
+            End If
             ' Rows above the spacer have no year column, so D and E are merged into one cell.
             For i = 9 To toEP - 1
                 .Range("D" + CStr(i) + ":E" + CStr(i)).MergeCells = True

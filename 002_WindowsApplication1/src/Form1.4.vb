@@ -206,6 +206,8 @@ Partial Public Class Form1
 
         NotifyIcon1.Text = "процесс близится к завершению"
 
+        ' With no printed work coded above 35 there is no monthly part and no header for it.
+        If toep > 0 Then
         ' The first insert at toep puts a month header above the first monthly block. The second
         ' insert adds a merged blank row above that, so the header ends at toep + 1.
         xlSheet.Rows(toep).Insert(Excel.XlDirection.xlUp)
@@ -235,6 +237,7 @@ Partial Public Class Form1
         Next
         xlSheet.Rows(toep).Insert(Excel.XlDirection.xlUp)
         xlSheet.Range("A" + CStr(toep) + ":R" + CStr(toep)).MergeCells = True    'объединение экселевских ячеек
+        End If
         ' In the rows above the monthly part, column E holds no year, so D and E are merged.
         For U6 = 9 To toep - 1    'объединение с 9 по т.э.
             xlSheet.Range("D" + CStr(U6) + ":E" + CStr(U6)).MergeCells = True    'объединение экселевских ячеек
