@@ -10,6 +10,8 @@ Public Module Behind
     Public ReadOnly Shown As New List(Of String)
     Public OnDialog As Action(Of Form)
     Private ticker As Timer
+    ' The dialogs whose OnDialog action is running: the inner ticker leaves them to it.
+    Private ReadOnly acting As New HashSet(Of Form)
 
     Public Sub Watch()
         If ticker IsNot Nothing Then Exit Sub
@@ -20,7 +22,7 @@ Public Module Behind
 
     Private Sub Tick(sender As Object, e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            If Not f.Modal OrElse Not f.Visible Then Continue For
+            If Not f.Modal OrElse Not f.Visible OrElse acting.Contains(f) Then Continue For
             If f.GetType().Name = "MessageBoxForm" Then
                 Dim fi = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                 Shown.Add(f.Text & ": " & CStr(If(fi Is Nothing, "", fi.GetValue(f))))
@@ -34,7 +36,9 @@ Public Module Behind
                 Dim inner As New Timer() With {.Interval = 150}
                 AddHandler inner.Tick, AddressOf Tick
                 inner.Start()
+                acting.Add(f)
                 act(f)
+                acting.Remove(f)
                 inner.Dispose()
                 If f.Visible Then f.Close()
             Else

@@ -55,6 +55,7 @@ Public Class D_Brigada
         Dim i1, i2, i, j As Integer
         CBas1.Items.Clear()
         CBas2.Items.Clear()
+        CBas3.Items.Clear()
         i2 = 0
         i1 = 0
         For j = 0 To 50

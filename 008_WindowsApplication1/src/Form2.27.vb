@@ -30,8 +30,8 @@ Partial Public Class Form2
                 Exit Sub
             End If
             ' Grid row N maps to data row N + 1. The threshold depends on column 21: above 9 for
-            ' "0", above 6 for "1". For any other value no image is chosen and imgCPT1 stays
-            ' Nothing.
+            ' "0", above 6 for "1". For any other value (a row not yet filled) no image is chosen
+            ' and none is drawn.
             If BD_RU(e.RowIndex + 1, 21) = "0" Then
                 ' статус при отличном здоровье всему личн. составу
                 Select Case e.Value
@@ -96,7 +96,7 @@ Partial Public Class Form2
                 Dim ww3 As Integer = (e.CellBounds.Width / 3)
                 ' MS0 selects the vertical inset: 6 px for 0, 8 px for 1, 14 px for 2.
                 Dim rect As New Rectangle(e.CellBounds.Left + 2, e.CellBounds.Top + 8, ww3 - 3, e.CellBounds.Height - 18)
-                e.Graphics.DrawImage(imgCPT1, rect)
+                If imgCPT1 IsNot Nothing Then e.Graphics.DrawImage(imgCPT1, rect)
             End If
 
             If MS0 = 2 Then
@@ -104,7 +104,7 @@ Partial Public Class Form2
                 sformat.Alignment = StringAlignment.Near
                 Dim ww3 As Integer = (e.CellBounds.Width / 3)
                 Dim rect As New Rectangle(e.CellBounds.Left + 2, e.CellBounds.Top + 14, ww3 - 3, e.CellBounds.Height - 26)
-                e.Graphics.DrawImage(imgCPT1, rect)
+                If imgCPT1 IsNot Nothing Then e.Graphics.DrawImage(imgCPT1, rect)
             End If
 
             If MS0 = 0 Then
@@ -112,7 +112,7 @@ Partial Public Class Form2
                 sformat.Alignment = StringAlignment.Near
                 Dim ww3 As Integer = (e.CellBounds.Width / 3)
                 Dim rect As New Rectangle(e.CellBounds.Left + 2, e.CellBounds.Top + 6, ww3 - 3, e.CellBounds.Height - 12)
-                e.Graphics.DrawImage(imgCPT1, rect)
+                If imgCPT1 IsNot Nothing Then e.Graphics.DrawImage(imgCPT1, rect)
             End If
 
 
