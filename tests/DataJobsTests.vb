@@ -75,6 +75,113 @@ Public Class DataJobsTests
         Refresh(f)
     End Sub
 
+    ''' <summary>D_Brigada2 (btnSecondData): a worker's data confirmed with Button_IZ, moved up with his
+    ''' shifts and TP, another deleted to "Вакансия"; OK writes the staff to FDRData.tdbx and the TP
+    ''' templates to TYTPData.tdbx, and the grid shows the new order.</summary>
+    <Fact>
+    Public Sub StaffEditsMoveAndDeleteAreSaved()
+        Dim f = Behind.OpenMainWindow()
+        Using New Kept({"FDRData.tdbx", "TYTPData.tdbx"}, BD_U, BD_RU, T_RU, GR, M_TP, tM_TP, yTPTmp, t_yTPTmp, RUTPTmp, tRUTPTmp, distRa)
+            BD_U(1, 13) = "3" : distRa(1, 0) = "ШН" : distRa(2, 0) = "электромеханик"
+            GR(3, 5, 0) = 8 : M_TP(3, 5, 0, 1) = "ТО-2" : yTPTmp(3, 0, 7) = 1 : RUTPTmp(3, 2) = "стрелки"
+            sog = 0 : Behind.Answer = DialogResult.Yes
+            Behind.OnDialog = Sub(d)
+                                  Dim b = CType(d, D_Brigada2)
+                                  Dim confirm = Sub(row As Integer, family As String, lunch As Integer)
+                                                    b.ListBr1.SelectedIndex = row - 1
+                                                    b.TBox_Family1.Text = family : b.TBox_Name1.Text = "Иван" : b.TBox_Otches1.Text = "Ильич"
+                                                    b.CBoxDolg.Text = "ШН" : b.RButton_Smena2.Checked = True : b.CBox_Obed.SelectedIndex = lunch
+                                                    b.Button_IZ.PerformClick()
+                                                End Sub
+                                  confirm(2, "Петров", 0)
+                                  confirm(3, "Сидоров", 3)
+                                  b.ListBr1.SelectedIndex = 2
+                                  b.Button_UP.PerformClick()
+                                  Assert.Equal(1, b.ListBr1.SelectedIndex)
+                                  b.ListBr1.SelectedIndex = 2
+                                  b.Button_Uwol.PerformClick()
+                                  Assert.Equal({"    Вакансия", "ШН    Сидоров И.И.", "    Вакансия"}, b.ListBr1.Items.Cast(Of String)())
+                                  b.OK_Button.PerformClick()
+                              End Sub
+            Raise(f.btnSecondData, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+            Dim staff = File.ReadAllLines(GData("FDRData.tdbx"), Encoding.GetEncoding(1251))
+            Assert.Equal({"Сидоров И.И.", "0", " 8.3", "Вакансия", ""}, {staff(1 + 301 * 2 + 1), staff(1 + 301 * 2 + 21), staff(1 + 301 * 2 + 22), staff(1 + 301 * 3 + 1), staff(1 + 301 * 3 + 2)})
+            Assert.Equal({8.0F, 0F}, {GR(2, 5, 0), GR(3, 5, 0)})
+            Assert.Equal({"ТО-2", ""}, {M_TP(2, 5, 0, 1), M_TP(3, 5, 0, 1)})
+            Dim tp = File.ReadAllLines(GData("TYTPData.tdbx"), Encoding.GetEncoding(1251))
+            Dim plan = Function(k As Integer, j As Integer) tp(1 + k * 11 * 1025 + j)
+            Dim info = Function(i As Integer) tp(1 + 41 * 11 * 1025 + i * 11 + 2)
+            Assert.Equal({"1", "0", "стрелки", ""}, {plan(2, 7), plan(3, 7), info(2), info(3)})
+            Assert.Equal(" 2-Сидоров И.И.", f.dgv1.Rows(1).Cells(0).Value)
+        End Using
+        Behind.Answer = DialogResult.OK
+        Refresh(f)
+    End Sub
+
+    ''' <summary>D_KmTr (btnKomTren): with editing on, commission and training marks are planned on
+    ''' a day (commission and quarterly exclude each other), saved to KTData.tdbx and shown in the
+    ''' main window's row "по графику смежников+" with their meaning as the tooltip.</summary>
+    <Fact>
+    Public Sub CommissionAndTrainingPlanIsSavedAndShown()
+        Dim f = Behind.OpenMainWindow()
+        Using New Kept({"KTData.tdbx"}, Y_km_tr, MET_Tb, MET_T1)
+            Behind.OnDialog = Sub(d)
+                                  Dim k = CType(d, D_KmTr)
+                                  k.TSB1.PerformClick()
+                                  k.MonthCalendar1.SetDate(New Date(intYear, intMonth, 12))
+                                  k.BtnKM.PerformClick() : k.BtnTr.PerformClick() : k.ButnKv.PerformClick() : k.BtnKM.PerformClick()
+                                  k.MonthCalendar1.SetDate(New Date(intYear, intMonth, 13))
+                                  k.ButnKv.PerformClick() : k.BtnKM.PerformClick()
+                                  Assert.Equal("кВартальный осмотр стрелок + ", k.TextBox1.Text)
+                                  k.OK_Button.PerformClick()
+                              End Sub
+            Raise(f.btnKomTren, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+            Dim line = (intYear - 2019) * 13 * 32 + intMonth * 32
+            Dim plan = File.ReadAllLines(GData("KTData.tdbx"), Encoding.GetEncoding(1251))
+            Assert.Equal({"КТ", "В", ""}, {plan(line + 12), plan(line + 13), plan(line + 14)})
+            Assert.Equal(4576 + 101 + 7, plan.Length)
+            Assert.Equal({"по графику смежников+", "КТ", "В"}, {f.dgv3.Item(0, 0).Value, f.dgv3.Item(12, 0).Value, f.dgv3.Item(13, 0).Value})
+            Assert.Equal("Комиссионный осмотр стрелок + Тренировочные с ДСЦП + ", f.dgv3.Item(12, 0).ToolTipText)
+            Assert.Equal({Color.SkyBlue, Color.WhiteSmoke}, {f.dgv3.Item(12, 0).Style.BackColor, f.dgv3.Item(14, 0).Style.BackColor})
+            Y_km_tr(intYear - 2019, intMonth, 12) = ""
+            open_km_tr()
+            Assert.Equal("КТ", Y_km_tr(intYear - 2019, intMonth, 12))
+        End Using
+        f.KomisTren()
+    End Sub
+
+    ''' <summary>D_Sprav (Button2 "Справочники"): opens on the first start's empty lists, saves a
+    ''' name added to the list of names and a shift code of the СКЛЗ rota to DData.tdbx, and shows
+    ''' them again on the next opening.</summary>
+    <Fact>
+    Public Sub ReferenceBooksAndShiftCodesAreSaved()
+        Dim f = Behind.OpenMainWindow()
+        Using New Kept({"DData.tdbx"}, distRu, distRa, distRr, distRk, SKLZ)
+            Dim year = Today.Year + If(Today.Month = 12, 1, 0) - 2019
+            Behind.OnDialog = Sub(d)
+                                  Dim r = CType(d, D_Sprav)
+                                  Assert.Equal({1, year}, {r.DataGridView1.RowCount, r.ComboBox1.SelectedIndex})
+                                  r.DataGridView1.Rows.Add("Иванов И.И.", "начальник участка")
+                                  r.BtnSru.PerformClick()
+                                  r.TabControl1.SelectedTab = r.TabPage5
+                                  r.DataGridView5.Item(3, 1).Value = "12"
+                                  r.BtnSsklz.PerformClick()
+                              End Sub
+            Raise(f.Button2, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+            Dim data = File.ReadAllLines(GData("DData.tdbx"), Encoding.GetEncoding(1251))
+            Assert.Equal({"9.22", "Иванов И.И.", "начальник участка", "12"}, {data(0), data(1 + 51 * 7), data(1 + 2 * 51 * 7), data(1 + 3 * 51 * 7 + (year * 13 + 3) * 5 + 2)})
+            distRu(1, 0) = "" : SKLZ(year, 3, 2) = ""
+            Load_DISTo()
+            Assert.Equal({"Иванов И.И.", "12"}, {distRu(1, 0), SKLZ(year, 3, 2)})
+            Behind.OnDialog = Sub(d)
+                                  Dim r = CType(d, D_Sprav)
+                                  Assert.Equal({"Иванов И.И.", "начальник участка", "12"}, {r.DataGridView1.Item(0, 0).Value, r.DataGridView1.Item(1, 0).Value, r.DataGridView5.Item(3, 1).Value})
+                              End Sub
+            Raise(f.Button2, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+            Assert.Empty(Behind.Shown)
+        End Using
+    End Sub
+
     Private Shared Function GData(name As String) As String
         Return Path.Combine(App.Application.Info.DirectoryPath, "GData", name)
     End Function

@@ -247,7 +247,9 @@ Public Class D_Brigada2
             End Try
 
         Catch ex As Exception
-            PictureBox2.Image = Drawing.Bitmap.FromFile(My.Application.Info.DirectoryPath & "\GData\Photo\" & "test_no_delet.jpg")
+            ' Read through File, which maps the "\" path under Mono; Bitmap.FromFile hands it to GDI+
+            ' unmapped.
+            PictureBox2.Image = Drawing.Bitmap.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(My.Application.Info.DirectoryPath & "\GData\Photo\" & "test_no_delet.jpg")))
         End Try
 
 

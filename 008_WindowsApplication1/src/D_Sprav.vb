@@ -165,7 +165,7 @@ Public Class D_Sprav
         Dim kr As Integer = 0
         ' Filled slots are counted across all 51 slots, while the grid is filled from index 0. The
         ' lists are therefore expected to be packed from the start. Example: slots 0 to 2 filled
-        ' gives kr = 3.
+        ' gives kr = 3. Row kr is the grid's new-row line; an empty list has only that one.
         For i = 0 To 50
             If TdistRu(1, i) <> "" Then
                 kr += 1
@@ -173,7 +173,7 @@ Public Class D_Sprav
         Next
         With DataGridView1
             .Rows.Clear()
-            .Rows.Add(kr)
+            If kr > 0 Then .Rows.Add(kr)
             For i = 0 To kr
                 .Item(0, i).Value = TdistRu(1, i)
                 .Item(1, i).Value = TdistRu(2, i)
@@ -189,7 +189,7 @@ Public Class D_Sprav
         Next
         With DataGridView2
             .Rows.Clear()
-            .Rows.Add(kr)
+            If kr > 0 Then .Rows.Add(kr)
             For i = 0 To kr
                 .Item(0, i).Value = TdistRa(1, i)
                 .Item(1, i).Value = TdistRa(2, i)
@@ -205,7 +205,7 @@ Public Class D_Sprav
         Next
         With DataGridView3
             .Rows.Clear()
-            .Rows.Add(kr)
+            If kr > 0 Then .Rows.Add(kr)
             For i = 0 To kr
                 .Item(0, i).Value = TdistRr(1, i)
             Next
@@ -220,7 +220,7 @@ Public Class D_Sprav
         Next
         With DataGridView4
             .Rows.Clear()
-            .Rows.Add(kr)
+            If kr > 0 Then .Rows.Add(kr)
             For i = 0 To kr
                 .Item(0, i).Value = TdistRk(1, i)
             Next
