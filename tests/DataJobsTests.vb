@@ -156,6 +156,7 @@ Public Class DataJobsTests
     <Fact>
     Public Sub ReferenceBooksAndShiftCodesAreSaved()
         Dim f = Behind.OpenMainWindow()
+        Behind.Shown.Clear()
         Using New Kept({"DData.tdbx"}, distRu, distRa, distRr, distRk, SKLZ)
             Dim year = Today.Year + If(Today.Month = 12, 1, 0) - 2019
             Behind.OnDialog = Sub(d)
