@@ -21,7 +21,11 @@ Public Module Behind
     End Sub
 
     Private Sub Tick(sender As Object, e As EventArgs)
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+        ' While a message box is open, only message boxes are answered: the dialog under it may still
+        ' be in its Load.
+        Dim forms = Application.OpenForms.Cast(Of Form)().ToList()
+        Dim boxes = forms.Where(Function(b) b.GetType().Name = "MessageBoxForm").ToList()
+        For Each f As Form In If(boxes.Count > 0, boxes, forms)
             If Not f.Modal OrElse Not f.Visible OrElse acting.Contains(f) Then Continue For
             If f.GetType().Name = "MessageBoxForm" Then
                 Dim fi = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)

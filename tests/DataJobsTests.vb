@@ -183,19 +183,145 @@ Public Class DataJobsTests
         End Using
     End Sub
 
+    ''' <summary>D_SetData (btnBasaData): the folder chosen with "Обзор" and saved is kept in
+    ''' Resurse\dbs.bini (the first start has none and says so); the backup copies every GData\*.tdbx
+    ''' there, keeping a copy already there as .bac; restoring "данные участка" brings FData.tdbx
+    ''' back from it.</summary>
+    <Fact>
+    Public Sub BackupAndRestoreUseTheSavedFolder()
+        Dim f = Behind.OpenMainWindow()
+        Dim backup = Path.Combine(Path.GetTempPath(), "grafik-backup-" & Process.GetCurrentProcess().Id)
+        Directory.CreateDirectory(backup)
+        Using New Kept({"FData.tdbx", "Resurse/dbs.bini"}, dbs, BD_U)
+            File.Delete(Prog("Resurse", "dbs.bini"))
+            Dim saved As Byte() = Nothing
+            Behind.Answer = DialogResult.Yes : Behind.Shown.Clear()
+            Behind.OnDialog = Sub(d)
+                                  Dim b = CType(d, D_SetData)
+                                  b.FolderBrowserDialog1.SelectedPath = backup
+                                  Behind.OnDialog = Sub(folder) folder.DialogResult = DialogResult.OK
+                                  b.Button2.PerformClick()
+                                  b.ButtonSP.PerformClick()
+                                  b.ButtonSRC.PerformClick()
+                                  b.ButtonSRC.PerformClick()
+                                  saved = File.ReadAllBytes(GData("FData.tdbx"))
+                                  BD_U(1, 1) = "ШЧ-0" : Write_MyFirstData()
+                                  b.RB1.Checked = True
+                                  b.ButtonPRC.PerformClick()
+                              End Sub
+            Raise(f.btnBasaData, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+            Assert.Equal(backup, File.ReadAllLines(Prog("Resurse", "dbs.bini"), Encoding.GetEncoding(1251))(1))
+            Dim names = Function(dir As String, mask As String) Directory.GetFiles(dir, mask).Select(Function(n) Path.GetFileName(n)).OrderBy(Function(n) n)
+            Assert.Equal(names(GData(""), "*.tdbx"), names(backup, "*.tdbx"))
+            Assert.Equal(names(GData(""), "*.tdbx").Select(Function(n) n & ".bac"), names(backup, "*.bac"))
+            Assert.Equal(saved, File.ReadAllBytes(GData("FData.tdbx")))
+            Assert.Contains(Behind.Shown, Function(m) m.EndsWith("Вам необходимо будет прописать путь к резервной копии базы программы..."))
+            Assert.Equal({"Завершение операции: Резервная копия успешно создана",
+                          "Завершение операции: Данные из резервной копии успешно восстановлены" & vbLf & "Файл ДАННЫЕ УЧАСТКА" & vbLf & "восстановлено  1 файл(ов) из 0 файлов",
+                          "ВАЖНО!: Что бы восстановленные данные вступили в силу, необходимо перезапустить программу!"},
+                         Behind.Shown.Where(Function(m) m.StartsWith("Завершение") Or m.StartsWith("ВАЖНО!: Что")).Distinct())
+        End Using
+        Behind.Answer = DialogResult.OK
+        Directory.Delete(backup, True)
+    End Sub
+
+    ''' <summary>D_SetData's reading flags: "данные участка и работников" applied lets the staff dialogs
+    ''' write data from a schedule file (sog1); the two TP flags are stored in the registry, where the
+    ''' next opening reads them back onto the boxes.</summary>
+    <Fact>
+    Public Sub ReadingFlagsAreAppliedAndStored()
+        Dim f = Behind.OpenMainWindow()
+        Using New Kept({"reg:24-шаблон ТП из графика", "reg:25-базовый ТП из графика"})
+            Behind.Answer = DialogResult.Yes : Behind.Shown.Clear()
+            Behind.OnDialog = Sub(d)
+                                  Dim b = CType(d, D_SetData)
+                                  b.CBox1.Checked = True : b.ButtonUD.PerformClick()
+                                  b.CBoxTmp.Checked = True : b.CBoxBYTP.Checked = False : b.ButtonGRF.PerformClick()
+                              End Sub
+            Raise(f.btnBasaData, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+            Assert.Equal({"1", "1", "0"}, {sog1, PRO_Reg_A("24-шаблон ТП из графика"), PRO_Reg_A("25-базовый ТП из графика")})
+            Assert.Equal({1S, 0S}, {chTmp, chBYTP})
+            Assert.Contains("Завершение операции: Данные из файла-графика могут быть внесены при сохранении данных по работникам", Behind.Shown)
+            Dim boxes As CheckState() = Nothing
+            Behind.OnDialog = Sub(d)
+                                  Dim b = CType(d, D_SetData)
+                                  boxes = {b.CBox1.CheckState, b.CBoxTmp.CheckState, b.CBoxBYTP.CheckState}
+                                  b.CBox1.Checked = False
+                              End Sub
+            Raise(f.btnBasaData, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+            Assert.Equal({CheckState.Checked, CheckState.Checked, CheckState.Unchecked}, boxes)
+            Assert.Equal("0", sog1)
+        End Using
+        chTmp = 0 : chBYTP = 0 : Behind.Answer = DialogResult.OK
+    End Sub
+
+    ''' <summary>D_SetData's "Загрузить данные из 7 версии" reads the chosen version-7 folder's GData
+    ''' files, moves the section data into its row-1 slots and each worker's code from column 51 to
+    ''' 53, and writes the data files of this version; it ends by restarting the program, which
+    ''' this test host refuses. The designer keeps the button hidden, so it is clicked through its
+    ''' OnClick.</summary>
+    <Fact>
+    Public Sub Version7DataIsTransferred()
+        Dim f = Behind.OpenMainWindow()
+        Dim v7 = Path.Combine(Path.GetTempPath(), "grafik-v7-" & Process.GetCurrentProcess().Id)
+        Directory.CreateDirectory(Path.Combine(v7, "GData"))
+        Dim lines = Sub(name As String, content As IEnumerable(Of String)) File.WriteAllLines(Path.Combine(v7, "GData", name), {"7.1"}.Concat(content), Encoding.GetEncoding(1251))
+        lines("FData.tdbx", {"ШЧ-7", "участок 3", "", "", "", "", "", "", "", "", "", "", "12", "Север", "2"})
+        lines("FDRData.tdbx", Enumerable.Range(0, 31 * 301).Select(Function(n) If(n = 100, "линия 1", If(n = 301 + 1, "Петров П.П.", If(n = 301 + 51, "СКЛЗ", "")))))
+        lines("UData.tdbx", {"стрелка 1"})
+        lines("TYTPData.tdbx", Enumerable.Range(0, 41 * 11 * 301).Select(Function(n) If(n = 5 * 11 * 301 + 4 * 301 + 3, "1", "0")).Concat(Enumerable.Range(0, 41 * 11).Select(Function(n) If(n = 40 * 11 + 1 Or n = 31 * 11 + 1, "1", If(n = 31 * 11 + 2, "основной", "")))))
+        Dim restart As Exception = Nothing
+        Using New Kept({"FData.tdbx", "FDRData.tdbx", "UData.tdbx", "TYTPData.tdbx", "MyYTPData.tdbx"}, BD_U, BD_RU, BD_UU, yTPTmp, RUTPTmp, Y_TP, dbs)
+            Behind.Answer = DialogResult.Yes : Behind.Shown.Clear()
+            Behind.OnDialog = Sub(d)
+                                  Dim b = CType(d, D_SetData)
+                                  b.FolderBrowserDialog1.SelectedPath = v7
+                                  Behind.OnDialog = Sub(folder) folder.DialogResult = DialogResult.OK
+                                  Try
+                                      Raise(b.Btn7_9, "OnClick", EventArgs.Empty)
+                                  Catch ex As TargetInvocationException
+                                      restart = ex.InnerException
+                                  End Try
+                              End Sub
+            Raise(f.btnBasaData, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+            Assert.Equal("The method 'Restart' is not supported by this application type.", restart?.Message)
+            Assert.StartsWith("ВНИМАНИЕ! : Перенесены основныеданные из 7-ой версии!", Behind.Shown.Last())
+            Dim first = File.ReadAllLines(GData("FData.tdbx"), Encoding.GetEncoding(1251))
+            Assert.Equal({"ШЧ-7", "участок 3", "12", "Север", "2", "линия 1"}, {1, 5, 11, 12, 13, 15}.Select(Function(n) first(1 + 301 + n)))
+            Dim staff = File.ReadAllLines(GData("FDRData.tdbx"), Encoding.GetEncoding(1251))
+            Assert.Equal({"Петров П.П.", "", "СКЛЗ"}, {staff(1 + 301 + 1), staff(1 + 301 + 51), staff(1 + 301 + 53)})
+            Assert.Equal("стрелка 1", File.ReadAllLines(GData("UData.tdbx"), Encoding.GetEncoding(1251))(1))
+            Dim tp = File.ReadAllLines(GData("TYTPData.tdbx"), Encoding.GetEncoding(1251))
+            Assert.Equal({"1", "основной"}, {tp(1 + 5 * 11 * 1025 + 0 * 1025 + 3), tp(1 + 41 * 11 * 1025 + 31 * 11 + 2)})
+            Assert.Equal(1 + 11 * 13 * 1025 * 33, File.ReadLines(GData("MyYTPData.tdbx")).Count())
+        End Using
+        Behind.Answer = DialogResult.OK
+        Directory.Delete(v7, True)
+    End Sub
+
     Private Shared Function GData(name As String) As String
-        Return Path.Combine(App.Application.Info.DirectoryPath, "GData", name)
+        Return Prog("GData", name)
     End Function
 
-    ' Puts back what a job changed: the named GData files and the given arrays.
+    Private Shared Function Prog(ParamArray parts As String()) As String
+        Return Path.Combine({App.Application.Info.DirectoryPath}.Concat(parts).ToArray())
+    End Function
+
+    ' Puts back what a job changed: the named files (in GData, or a path below the program folder),
+    ' registry values ("reg:name") and the given arrays.
     Private NotInheritable Class Kept
         Implements IDisposable
         Private ReadOnly files As New Dictionary(Of String, Byte())
         Private ReadOnly arrays As New Dictionary(Of Array, Array)
+        Private ReadOnly values As New Dictionary(Of String, String)
 
         Sub New(names As String(), ParamArray keep As Array())
-            For Each n In names
-                files(GData(n)) = If(File.Exists(GData(n)), File.ReadAllBytes(GData(n)), Nothing)
+            For Each n In names.Where(Function(v) v.StartsWith("reg:"))
+                values(n.Substring(4)) = PRO_Reg_A(n.Substring(4))
+            Next
+            For Each n In names.Where(Function(v) Not v.StartsWith("reg:"))
+                Dim p = If(n.Contains("/"), Prog(n.Split("/"c)), GData(n))
+                files(p) = If(File.Exists(p), File.ReadAllBytes(p), Nothing)
             Next
             For Each a In keep
                 arrays(a) = CType(a.Clone(), Array)
@@ -209,6 +335,11 @@ Public Class DataJobsTests
             For Each kv In arrays
                 Array.Copy(kv.Value, kv.Key, kv.Key.Length)
             Next
+            Using key = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\SampleVendor\GRpN\9.25")
+                For Each kv In values
+                    If kv.Value Is Nothing Then key.DeleteValue(kv.Key, False) Else key.SetValue(kv.Key, kv.Value)
+                Next
+            End Using
         End Sub
     End Class
 
