@@ -164,7 +164,7 @@ Partial Public Class Form1
 
 
         ' If the folder is missing, the method returns without saving.
-        If Dir(sDirName, vbDirectory) = vbNullString Then
+        If Not IO.Directory.Exists(sDirName) Then
             Exit Sub
         End If
         ' The path is built by plain concatenation, so iniB(1) must end with a path separator.

@@ -13,9 +13,9 @@ Partial Public Class Form1
         KOL = Int(BD_U(1, 13))
 
         b = LearnMonth(Val(strMonth)) 'кол-во дней в месяце
-        KTP = Val(iniG(MMM2, 3)) + 1
+        KTP = Val(iniG(1024, 3)) + 1
         KTPl = KTP + 1
-        KTPko = Val(iniG(MMM2, 2))
+        KTPko = Val(iniG(1024, 2))
 
 
 
@@ -23,7 +23,7 @@ Partial Public Class Form1
             ' Entry W takes the text and config row of the last iniG row whose column 0 equals W.
             ' Numbers with no matching row stay as they were.
             For W = 1 To 21
-                For Q = 0 To MMM2 - 1
+                For Q = 0 To 1023
                     If Val(iniG(Q, 0)) = W Then
                         KTP8(W, 0) = iniG(Q, 1)
                         ' Str puts a leading space before non-negative numbers, so this holds " 5"

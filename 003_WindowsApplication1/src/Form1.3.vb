@@ -3,7 +3,6 @@ Partial Public Class Form1
 
     Private Sub VIEW_WORD()
         Dim im_ As Short
-        Dim pp As Short
         Dim chet5 As Short
         Dim SL As String
         Dim BDD As String
@@ -99,7 +98,7 @@ Partial Public Class Form1
                 ' "Str" leaves a leading space before positive numbers, so 5 becomes " 5н".
                 .cells(im * im_, 37) = Str(GR(im, 33, 2)) + "н"
                 .cells(im * im_ + 1, 37) = Str(GR(im, 32, 2)) + "ч"
-                If ch > pp Then Exit Sub
+                If ch > b Then Exit Sub
                 'начертание содержания 
                 If GR(im, ch, 4) = 53 Then
                     'полужирный

@@ -177,7 +177,7 @@ Partial Public Class Form1
         ‘сохраняем книгу
         sDirName = iniB(1)
         ' If the folder is missing, saving stops here, before fna is set and before Excel quits.
-        If Dir(sDirName, vbDirectory) = vbNullString Then
+        If Not IO.Directory.Exists(sDirName) Then
             Exit Sub
         End If
         ' There is no separator between the two parts, so iniB(1) must end with a backslash.

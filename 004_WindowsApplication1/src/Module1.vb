@@ -1,6 +1,6 @@
 Imports Microsoft.Office.Interop
 
-Module Module1
+Public Module Module1
     Public Const vFG As String = "9220001"
     Public vFGx, strDay, strMonth, strYear As String
     Public intDay, intYear As UInt16
@@ -83,9 +83,9 @@ Module Module1
     Public Function HolMonth(a As UInt16) As UInt16
         Dim HolDay, iD, i, bY As Int16
         HolMonth = 0
-        ' The first index is the year minus 2015, so only 2015 to 2025 fall inside ArrayHoliday.
-        ' For example, 2024 gives index 9.
-        bY = Val(strYear) - 2015
+        ' The first index is the year minus 2019, as the main program fills ArrayHoliday, so only
+        ' 2019 to 2029 fall inside it. For example, 2024 gives index 5.
+        bY = Val(strYear) - 2019
         For iD = 0 To 50
             ' Left and Right of an empty or unset slot give "", so unused entries are skipped.
             If ((Left(ArrayHoliday(bY, iD, 0), 2) <> "") And (Right(ArrayHoliday(bY, iD, 0), 2) <> "")) Then

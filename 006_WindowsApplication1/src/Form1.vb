@@ -70,7 +70,7 @@ Partial Public Class Form1
                         ' Str adds a leading space to positive numbers, so section 5 gives "РЖ_
                         ' 5-…". The whole name must stay within Excel's 31-character sheet-name
                         ' limit.
-                        sSName = "РЖ_" & Str(rk) & "-" & BD_RU(rk, 1) & "_" & MonthName(Val(strMonth), True) & "_" & Right(strYear, 2) ' создание листа 
+                        sSName = "РЖ_" & Str(rk) & "-" & BD_RU(rk, 1) & "_" & MonthName(Val(strMonth), True) & "_" & Strings.Right(strYear, 2) ' создание листа 
                         Try
                             ' Worksheets(name) throws when the sheet is missing, so the Catch
                             ' branch is the normal path for a new section sheet.
@@ -100,7 +100,7 @@ Partial Public Class Form1
                         ' In this mode each section gets its own Excel instance and workbook,
                         ' which Save_XlBook saves and quits before the next section starts.
                         sWbName = "ШУ-ВР" & "_" & Str(rk) & "-" & BD_RU(rk, 1) & "_" & MonthName(Val(strMonth)) & "_" & strYear ' задание имени рабочей книги в учетной системы пользователя
-                        sSName = "РЖ_" & Str(rk) & "-" & BD_RU(rk, 1) & "_" & MonthName(Val(strMonth), True) & "_" & Right(strYear, 2) ' создание листа проверяется в процессе создания рабочей книги
+                        sSName = "РЖ_" & Str(rk) & "-" & BD_RU(rk, 1) & "_" & MonthName(Val(strMonth), True) & "_" & Strings.Right(strYear, 2) ' создание листа проверяется в процессе создания рабочей книги
                         If LRK(rk) = 1 Then ' если есть РЖД обходчик
                             ' создаем рабочую книгу
                             Call CreateXlBook()
@@ -143,7 +143,7 @@ Partial Public Class Form1
     End Sub
     Public Sub CreateXlBook()
         ' создаем приложение
-        If iniB(9) = "0" Then
+        If iniB(9) = "0" Or iniB(9) = "" Then
             objXLApp = CreateObject("Excel.Application")
             If objXLApp Is Nothing Then Exit Sub
             ' создаем рабочую книгу
@@ -167,10 +167,10 @@ Partial Public Class Form1
     End Sub
     Private Sub Save_XlBook()
 
-        If iniB(9) = "0" Then
+        If iniB(9) = "0" Or iniB(9) = "" Then
             sDirName = iniB(1)
             ' If the output directory does not exist, the method returns without saving.
-            If vbNullString = Dir(sDirName, vbDirectory) Then Exit Sub
+            If Not IO.Directory.Exists(sDirName) Then Exit Sub
             ' процесс сохранения
             If exO = 1 Then
                 DocProps = objXLApp.BuiltinDocumentProperties
@@ -195,7 +195,7 @@ Partial Public Class Form1
         End If
         If iniB(9) = "1" Then
             sDirName = iniB(1)
-            If vbNullString = Dir(sDirName, vbDirectory) Then Exit Sub
+            If Not IO.Directory.Exists(sDirName) Then Exit Sub
             objWbNewBook.SaveAs(sDirName & sWbName & ".xlsx") ' сохранение книги
             objWbNewBook = Nothing
             objXLApp.Quit()

@@ -187,8 +187,8 @@ Partial Public Class Form1
         DocProps("Author").Value = "Grafik+"
 
         sDirName = iniB(1)
-        ' Dir возвращает путь к папке или пустую строку.
-        If Dir(sDirName, FileAttribute.Directory) = "" Then
+        ' Если папки нет, книга не сохраняется.
+        If Not IO.Directory.Exists(sDirName) Then
             Exit Sub
         Else
             ' No separator is added between folder and file name, so the folder in iniB(1) must

@@ -83,7 +83,8 @@ Partial Public Class Form1
             sWbName = "ШУ-ВР_" & strYear & "_" & MonthName(Val(strMonth)) & "_" & BD_U(1, 12)
             sSName = "План (ШУ-ВР) на " & MonthName(Val(strMonth)) & " " & strYear
             CreateXlBook()
-            ITabRJ()
+            ' Laid down also as mXTPprint.exe: started under that name it builds the TP plan instead.
+            If LCase(IO.Path.GetFileName(Application.ExecutablePath)) = "mxtpprint.exe" Then ITabTP() Else ITabRJ()
             '-------------------------------------------------------------------------------
             NotifyIcon1.Text = "процесс...завешен"
             Save_XlBook()
@@ -150,9 +151,9 @@ Partial Public Class Form1
 
         'королевство -выбор папки
         sDirName = iniB(1)
-        ' Dir returns an empty string when the folder is absent, and then no save happens. iniB(1)
+        ' When the folder is absent no save happens. iniB(1)
         ' must end with a path separator because the name is appended directly.
-        If Nothing = Dir(sDirName, FileAttribute.Directory) Then
+        If Not IO.Directory.Exists(sDirName) Then
         Else
             '--------------------------------
             ' Экспорт в ексель

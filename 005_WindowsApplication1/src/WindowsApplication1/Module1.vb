@@ -164,9 +164,9 @@ Module Module1
         Dim ix As Boolean
         Dim ss As Short
         HolMonth = 0
-        ' The first index is the year minus 2015, so only 2015..2025 fit the bound of 10. Other
-        ' years throw IndexOutOfRangeException.
-        op = Val(strYear) - 2015
+        ' The first index is the year minus 2019, as the main program fills ArrayHoliday, so only
+        ' 2019..2029 fit the bound of 10. Other years throw IndexOutOfRangeException.
+        op = Val(strYear) - 2019
         i = 0
         Do
             ' Skips empty entries. Field 0 holds the day in its first two characters and the month
