@@ -107,7 +107,7 @@ Partial Public Class Form1
             ' The Excel process is quit and its COM references collected before logging; End then
             ' stops the application.
             objWbNewBook = Nothing
-            objXLApp.Quit()
+            If objXLApp IsNot Nothing Then objXLApp.Quit()
             objXLApp = Nothing
             GC.Collect()
             GC.WaitForPendingFinalizers()

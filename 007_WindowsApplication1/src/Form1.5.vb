@@ -464,12 +464,12 @@ Partial Public Class Form1
 
 
                                 ' Characters is 1-based. For "0/8" & LF & "20/0", FRL is 8 and
-                                ' REZL is 4, so the colour run starts at character 4, the line
-                                ' feed, and runs to the end.
+                                ' REZL is 4, so the colour covers characters 5 to 8, the second
+                                ' line.
                                 FR = .Cells(im * coll, ch + 4).value
                                 FRL = Trim(FR).Length
                                 REZL = REZ.Length
-                                With .Cells(im * coll, ch + 4).Characters(Start:=REZL, Length:=FRL).Font
+                                With .Cells(im * coll, ch + 4).Characters(Start:=FRL - REZL + 1, Length:=REZL).Font
                                     If GR(im, ch, 3) = 20 And GR(im, ch, 5) = 1 Then
                                         .color = Color.Red
                                     Else

@@ -286,7 +286,7 @@ Partial Public Class Form1
                             C2 = (Len(Trim(txt)))
                             C1 = Len(i2k)
 
-                            With .Cells(im * KS, ch + 4).Characters(Start:=C1, Length:=C2).Font
+                            With .Cells(im * KS, ch + 4).Characters(Start:=C2 - C1 + 1, Length:=C1).Font
                                 If GR(im, ch, 3) = 20 And GR(im, ch, 5) = 1 Then .color = Color.Red Else .color = Color.Black
                             End With
                             Exit Sub

@@ -492,11 +492,11 @@ Partial Public Class Form1
                                 DLINA7 = .Cells(im * ind_vx, ch + 4).value
                                 DLINA = Trim(DLINA7).Length
                                 ' For "0-8", a line feed and "20-24", DLINA6 is 5 and DLINA is
-                                ' 9. The colour is applied from the 5th character to the end,
+                                ' 9. The colour covers characters 5 to 9, the second line,
                                 ' because Characters counts from 1.
                                 DLINA6 = DLINA5.Length
                                 'если 7.2-20 то : вахтовик
-                                With .Cells(im * ind_vx, ch + 4).Characters(Start:=DLINA6, Length:=DLINA).Font
+                                With .Cells(im * ind_vx, ch + 4).Characters(Start:=DLINA - DLINA6 + 1, Length:=DLINA6).Font
                                     If GR(im, ch, 3) = 20 And GR(im, ch, 5) = 1 Then
                                         .color = System.Drawing.Color.Red
                                     Else

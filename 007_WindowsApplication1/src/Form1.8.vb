@@ -446,7 +446,7 @@ Partial Public Class Form1
 
                     ' The red rule (third value 20 with fifth value 1) is applied to a character
                     ' span rather than the whole cell, so the "0/x" text can keep its own colour.
-                    With xlSheet.Cells(im * DH, ch + 4).Characters(Start:=Len5, Length:=Len0).Font
+                    With xlSheet.Cells(im * DH, ch + 4).Characters(Start:=Len0 - Len5 + 1, Length:=Len5).Font
                         If GR(im, ch, 3) = 20 And GR(im, ch, 5) = 1 Then
                             .color = System.Drawing.Color.Red
                         Else

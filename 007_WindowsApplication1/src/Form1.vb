@@ -130,7 +130,7 @@ Partial Public Class Form1
             ' Dropping the references and then running GC.Collect and WaitForPendingFinalizers
             ' lets the COM wrappers release Excel, so the Excel process can exit after Quit.
             objWbNewBook = Nothing
-            objXLApp.Quit()
+            If objXLApp IsNot Nothing Then objXLApp.Quit()
             objXLApp = Nothing
             GC.Collect()
             GC.WaitForPendingFinalizers()

@@ -192,7 +192,7 @@ Public Class Worksheet
     Public Property Name As String
     Public ReadOnly Property PageSetup As New PageSetup
 
-    ' Settable, so that Cells(r, c) = value writes the cell as Excel's default member does.
+    ' Settable, so that Cells(r, c) = value writes the cell, as Excel's default member Value does.
     Public Property Cells(Optional RowIndex As Object = Nothing, Optional ColumnIndex As Object = Nothing) As Object
         Get
             If RowIndex Is Nothing Then Return New Range(Me, 1, 1, MaxRow, MaxCol)
@@ -203,18 +203,23 @@ Public Class Worksheet
         End Set
     End Property
 
-    ' "A1", "A1:H1" or two corner cells.
-    Public ReadOnly Property Range(Cell1 As Object, Optional Cell2 As Object = Nothing) As Range
+    ' "A1", "A1:H1" or two corner cells; settable like Cells.
+    Public Property Range(Cell1 As Object, Optional Cell2 As Object = Nothing) As Object
         Get
             Dim a = ToRange(Cell1), b = If(Cell2 Is Nothing, a, ToRange(Cell2))
             Return New Range(Me, Math.Min(a.R1, b.R1), Math.Min(a.C1, b.C1), Math.Max(a.R2, b.R2), Math.Max(a.C2, b.C2))
         End Get
+        Set(value As Object)
+            CType(Range(Cell1, Cell2), Range).Value = value
+        End Set
     End Property
 
+    ' A row number or "first:last".
     Public ReadOnly Property Rows(Optional RowIndex As Object = Nothing) As Range
         Get
             If RowIndex Is Nothing Then Return New Range(Me, 1, 1, MaxRow, MaxCol, "rows")
-            Return New Range(Me, CInt(RowIndex), 1, CInt(RowIndex), MaxCol, "rows")
+            Dim r = CStr(RowIndex).Split(":"c)
+            Return New Range(Me, CInt(r(0)), 1, CInt(r(r.Length - 1)), MaxCol, "rows")
         End Get
     End Property
 
@@ -388,12 +393,11 @@ End Class
 
 Public Class Interior
     Public Property Color As Object
+    Public Property ColorIndex As Object
 End Class
 
 Public Class Border
     Public Property LineStyle As Object
-    Public Property Weight As Object
-    Public Property Color As Object
     Public Property ThemeColor As Object
 End Class
 
