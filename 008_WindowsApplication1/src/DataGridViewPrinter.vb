@@ -1,8 +1,8 @@
 Imports System.Drawing.Printing
 
 ''' <summary>
-''' Draft print of a grid (черновая печать): its visible columns and rows with the column header
-''' texts, as the grid shows them (widths and heights in pixels taken as hundredths of an inch),
+''' Draft print of a grid (черновая печать): its visible columns and rows, texts and pictures,
+''' under the column header texts, as the grid shows them (widths and heights in pixels taken as hundredths of an inch),
 ''' across as many pages as they need. Columns that do not fit the page width go on further pages,
 ''' each repeating the frozen columns; rows that do not fit go on the next page.
 ''' </summary>
@@ -59,25 +59,33 @@ Public Class DataGridViewPrinter
         rowN = 0
     End Sub
 
+    ' The grid's pixels are taken as hundredths of an inch: the preview draws in those, the printer
+    ' in points (pt = 0.72). In other page units Mono puts text and lines on different scales (its
+    ' PostScript printing in any but points, its preview in points), and its printing draws no text
+    ' laid out in a rectangle, so text goes at a point.
+    Private pt As Single
+
     Private Sub PrintPage(sender As Object, e As PrintPageEventArgs)
+        pt = If(CType(sender, PrintDocument).PrintController.IsPreview, 1.0F, 0.72F)
+        If pt < 1 Then e.Graphics.PageUnit = GraphicsUnit.Point
         Dim m As Rectangle = e.MarginBounds
         If groups Is Nothing Then groups = ColumnGroups(m.Width)
         Dim cols As List(Of DataGridViewColumn) = groups(grp)
-        Dim x As Integer = m.Left
+        Dim x As Single = m.Left * pt
         Dim w As Integer = cols.Sum(Function(c) c.Width)
-        If centerOnPage And w < m.Width Then x += (m.Width - w) \ 2
-        Dim y As Integer = m.Top
+        If centerOnPage And w < m.Width Then x += (m.Width - w) / 2 * pt
+        Dim y As Single = m.Top * pt
         If withTitle Then
             Using f As New Font(grid.Font.FontFamily, 12, FontStyle.Bold)
                 e.Graphics.DrawString(title, f, Brushes.Black, x, y)
-                y += CInt(f.GetHeight(e.Graphics)) + 10
+                y += f.GetHeight(e.Graphics) + 10 * pt
             End Using
         End If
         y = DrawRow(e.Graphics, cols, Nothing, x, y)
         ' At least one row per page, so a row taller than the page cannot stall the print.
         Dim first As Integer = rowN
         Do While rowN < rows.Count
-            If y + rows(rowN).Height > m.Bottom And rowN > first Then Exit Do
+            If y + rows(rowN).Height * pt > m.Bottom * pt And rowN > first Then Exit Do
             y = DrawRow(e.Graphics, cols, rows(rowN), x, y)
             rowN += 1
         Loop
@@ -103,19 +111,31 @@ Public Class DataGridViewPrinter
     End Function
 
     ' Draws one row of cells (r = Nothing: the column headers) and returns the y below it.
-    Private Function DrawRow(g As Graphics, cols As List(Of DataGridViewColumn), r As DataGridViewRow, x As Integer, y As Integer) As Integer
-        Dim h As Integer = If(r Is Nothing, grid.ColumnHeadersHeight, r.Height)
+    Private Function DrawRow(g As Graphics, cols As List(Of DataGridViewColumn), r As DataGridViewRow, x As Single, y As Single) As Single
+        Dim h As Single = If(r Is Nothing, grid.ColumnHeadersHeight, r.Height) * pt
         For Each c In cols
             Dim st As DataGridViewCellStyle = If(r Is Nothing, c.HeaderCell.InheritedStyle, r.Cells(c.Index).InheritedStyle)
-            Dim text As String = If(r Is Nothing, c.HeaderText, TryCast(r.Cells(c.Index).FormattedValue, String))
-            Dim rc As New Rectangle(x, y, c.Width, h)
-            Using sf As New StringFormat With {.LineAlignment = StringAlignment.Center, .Trimming = StringTrimming.EllipsisCharacter}
-                If st.Alignment.ToString.EndsWith("Center") Then sf.Alignment = StringAlignment.Center
-                If st.Alignment.ToString.EndsWith("Right") Then sf.Alignment = StringAlignment.Far
-                g.DrawString(text, st.Font, Brushes.Black, rc, sf)
-            End Using
-            g.DrawRectangle(Pens.Black, rc)
-            x += c.Width
+            Dim v As Object = If(r Is Nothing, c.HeaderText, r.Cells(c.Index).FormattedValue)
+            Dim rc As New RectangleF(x, y, c.Width * pt, h)
+            If TypeOf v Is Image Then
+                ' Shift marks are pictures: drawn at their size, at most the cell's, in its middle.
+                Dim img = CType(v, Image)
+                Dim iw = Math.Min(img.Width * pt, rc.Width), ih = Math.Min(img.Height * pt, rc.Height)
+                g.DrawImage(img, rc.X + (rc.Width - iw) / 2, rc.Y + (rc.Height - ih) / 2, iw, ih)
+            End If
+            Dim text As String = TryCast(v, String)
+            If text <> "" Then
+                Do While text.Length > 1 AndAlso g.MeasureString(text, st.Font).Width > rc.Width
+                    text = text.Remove(text.Length - 1)
+                Loop
+                Dim sz As SizeF = g.MeasureString(text, st.Font)
+                Dim tx As Single = rc.X
+                If st.Alignment.ToString.EndsWith("Center") Then tx += (rc.Width - sz.Width) / 2
+                If st.Alignment.ToString.EndsWith("Right") Then tx += rc.Width - sz.Width
+                g.DrawString(text, st.Font, Brushes.Black, tx, rc.Y + (rc.Height - sz.Height) / 2)
+            End If
+            g.DrawRectangle(Pens.Black, rc.X, rc.Y, rc.Width, rc.Height)
+            x += rc.Width
         Next
         Return y + h
     End Function
