@@ -1,0 +1,59 @@
+Imports System.Drawing.Printing
+Imports System.IO
+Imports System.Text.RegularExpressions
+Imports Xunit
+Imports WindowsApplication1
+
+' The draft print (черновая печать) of the schedule from the print menu, in the main window opened
+' behind the licence check.
+<Collection("UI")>
+Public Class PrintTests
+
+    ' The schedule grid opens in the print preview as "Черновая печать графика". Its pages, rendered
+    ' by a standard print controller into a PostScript file (read back with Ghostscript), hold the
+    ' heading, the day headers and the cells, the worker's name (a frozen column) on every page;
+    ' at zoom 120 % the print is refused with the callers' warning.
+    <Fact>
+    Public Sub TheDraftPrintOfTheScheduleHoldsHeadingAndCells()
+        Dim f = Behind.OpenMainWindow()
+        HandlersTests.WithOneWorker(f, Sub() DraftPrint(f))
+    End Sub
+
+    Private Shared Sub DraftPrint(f As Form2)
+        Dim ps = Path.Combine(Path.GetTempPath(), "draft-" & Process.GetCurrentProcess().Id & ".ps")
+        Dim title As String = Nothing
+        Behind.OnDialog = Sub(d)
+                              title = d.Text
+                              Dim doc = CType(d, PrintPreviewDialog).Document
+                              doc.PrinterSettings.PrintToFile = True
+                              doc.PrinterSettings.PrintFileName = ps
+                              doc.PrintController = New StandardPrintController()
+                              doc.Print()
+                          End Sub
+        LeavePrint = 0
+        f.ЧерноваяПечатьГрафикаToolStripMenuItem1.PerformClick()
+        Assert.Equal("Черновая печать графика", title)
+
+        Dim pages = File.ReadAllLines(ps).Count(Function(l) l.StartsWith("%%Page:"))
+        Dim gs = Process.Start(New ProcessStartInfo("gs", "-q -dNOPAUSE -dBATCH -sDEVICE=txtwrite -sOutputFile=- """ & ps & """") With {
+                               .UseShellExecute = False, .RedirectStandardOutput = True, .StandardOutputEncoding = System.Text.Encoding.UTF8})
+        Dim text = Regex.Replace(gs.StandardOutput.ReadToEnd(), "\s+", " ")
+        gs.WaitForExit()
+        IO.File.WriteAllText("/tmp/hx/gs.txt", text)
+        File.Delete(ps)
+        ' The schedule is wider than a page: its days go on two pages, each under the heading and
+        ' with the worker. (Mono prints text larger than it measures it, so long texts are cut.)
+        Dim heading = Regex.Replace("График работы " & NameMe & " на " & MonthName(intMonth) & " " & strYear, "\s+", " ")
+        Assert.Equal(2, pages)
+        Assert.Equal(2, Regex.Matches(text, Regex.Escape(heading)).Count)
+        Assert.Equal(2, Regex.Matches(text, "1-Иванов").Count)
+        Assert.Contains(" 1 2 3 ", text)
+        Assert.Contains("293031 " & f.dgv1.Columns(32).HeaderText, text)
+
+        MS0 = 2
+        Behind.Shown.Clear()
+        f.ЧерноваяПечатьГрафикаToolStripMenuItem1.PerformClick()
+        MS0 = 0
+        Assert.Equal({"ВНИМАНИЕ!: Уменьшите масштаб сетки графика!"}, Behind.Shown)
+    End Sub
+End Class
