@@ -65,6 +65,8 @@ Public Class HandlersTests
         Assert.Equal(8.0!, GR(1, 5, 1))
         Assert.False(f.TSMIback.Enabled)
         f.TSMI_EV.PerformClick()
+        SM0 = 100
+        Field("edcls").SetValue(f, 0S)
     End Sub
 
     ' The theme menu marks the chosen theme and recolours the window and, through
@@ -105,6 +107,7 @@ Public Class HandlersTests
         Dim f = Behind.OpenMainWindow()
         Dim closing = Sub(args As FormClosingEventArgs) Member("Form2_FormClosing").Invoke(f, {f, args})
         Dim area = Screen.PrimaryScreen.WorkingArea
+        Dim bounds = f.Bounds
         Raise(f.cbtnMAX, "OnClick", EventArgs.Empty)
         Assert.Equal(area.Size, f.Size)
         Assert.Equal(1S, Field("bcl").GetValue(f))
@@ -137,6 +140,7 @@ Public Class HandlersTests
         Assert.Equal(CStr(f.MinimumSize.Width), PRO_Reg_A("36-W"))
         Assert.Equal(CStr(f.Location.Y), PRO_Reg_A("38-Y"))
         Behind.Answer = DialogResult.OK
+        f.Bounds = bounds
     End Sub
 
     ' The personal journals (print menu, Word and Excel) list the workers marked in the grid's
