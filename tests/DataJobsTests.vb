@@ -299,6 +299,94 @@ Public Class DataJobsTests
         Directory.Delete(v7, True)
     End Sub
 
+    ''' <summary>D_SetGraf (btnSET_GRAF_PRINT): opens on the first start's empty process; a double
+    ''' click numbers a TP item for printing under the schedule, a second one takes the number back
+    ''' and the rest close up; the caption and the "automatic inspections" box are saved with OK to
+    ''' GPData.tdbx and the registry.</summary>
+    <Fact>
+    Public Sub PrintedTPItemsAreNumberedAndSaved()
+        Dim f = Behind.OpenMainWindow()
+        Behind.Shown.Clear()
+        Using New Kept({"GPData.tdbx", "reg:70-печать осмотров комис под графиком автоматически"}, TP, iniG, tiniG)
+            Behind.OnDialog = Sub(d) Assert.Equal(0, CType(d, D_SetGraf).dgvT.RowCount)
+            Raise(f.btnSET_GRAF_PRINT, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+            For j = 0 To 2
+                TP(j, 0) = CStr(j \ 2 + 1) : TP(j, 1) = CStr(j + 1) : TP(j, 3) = "пункт " & (j + 1)
+            Next
+            Behind.OnDialog = Sub(d)
+                                  Dim g = CType(d, D_SetGraf)
+                                  Dim mark = Sub(row As Integer) Raise(g.dgvT, "OnCellMouseDoubleClick", New DataGridViewCellMouseEventArgs(7, row, 5, 5, New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0)))
+                                  mark(0) : mark(2) : mark(0) : mark(1)
+                                  Assert.Equal({"", "2", "1"}, Enumerable.Range(0, 3).Select(Function(r) CStr(g.dgvT.Item(7, r).Value)))
+                                  Raise(g.dgvT, "OnCellClick", New DataGridViewCellEventArgs(3, 2))
+                                  g.Text1.Text = "Осмотр стрелок и сигналов раз в месяц"
+                                  g.BtnName.PerformClick()
+                                  g.CBox1.Checked = False
+                                  g.OK_Button.PerformClick()
+                              End Sub
+            Raise(f.btnSET_GRAF_PRINT, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+            Dim ini = File.ReadAllLines(GData("GPData.tdbx"), Encoding.GetEncoding(1251))
+            Assert.Equal({"", "2", "1", "Осмотр стрелок и сигналов раз ", "1", "2"}, {ini(1), ini(1 + 4), ini(1 + 8), ini(1 + 8 + 1), ini(1 + 1024 * 4 + 2), ini(1 + 1024 * 4 + 3)})
+            Assert.Equal("1", PRO_Reg_A("70-печать осмотров комис под графиком автоматически"))
+            iniG(2, 1) = ""
+            Load_Gr_ini()
+            Assert.Equal("Осмотр стрелок и сигналов раз ", iniG(2, 1))
+            Assert.Empty(Behind.Shown)
+        End Using
+        pOKs1s = 0
+    End Sub
+
+    ''' <summary>D_Settings (btnSETforPrint, btnSet_dop): the print and view choices are stored in the
+    ''' registry and read back onto the boxes; "табель" off takes the timesheet tab from the main
+    ''' window and on puts it back; the service "S ini" writes Resurse\bdini.bini and "V ini" reads
+    ''' it back and shows it (the code keeps those two hidden, so they are clicked through OnClick).</summary>
+    <Fact>
+    Public Sub PrintAndViewSettingsAreStoredAndApplied()
+        Dim f = Behind.OpenMainWindow()
+        Dim keys = {"60-вид ШУ-ВР", "65-вид6 смен", "66-вид плохой", "68-вид /таблПОДграфиком", "19-табель", "40-kol-y/n", "41-kol",
+                    "61-вид2 ШУ-ВР", "62-вид3 гТП", "63-вид4 г-т", "64-вид5 гr-т", "67-вид /24", "43-панель быстрого доступа"}
+        Dim views = {txtRJ, OaRJ, YtpP, gtP, SHx, SSx, Debil, Debil24, T_G_P}
+        Dim counts = {setTAB, FD_KOL0, FD_KOL2, setPBD}
+        Using New Kept(keys.Select(Function(k) "reg:" & k).Concat({"Resurse/bdini.bini"}).ToArray(), iniB)
+            Behind.Shown.Clear()
+            Behind.OnDialog = Sub(d)
+                                  Dim b = CType(d, D_Settings)
+                                  b.cBoxRJ.Checked = True : b.RBtn2.Checked = True : b.CBoxDebil.Checked = True : b.CBoxTabl.Checked = False
+                                  b.CBoxTAB.Checked = False : b.CheckBox1.Checked = True : b.NumUpDown1.Value = 7
+                                  b.OK_Button.PerformClick()
+                              End Sub
+            Raise(f.btnSETforPrint, "OnClick", EventArgs.Empty)
+            Assert.Equal({"0", "2", "1", "1", "1", "1", "7"}, keys.Take(7).Select(Function(k) PRO_Reg_A(k)))
+            Assert.DoesNotContain(f.TabPage1, f.TabControl3.TabPages.Cast(Of TabPage)())
+            Dim boxes As Object() = Nothing
+            Behind.OnDialog = Sub(d)
+                                  Dim b = CType(d, D_Settings)
+                                  boxes = {b.cBoxRJ.Checked, b.RBtn2.Checked, b.CBoxDebil.Checked, b.CBoxTabl.Checked, b.CheckBox1.Checked, b.NumUpDown1.Value}
+                                  b.CBoxTAB.Checked = True
+                                  b.OK_Button.PerformClick()
+                              End Sub
+            Raise(f.btnSETforPrint, "OnClick", EventArgs.Empty)
+            Assert.Equal({True, True, True, False, True, 7D}, boxes)
+            Assert.Equal(2, f.TabControl3.TabPages.IndexOf(f.TabPage1))
+            iniB(0) = "tempprint.grft" : iniB(10) = "1"
+            Behind.OnDialog = Sub(d)
+                                  Dim b = CType(d, D_Settings)
+                                  b.Button4.PerformClick()
+                                  Assert.True(b.Panel1.Visible)
+                                  Raise(b.Button2, "OnClick", EventArgs.Empty)
+                                  iniB(0) = ""
+                                  Raise(b.Button3, "OnClick", EventArgs.Empty)
+                              End Sub
+            Raise(f.btnSet_dop, "OnClick", EventArgs.Empty)
+            Assert.Equal({"tempprint.grft", "1"}, {File.ReadAllLines(Prog("Resurse", "bdini.bini"))(0), iniB(10)})
+            Assert.Equal("Grafik+: s0=tempprint.grft" & vbLf & "s1=", Behind.Shown.Last().Substring(0, 30))
+            Assert.Empty(Behind.Shown.Take(Behind.Shown.Count - 1))
+        End Using
+        txtRJ = views(0) : OaRJ = views(1) : YtpP = views(2) : gtP = views(3) : SHx = views(4) : SSx = views(5) : Debil = views(6) : Debil24 = views(7) : T_G_P = views(8)
+        setTAB = counts(0) : FD_KOL0 = CShort(counts(1)) : FD_KOL2 = CShort(counts(2)) : setPBD = counts(3)
+        f.ResizeWin2()
+    End Sub
+
     Private Shared Function GData(name As String) As String
         Return Prog("GData", name)
     End Function

@@ -75,7 +75,8 @@ Public Class D_SetGraf
             With dgvT
                 .Visible = False
                 .Rows.Clear()
-                .Rows.Add(y)
+                ' An empty process (the first start) leaves only the new-row line.
+                If y > 0 Then .Rows.Add(y)
             End With
             ' Rows are emitted grouped by TP(j,0) from 1 to 90, keeping table order within each
             ' group.
@@ -431,11 +432,12 @@ Public Class D_SetGraf
     End Sub
 
     ''' <summary>
-    ''' Keeps the caption on one line by removing pasted line breaks.
+    ''' Keeps the caption on one line by removing pasted line breaks. The text is set only when a
+    ''' break was removed: under Mono setting the same text raises TextChanged again.
     ''' </summary>
     Private Sub Text1_TextChanged(sender As System.Object, e As System.EventArgs) Handles Text1.TextChanged
-        Text1.Text = Replace(Text1.Text, vbLf, "")
-        Text1.Text = Replace(Text1.Text, vbCr, "")
+        Dim t As String = Replace(Replace(Text1.Text, vbLf, ""), vbCr, "")
+        If t <> Text1.Text Then Text1.Text = t
     End Sub
 
 End Class
