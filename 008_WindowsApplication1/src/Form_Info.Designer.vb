@@ -36,7 +36,7 @@ Partial Class Form_Info
         Me.Label1.Location = New System.Drawing.Point(9, 9)
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(466, 36)
-        Me.Label1.TabIndex = 0
+        Me.Label1.TabIndex = 2
         Me.Label1.Text = "Label1"
         '
         'TextBox1
@@ -63,7 +63,7 @@ Partial Class Form_Info
         Me.OK_Button.Location = New System.Drawing.Point(405, 318)
         Me.OK_Button.Name = "OK_Button"
         Me.OK_Button.Size = New System.Drawing.Size(67, 23)
-        Me.OK_Button.TabIndex = 2
+        Me.OK_Button.TabIndex = 0
         Me.OK_Button.Text = "ОК"
         Me.OK_Button.UseVisualStyleBackColor = False
         '

@@ -39,7 +39,7 @@ Partial Class I_template_TP
         Me.TextBox1.ReadOnly = True
         Me.TextBox1.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.TextBox1.Size = New System.Drawing.Size(560, 398)
-        Me.TextBox1.TabIndex = 0
+        Me.TextBox1.TabIndex = 1
         '
         'OK_Button
         '
@@ -51,7 +51,7 @@ Partial Class I_template_TP
         Me.OK_Button.Location = New System.Drawing.Point(505, 418)
         Me.OK_Button.Name = "OK_Button"
         Me.OK_Button.Size = New System.Drawing.Size(67, 23)
-        Me.OK_Button.TabIndex = 1
+        Me.OK_Button.TabIndex = 0
         Me.OK_Button.Text = "ОК"
         Me.OK_Button.UseVisualStyleBackColor = False
         '
