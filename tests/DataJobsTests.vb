@@ -387,6 +387,63 @@ Public Class DataJobsTests
         f.ResizeWin2()
     End Sub
 
+    ''' <summary>The ПАРАМЕТРЫ ribbon's settings saved with btnSetSAVE (btnSetSaveS on a narrow window)
+    ''' go to the registry under their names (the four print boxes as one code: Grafik with RJ is 6)
+    ''' and are put back on the controls when the window is activated again.</summary>
+    <Fact>
+    Public Sub ProgramSettingsAreSavedAndAppliedOnActivation()
+        Dim f = Behind.OpenMainWindow()
+        Dim keys = {"10-загрузка графика", "12-при загрузке:только график", "30-масштаб", "28-WHXY", "23-edit/view", "42-автоустановка смены",
+                    "25-формат при печати техпроцесса (OFFICE)", "26-при печати (OFFICE)", "27-при печати отчета (OFFICE)", "18-буква Е",
+                    "17-неполная смена без обеда", "11-авт.смена шаблонов", "13-авт.проверка Т.К.", "14-продолж.между сменами Т.К.",
+                    "15-продолж.между дневными сменами Т.К.", "16-тема"}
+        Using New Kept(keys.Select(Function(k) "reg:" & k).ToArray(), iniB)
+            Raise(f.RBtnMENU_SET, "OnClick", EventArgs.Empty)
+            f.rbtnTekMonth.Checked = True : f.cbtnboxVid1.Checked = True : f.cbtnboxM.Checked = True : f.cbtnboxWHL.Checked = True
+            f.cbtnboxEdit.Checked = True : f.cbtnboxAUTOSM.Checked = True : f.rbtnOptima.Checked = True
+            f.cbtnboxFGrafik.Checked = True : f.cbtnboxFRJ.Checked = True : f.cbtnboxFPlan.Checked = False : f.cbtnboxFYearPlan.Checked = False
+            f.cbtnboxFO.Checked = True : f.cbtnSV1.CheckState = CheckState.Indeterminate : f.cbtnboxNSmena.Checked = True : f.cbtnboxATP.Checked = True
+            f.rbtnTKd_S.Checked = True : f.cbtnboxTKd_S.Checked = True
+            Call {f.btnSetSAVE, f.btnSetSaveS}.First(Function(b) b.Visible).PerformClick()
+            Assert.Equal({"1", "1", "1", "1", "1", "1", "1", "6", "1", "4", "1", "1", "0", "2", "0", "0"}, keys.Select(Function(k) PRO_Reg_A(k)))
+            Assert.Equal("Исключена автоматическая проверка двойной продолжительности между сменами (режим 3)", KZstring)
+            Dim controls = Function() New Object() {f.rbtnTekMonth.Checked, f.cbtnboxVid1.Checked, f.cbtnboxM.Checked, f.cbtnboxWHL.Checked, f.cbtnboxEdit.Checked,
+                                                    f.cbtnboxAUTOSM.Checked, f.rbtnOptima.Checked, f.cbtnboxFGrafik.Checked, f.cbtnboxFRJ.Checked, f.cbtnboxFPlan.Checked,
+                                                    f.cbtnboxFO.Checked, f.cbtnSV1.CheckState, f.cbtnboxNSmena.Checked, f.cbtnboxATP.Checked, f.rbtnTKd_S.Checked, f.cbtnboxTKd_S.Checked}
+            Dim saved = controls()
+            f.rbtnNo.Checked = True : f.cbtnboxVid1.Checked = False : f.cbtnboxM.Checked = False : f.cbtnboxWHL.Checked = False
+            f.cbtnboxEdit.Checked = False : f.cbtnboxAUTOSM.Checked = False : f.rbtnFull.Checked = True
+            f.cbtnboxFGrafik.Checked = False : f.cbtnboxFRJ.Checked = False : f.cbtnboxFO.Checked = False : f.cbtnSV1.CheckState = CheckState.Unchecked
+            f.cbtnboxNSmena.Checked = False : f.cbtnboxATP.Checked = False : f.rbtnTKd_A.Checked = True : f.cbtnboxTKd_S.Checked = False
+            Raise(f, "OnActivated", EventArgs.Empty)
+            Assert.Equal(saved, controls())
+            Assert.True(f.btnT1.Checked And Not f.btnT1.Enabled)
+            Assert.Equal("Также исключена дополнительная проверка двойной продолжительности между сменами", KZstring2)
+        End Using
+        Raise(f, "OnActivated", EventArgs.Empty)
+        AUTO_SM = "0" : f.btnT1.Enabled = True
+        Raise(f.RBtnMENU_EDIT, "OnClick", EventArgs.Empty)
+    End Sub
+
+    ''' <summary>Help (cbtnF1, btnHelp, F1's menu item), the labour-code text (btnTKI) and the calendar
+    ''' program (btnCalL) are launched from the program folder as the code launches them; none of
+    ''' them is in the sources, so the code's own message shows the launcher's error. The site
+    ''' (btnWWW) needs a browser, which this machine has not: the code's "cannot connect" message.</summary>
+    <Fact>
+    Public Sub HelpDocumentsProgramsAndSiteAreLaunched()
+        Dim f = Behind.OpenMainWindow()
+        Assert.False(File.Exists(Prog("HELP.pdf")) Or File.Exists(Prog("TK_N197-FZ.pdf")) Or File.Exists(Prog("CalendarG+.exe")))
+        Behind.Shown.Clear()
+        Raise(f.cbtnF1, "OnClick", EventArgs.Empty)
+        Raise(f.btnHelp, "OnClick", EventArgs.Empty)
+        f.ПомощьToolStripMenuItem2.PerformClick()
+        Raise(f.btnTKI, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+        Raise(f.btnCalL, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+        Raise(f.btnWWW, "OnClick", EventArgs.Empty)
+        Assert.Equal(Enumerable.Repeat(": Cannot find the specified file", 5).Concat({"Проблема!: Не удалось соедениться с сервером!"}), Behind.Shown)
+        Assert.Equal(Cursors.Default, f.Cursor)
+    End Sub
+
     Private Shared Function GData(name As String) As String
         Return Prog("GData", name)
     End Function
