@@ -74,6 +74,7 @@ Public Class D_TPYear
             NameTP = Trim(Str(Cstate)) + "YTPData.tdbx"
             Write_My_TPYear()
         End If
+        Call MessageBoxTimeOut(Me.Handle, "Cохранено", "Программа Grafik+", MsgBoxStyle.Information, 0, 1000)
     End Sub
 
     Private Sub BtnE_Click(sender As Object, e As EventArgs) Handles BtnE.Click 'годовой план в Excel
