@@ -104,9 +104,9 @@ Partial Public Class Form2
                     For k = 1 To LearnMonth(intMonth)
                         If M_TP(m, k, 1, 1) <> "" Then
                             ' And binds tighter than Or in VB, so this reads as three separate Or
-                            ' terms, and GR(m, k, 4) = 53 alone flags the day whatever GR(m, k, 1)
-                            ' holds.
-                            If (GR(m, k, 1) > 49 Or GR(m, k, 1) = 0 And GR(m, k, 3) < 20 And GR(m, k, 3) > 23) Or GR(m, k, 4) = 53 Then
+                            ' terms: a code day, a day with no arrival and no evening start, or
+                            ' GR(m, k, 4) = 53 alone, whatever GR(m, k, 1) holds.
+                            If (GR(m, k, 1) > 49 Or GR(m, k, 1) = 0 And (GR(m, k, 3) < 20 Or GR(m, k, 3) > 23)) Or GR(m, k, 4) = 53 Then
                                 dgv1.Rows(m - 1).Cells(k).Style.BackColor = System.Drawing.Color.Pink
                                 kolLost = 1
                                 If kolLost = 5 Then

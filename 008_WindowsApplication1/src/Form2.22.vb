@@ -107,7 +107,7 @@ Partial Public Class Form2
                 Else : HTemp = Math.Round(Val(FD_NH(intYear - 2019, intMonth, 1)), 2)
                 End If
 
-                If (GR(sS, 34, 1) > 0 Or GR(Mod_Base1.row1, 34, 3) > 0) Then
+                If (GR(sS, 34, 1) > 0 Or GR(sS, 34, 3) > 0) Then
                     'ОТПУСКА
 
                     If Format(dayOT(sS), "0.0") <> Format(HTemp, "0.0") Then
@@ -135,7 +135,7 @@ Partial Public Class Form2
             Dim Raz_r As Decimal = 0
             Dim Raz_q As Decimal = 0
             Raz_d = GR(sS, 32, 1) + GR(sS, 38, 2) + GR(sS, 32, 5) - GR(sS, 50, 0)
-            Raz_r = GR(sS, 32, 1) + GR(sS, 38, 2) + GR(sS, 32, 5) + GR(sS, 32, 4) + GR(Mod_Base1.row1, 33, 1) - HTemp
+            Raz_r = GR(sS, 32, 1) + GR(sS, 38, 2) + GR(sS, 32, 5) + GR(sS, 32, 4) + GR(sS, 33, 1) - HTemp
             Raz_q = Math.Abs(Raz_d - Raz_r)
 
             ' Raz_d and Raz_r reach the balance two ways; a gap over 0.1 shows "*". Example:
