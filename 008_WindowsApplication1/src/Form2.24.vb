@@ -74,7 +74,7 @@ Partial Class Form2
             Dim yv, hn As Single
             Dim w1, m1, w2, m2, v1, w3 As Single
             hRNh = 0
-            DataGridView2.Rows.Add(4)
+            DataGridView2.Rows.Add(5)
             DataGridView2.Columns.Item(0).Frozen = True
             DataGridView2.Columns.Item(0).DividerWidth = 1
             ' Only MS0 values 0, 1 and 2 resize the columns; any other value keeps the current
