@@ -79,7 +79,7 @@ Partial Public Class Form2
             ' FormattedValue, not EditedFormattedValue, is read, so isMousePTP keeps the value the
             ' box had before this click; BtnEXIT and the close label write it back to undo the
             ' toggle.
-            cb = DataGridView1(e.ColumnIndex, e.RowIndex).FormattedValue
+            cb = CBool(DataGridView1(e.ColumnIndex, e.RowIndex).FormattedValue)
 
             If cb.HasValue Then
                 Dim v64 As Boolean = CType(cb, Boolean)
