@@ -234,7 +234,7 @@ Partial Public Class Form2
                     Else
                         det3 = TP(dm, 3) '- наименование тр
                     End If
-                    ggg = New String() {CStr(uu), Trim(Str(col2)) + "." + Trim(Str(intMonth)) + ".", TP(dm, 2), det3, TP(dm, 4), FSK, TP(dm, 5), stp2, tp6, tp7, CStr(dm)}
+                    ggg = New String() {CStr(uu), Trim(Str(col2)) + "." + Trim(Str(intMonth)) + ".", TP(dm, 8), TP(dm, 2), det3, TP(dm, 4), FSK, TP(dm, 5), stp2, tp6, tp7, CStr(dm)}
 
                     DataGridView1.Rows.Add(ggg)
 
@@ -246,7 +246,7 @@ Partial Public Class Form2
                         uu = False
                     End If
                     FSK = BD_RU(Val(M_TP(rowCeng, col2, ddm, 7)), 1)
-                    ggg = New String() {CStr(uu), Trim(Str(col2)) + "." + Trim(Str(intMonth)) + ".", TP(dm, 2), TP(dm, 3), TP(dm, 4), FSK, "На околотке:" + BD_RU(rowCeng, 39) + " - " + BD_RU(rowCeng, 40) + "  " + TP(dm, 5), stp2, tp6, tp7, CStr(dm)}
+                    ggg = New String() {CStr(uu), Trim(Str(col2)) + "." + Trim(Str(intMonth)) + ".", TP(dm, 8), TP(dm, 2), TP(dm, 3), TP(dm, 4), FSK, "На околотке:" + BD_RU(rowCeng, 39) + " - " + BD_RU(rowCeng, 40) + "  " + TP(dm, 5), stp2, tp6, tp7, CStr(dm)}
                     DataGridView1.Rows.Add(ggg)
 
                     DataGridView1.Rows(DataGridView1.Rows.Count - 1).Cells(1).Style.BackColor = Color.Moccasin
