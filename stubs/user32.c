@@ -2,10 +2,12 @@
  * GetKeyboardState, GetAsyncKeyState, MessageBoxTimeoutA and SendMessageA. Built as libuser32.so
  * by the 008 project (gcc) and mapped by the <dllmap> in Grafik+.exe.config
  * (008_WindowsApplication1/src/app.config). Key and mouse-button states are read from the X server
- * the windows are on (libX11, opened at run time); without a display every key reads as up. */
+ * the windows are on (libX11, opened at run time), and the title-bar drag moves the window there;
+ * without a display every key reads as up. */
 #include <dlfcn.h>
 #include <stdio.h>
 #include <string.h>
+#include <unistd.h>
 
 typedef void *(*XOpenDisplay_t)(const char *);
 typedef int (*XQueryKeymap_t)(void *, char[32]);
@@ -118,11 +120,43 @@ int MessageBoxTimeoutA(void *hWnd, const char *lpText, const char *lpCaption, un
     return 32000;
 }
 
-/* The program sends two messages: the progress bar's state (PBM_SETSTATE) and the title-bar drag
- * (WM_NCLBUTTONDOWN, HTCAPTION). Mono's windows take neither; like Mono's own user32 this does
- * nothing and returns 0. */
+typedef int (*XQueryTree_t)(void *, unsigned long, unsigned long *, unsigned long *, unsigned long **,
+                            unsigned int *);
+typedef int (*XTranslateCoordinates_t)(void *, unsigned long, unsigned long, int, int, int *, int *,
+                                       unsigned long *);
+typedef int (*XMoveWindow_t)(void *, unsigned long, int, int);
+typedef int (*XFlush_t)(void *);
+typedef int (*XFree_t)(void *);
+
+/* The program sends two messages: the progress bar's state (PBM_SETSTATE), which Mono's bars do
+ * not take, and the title-bar drag (WM_NCLBUTTONDOWN, HTCAPTION) on a mouse-down on the window's
+ * title panels. The drag does what Windows does: while the left button is held, the top-level
+ * window (hWnd's ancestor below the root) follows the pointer; it returns on the button's release. */
 long SendMessageA(void *hWnd, unsigned int Msg, long wParam, long lParam)
 {
-    (void)hWnd; (void)Msg; (void)wParam; (void)lParam;
+    (void)lParam;
+    if (Msg != 0xA1 || wParam != 2 || !display()) return 0;
+    void *x11 = dlopen("libX11.so.6", RTLD_LAZY);
+    XQueryTree_t queryTree = (XQueryTree_t)dlsym(x11, "XQueryTree");
+    XTranslateCoordinates_t translate = (XTranslateCoordinates_t)dlsym(x11, "XTranslateCoordinates");
+    XMoveWindow_t move = (XMoveWindow_t)dlsym(x11, "XMoveWindow");
+    XFlush_t flush = (XFlush_t)dlsym(x11, "XFlush");
+    XFree_t xfree = (XFree_t)dlsym(x11, "XFree");
+    unsigned long root = rootWindow(dpy), top = (unsigned long)hWnd, parent, r, child, *kids;
+    unsigned int n, mask;
+    int x0, y0, px0, py0, px, py, wx, wy;
+    while (queryTree(dpy, top, &r, &parent, &kids, &n)) {
+        if (kids) xfree(kids);
+        if (parent == root || parent == 0) break;
+        top = parent;
+    }
+    translate(dpy, top, root, 0, 0, &x0, &y0, &child);
+    queryPointer(dpy, root, &r, &child, &px0, &py0, &wx, &wy, &mask);
+    while (mask & 0x100) { /* Button1Mask */
+        usleep(10000);
+        queryPointer(dpy, root, &r, &child, &px, &py, &wx, &wy, &mask);
+        move(dpy, top, x0 + px - px0, y0 + py - py0);
+        flush(dpy);
+    }
     return 0;
 }

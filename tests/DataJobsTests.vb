@@ -444,6 +444,129 @@ Public Class DataJobsTests
         Assert.Equal(Cursors.Default, f.Cursor)
     End Sub
 
+    ''' <summary>The window is dragged by its title labels (here LabelNF1 on the file panel): a real
+    ''' press, move and release of the left button on the X server move it by the pointer's
+    ''' travel; while it fills the screen (cbtnMAX, bcl 1) it stays put.</summary>
+    <Fact>
+    Public Sub WindowIsDraggedByItsTitleLabels()
+        Dim f = Behind.OpenMainWindow()
+        Dim bounds = f.Bounds
+        Raise(f.RBtnMENU_FILE, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+        Raise(f.btnFileInfo, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+        Dim drag = Function() As Point
+                       Dim start = f.Location
+                       Dim p = f.LabelNF1.PointToScreen(New Point(10, 5))
+                       Dim hand As New Threading.Thread(Sub()
+                                                            Dim x = XOpenDisplay(IntPtr.Zero)
+                                                            XTestFakeMotionEvent(x, -1, p.X, p.Y, 0) : XFlush(x) : Threading.Thread.Sleep(200)
+                                                            XTestFakeButtonEvent(x, 1, 1, 0) : XFlush(x) : Threading.Thread.Sleep(300)
+                                                            For i = 1 To 10
+                                                                XTestFakeMotionEvent(x, -1, p.X + 6 * i, p.Y + 4 * i, 0) : XFlush(x) : Threading.Thread.Sleep(30)
+                                                            Next
+                                                            Threading.Thread.Sleep(100)
+                                                            XTestFakeButtonEvent(x, 1, 0, 0) : XFlush(x)
+                                                            XCloseDisplay(x)
+                                                        End Sub)
+                       hand.Start()
+                       Dim until = Now.AddSeconds(1)
+                       While hand.IsAlive Or Now < until
+                           Application.DoEvents() : Threading.Thread.Sleep(10)
+                       End While
+                       Return New Point(f.Left - start.X, f.Top - start.Y)
+                   End Function
+        Assert.Equal(New Point(60, 40), drag())
+        Raise(f.cbtnMAX, "OnClick", EventArgs.Empty)
+        Assert.Equal(Point.Empty, drag())
+        Raise(f.cbtnMAX, "OnClick", EventArgs.Empty)
+        f.Bounds = bounds
+        f.btnBACK.PerformClick()
+    End Sub
+
+    ''' <summary>"Да" of a new schedule (cbtnNEW, in edit mode) opens it in a new window: the program
+    ''' starts its own Grafik+.exe with "50-new" raised to 1 (the flag the new instance's start reads
+    ''' to open an empty schedule) and puts it back to 0. Here the new instance gets no display, so
+    ''' it ends before its licence check.</summary>
+    <Fact>
+    Public Sub NewScheduleInANewWindowStartsTheProgramAgain()
+        Dim f = Behind.OpenMainWindow()
+        Dim self = Process.GetCurrentProcess().Id
+        Dim child = 0, seen As String = Nothing
+        Dim watch As New Threading.Thread(Sub()
+                                              Dim until = Now.AddSeconds(20)
+                                              While child = 0 And Now < until
+                                                  For Each d In Directory.GetDirectories("/proc").Where(Function(n) Path.GetFileName(n).All(AddressOf Char.IsDigit))
+                                                      Try
+                                                          Dim stat = File.ReadAllText(d & "/stat")
+                                                          If stat.Substring(stat.LastIndexOf(")"c) + 2).Split(" "c)(1) = CStr(self) AndAlso File.ReadAllText(d & "/cmdline").Contains("Grafik+.exe") Then
+                                                              seen = PRO_Reg_A("50-new") : child = CInt(Path.GetFileName(d))
+                                                          End If
+                                                      Catch ex As IOException
+                                                      End Try
+                                                  Next
+                                              End While
+                                          End Sub)
+        Using New Kept({"reg:50-new"})
+            Raise(f.cbtnEDIT, "OnClick", EventArgs.Empty)
+            Dim display = Environment.GetEnvironmentVariable("DISPLAY")
+            Environment.SetEnvironmentVariable("DISPLAY", Nothing)
+            watch.Start()
+            Behind.Answer = DialogResult.Yes : Behind.Shown.Clear()
+            Try
+                Raise(f.cbtnNEW, "OnClick", EventArgs.Empty)
+            Finally
+                Environment.SetEnvironmentVariable("DISPLAY", display)
+            End Try
+            watch.Join()
+            Assert.NotEqual(0, child)
+            Assert.Equal({"1", "0"}, {seen, PRO_Reg_A("50-new")})
+            Assert.StartsWith("Создание нового графика: Сейчас будет создан новый график!", Behind.Shown.Single())
+            Using p = Process.GetProcessById(child)
+                If Not p.WaitForExit(20000) Then p.Kill()
+            End Using
+            Raise(f.cbtnEDIT, "OnClick", EventArgs.Empty)
+        End Using
+        Behind.Answer = DialogResult.OK
+    End Sub
+
+    ''' <summary>rbtnEND "Закрыть" closes the window through its close handler: with unsaved changes it
+    ''' asks first, and Cancel keeps the window; No lets the close go on, and the geometry is stored
+    ''' for the next start (the test then keeps the shared window open).</summary>
+    <Fact>
+    Public Sub CloseAsksForUnsavedChangesAndStoresTheGeometry()
+        Dim f = Behind.OpenMainWindow()
+        Dim names = {"29-WHXY2", "35-H", "36-W", "37-X", "38-Y"}
+        Dim edcls = GetType(Form2).GetField("edcls", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Using New Kept(names.Select(Function(n) "reg:" & n).ToArray())
+            Raise(f.RBtnMENU_FILE, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+            edcls.SetValue(f, 1S)
+            Behind.Answer = DialogResult.Cancel : Behind.Shown.Clear()
+            Raise(f.rbtnEND, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+            Assert.True(f.Visible)
+            Assert.Equal({"Программа Grafik+: График работы изменен." & vbLf & "Сохранить изменения?"}, Behind.Shown)
+            Assert.Null(PRO_Reg_A("35-H"))
+            Dim reasons As New List(Of CloseReason)
+            Dim keep As FormClosingEventHandler = Sub(o, e)
+                                                      reasons.Add(e.CloseReason)
+                                                      e.Cancel = True
+                                                  End Sub
+            AddHandler f.FormClosing, keep
+            Behind.Answer = DialogResult.No
+            Raise(f.rbtnEND, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+            RemoveHandler f.FormClosing, keep
+            Assert.Equal(CloseReason.UserClosing, reasons.Single())
+            Assert.Equal({"0", CStr(f.Height), CStr(f.Width), CStr(f.Left), CStr(f.Top)}, names.Select(Function(n) PRO_Reg_A(n)))
+        End Using
+        edcls.SetValue(f, 0S)
+        Behind.Answer = DialogResult.OK
+        f.btnBACK.PerformClick()
+    End Sub
+
+    Private Declare Function XOpenDisplay Lib "libX11.so.6" (name As IntPtr) As IntPtr
+    Private Declare Function XFlush Lib "libX11.so.6" (display As IntPtr) As Integer
+    Private Declare Function XCloseDisplay Lib "libX11.so.6" (display As IntPtr) As Integer
+    Private Declare Function XTestFakeMotionEvent Lib "libXtst.so.6" (display As IntPtr, screen As Integer, x As Integer, y As Integer, delay As ULong) As Integer
+    Private Declare Function XTestFakeButtonEvent Lib "libXtst.so.6" (display As IntPtr, button As UInteger, press As Integer, delay As ULong) As Integer
+
     Private Shared Function GData(name As String) As String
         Return Prog("GData", name)
     End Function
