@@ -538,12 +538,15 @@ Public Class DataJobsTests
         Dim edcls = GetType(Form2).GetField("edcls", BindingFlags.NonPublic Or BindingFlags.Instance)
         Using New Kept(names.Select(Function(n) "reg:" & n).ToArray())
             Raise(f.RBtnMENU_FILE, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+            For Each n In names
+                PRO_RegS_A(n, "-")
+            Next
             edcls.SetValue(f, 1S)
             Behind.Answer = DialogResult.Cancel : Behind.Shown.Clear()
             Raise(f.rbtnEND, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
             Assert.True(f.Visible)
             Assert.Equal({"Программа Grafik+: График работы изменен." & vbLf & "Сохранить изменения?"}, Behind.Shown)
-            Assert.Null(PRO_Reg_A("35-H"))
+            Assert.Equal("-", PRO_Reg_A("35-H"))
             Dim reasons As New List(Of CloseReason)
             Dim keep As FormClosingEventHandler = Sub(o, e)
                                                       reasons.Add(e.CloseReason)
