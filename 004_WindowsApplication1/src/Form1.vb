@@ -92,9 +92,8 @@ Public Class Form1
             If iniB(4) = "1" Then
 
                 ' iniB(1) is joined directly to the file name, so it must end with a path
-                ' separator. Str puts a leading space before a positive number, which Trim
-                ' removes: Oth(29)="12" and iniB(10)=7 give "Отчёт_12-7.doc".
-                Process.Start(iniB(1) & "Отчёт_" & Oth(29) & "-" & Trim(Str(iniB(10))) & ".doc", 3)
+                ' separator: Oth(29)="май" and iniB(10)="2025" give "Отчёт_май-2025.doc".
+                Process.Start(iniB(1) & "Отчёт_" & Oth(29) & "-" & Trim(iniB(10)) & ".doc", 3)
 
             Else
                 ' WaitToComplete blocks until the sound ends; with an async play, the End that
@@ -111,6 +110,22 @@ Public Class Form1
         'конец вывод файлов на печать
         ' закрываем это приложение
         End
+    End Sub
+
+    ''' <summary>
+    ''' Fills the document made from O_R.dot: each mark {N} of the template takes Oth(N). Then ddd
+    ''' adds sections 8 and 9 and the signature at the end, and the report is saved into iniB(1) under
+    ''' the name rKprint opens.
+    ''' </summary>
+    Private Sub OKeyOR()
+        Dim i As Short
+        For i = 0 To 30
+            WordApp.Selection.Find.Execute(FindText:="{" & Trim(Str(i)) & "}", ReplaceWith:=Oth(i), Replace:=Microsoft.Office.Interop.Word.WdReplace.wdReplaceAll, Wrap:=Microsoft.Office.Interop.Word.WdFindWrap.wdFindContinue)
+        Next
+        ' ddd writes from the selection on, so it goes to the end of the document first.
+        WordApp.Selection.EndKey(Unit:=Microsoft.Office.Interop.Word.WdUnits.wdStory)
+        ddd()
+        DocWord.SaveAs(iniB(1) & "Отчёт_" & Oth(29) & "-" & Trim(iniB(10)) & ".doc")
     End Sub
 
     ''' <summary>
@@ -337,14 +352,14 @@ Public Class Form1
             ' On an exception, the document filled so far is saved under the same name that
             ' rKprint opens. Word is then closed and the same open-or-sound step runs before the
             ' process ends.
-            DocWord.SaveAs(iniB(1) & "Отчёт_" & Oth(29) & "-" & Trim(Str(iniB(10))) & ".doc")
+            DocWord.SaveAs(iniB(1) & "Отчёт_" & Oth(29) & "-" & Trim(iniB(10)) & ".doc")
             DocWord.Close()
             WordApp.Quit()
             WordApp = Nothing
 
 
             If iniB(4) = "1" Then
-                Process.Start(iniB(1) & "Отчёт_" & Oth(29) & "-" & Trim(Str(iniB(10))) & ".doc", 3)
+                Process.Start(iniB(1) & "Отчёт_" & Oth(29) & "-" & Trim(iniB(10)) & ".doc", 3)
             Else
                 My.Computer.Audio.Play(
                                  My.Application.Info.DirectoryPath + "\x.wav", AudioPlayMode.WaitToComplete)
