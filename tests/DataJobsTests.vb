@@ -459,7 +459,7 @@ Public Class DataJobsTests
                        Dim hand As New Threading.Thread(Sub()
                                                             Dim x = XOpenDisplay(IntPtr.Zero)
                                                             XTestFakeMotionEvent(x, -1, p.X, p.Y, 0) : XFlush(x) : Threading.Thread.Sleep(200)
-                                                            XTestFakeButtonEvent(x, 1, 1, 0) : XFlush(x) : Threading.Thread.Sleep(300)
+                                                            XTestFakeButtonEvent(x, 1, 1, 0) : XFlush(x) : Threading.Thread.Sleep(800)
                                                             For i = 1 To 10
                                                                 XTestFakeMotionEvent(x, -1, p.X + 6 * i, p.Y + 4 * i, 0) : XFlush(x) : Threading.Thread.Sleep(30)
                                                             Next
