@@ -252,7 +252,7 @@ Public Class TPJobsTests
         Cell(1, 3)
         Dim list = f.DataGridView1
         Assert.Equal(2, list.Rows.Count)
-        Assert.Equal({"False", "3.3.", PO, "1.1", "ТПЛ. 12345, 23456 ТКЛ. 345", "1 раз в 3 месяца", "Иванов1 И.И.", "Проверка стрелок", "2", "", "ШЧ", "0"}, Enumerable.Range(0, 12).Select(Function(c) CStr(list(c, 0).Value)))
+        Assert.Equal({"False", "3.3.", PO, "1.1", "ТПЛ. 12345, 23456 ТКЛ. 345", "1 раз в 3 месяца", "Иванов1 И.И.", "Проверка стрелок", "стр. 1", "", "ШЧ", "0"}, Enumerable.Range(0, 12).Select(Function(c) CStr(list(c, 0).Value)))
         Assert.Equal("2.1", list(3, 1).Value)
         f.dgv1(3, 1).Selected = True
         Raise(f.dgv1, "OnSelectionChanged", EventArgs.Empty)
@@ -263,7 +263,7 @@ Public Class TPJobsTests
         Cell(1, 3)
         GetType(Form2).GetField("rowCeng", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, 2S)
         f.view_ListTP_CengAll()
-        Assert.Equal({"False", "3.3.", "ЭП - №2 инструкция по Электропитанию устройств СЦБ", "1.2", "ТПЛ. 34567", "1 раз в год", "Иванов2 И.И.", "Замена ламп", "1", "", "ШЧ", "1"}, Enumerable.Range(0, 12).Select(Function(c) CStr(list(c, 2).Value)))
+        Assert.Equal({"False", "3.3.", "ЭП - №2 инструкция по Электропитанию устройств СЦБ", "1.2", "ТПЛ. 34567", "1 раз в год", "Иванов2 И.И.", "Замена ламп", "стр. 2", "", "ШЧ", "1"}, Enumerable.Range(0, 12).Select(Function(c) CStr(list(c, 2).Value)))
         ' "вариант 2" plans 2.2 for March, which nobody has; "базовый" plans 1.1, 1.2 and 2.1.
         Raise(f.ContextMenuPLAN, "OnItemClicked", New ToolStripItemClickedEventArgs(f.tsmiPL1))
         f.TSCB_KU.SelectedIndex = 1
@@ -339,36 +339,41 @@ Public Class TPJobsTests
     End Sub
 
     ' Job 7. The ТП views of the month (btnC1), the selected day (btnC2) and the selected worker
-    ' (btnC3) list the items of the schedule; their find button opens the search window.
+    ' (btnC3) list the items of the schedule; their find button opens the search window and their
+    ' print button the draft print's preview.
     <Fact>
     Public Sub TPViewsListTheMonthTheDayAndTheWorker()
         Crew() : Base()
         Item(1, 3, 1, 0) : Item(1, 3, 2, 2) : Item(2, 4, 1, 1) : Item(1, 5, 1, 3)
         Cell(1, 3)
         Dim rows As New List(Of String)
-        Dim read = Sub(g As DataGridView)
-                       rows.AddRange(g.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join("|", Enumerable.Range(0, 12).Select(Function(c) CStr(r.Cells(c).Value)))))
+        Dim view = Sub(button As Control, parts As Func(Of Form, Control()))
+                       Behind.OnDialog = Sub(d)
+                                             Dim c = parts(d)
+                                             rows.AddRange(CType(c(0), DataGridView).Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join("|", Enumerable.Range(0, 12).Select(Function(k) CStr(r.Cells(k).Value)))))
+                                             If c.Length > 2 Then
+                                                 Raise(c(2), "OnClick", EventArgs.Empty)
+                                                 rows.Add(App.Forms.D_Find.Visible.ToString())
+                                                 App.Forms.D_Find.Close()
+                                             End If
+                                             Behind.OnDialog = Sub(p) rows.Add(p.Text)
+                                             Raise(c(1), "OnClick", EventArgs.Empty)
+                                         End Sub
+                       Raise(button, "OnClick", EventArgs.Empty)
                    End Sub
-        Behind.OnDialog = Sub(d)
-                              read(CType(d, D_TPMonthV).DataGridViewM)
-                              Raise(CType(d, D_TPMonthV).BtnFind, "OnClick", EventArgs.Empty)
-                              rows.Add(App.Forms.D_Find.Visible.ToString())
-                              App.Forms.D_Find.Close()
-                          End Sub
-        Raise(f.btnC1, "OnClick", EventArgs.Empty)
-        Assert.Equal({"001|03.03.|" & PO & "|1.1|ТПЛ. 12345, 23456 ТКЛ. 345|1 раз в 3 месяца|Иванов1 И.И.|ШЧ|Проверка стрелок|2||False",
-                      "002|03.03.|" & PO & "|2.1|РКЛ. 45678|1 раз в 6 месяцев|Иванов1 И.И.|ШЧ|Осмотр кабеля|1||False",
-                      "003|04.03.|ЭП - №2 инструкция по Электропитанию устройств СЦБ|1.2|ТПЛ. 34567|1 раз в год|Иванов2 И.И.|ШЧ|Замена ламп|1||False",
-                      "004|05.03.|ТР - Текущие Работы|2.2|ОКЛ. 56789|1 раз в месяц|Иванов1 И.И.|ШЧ|Чистка контактов|0,5||False",
-                      "True"}, rows)
+        view(f.btnC1, Function(d) {CType(d, D_TPMonthV).DataGridViewM, CType(d, D_TPMonthV).btnMP, CType(d, D_TPMonthV).BtnFind})
+        Assert.Equal({"001|03.03.|" & PO & "|1.1|ТПЛ. 12345, 23456 ТКЛ. 345|1 раз в 3 месяца|Иванов1 И.И.|ШЧ|Проверка стрелок|стр. 1||False",
+                      "002|03.03.|" & PO & "|2.1|РКЛ. 45678|1 раз в 6 месяцев|Иванов1 И.И.|ШЧ|Осмотр кабеля|стр. 3||False",
+                      "003|04.03.|ЭП - №2 инструкция по Электропитанию устройств СЦБ|1.2|ТПЛ. 34567|1 раз в год|Иванов2 И.И.|ШЧ|Замена ламп|стр. 2||False",
+                      "004|05.03.|ТР - Текущие Работы|2.2|ОКЛ. 56789|1 раз в месяц|Иванов1 И.И.|ШЧ|Чистка контактов|стр. 4||False",
+                      "True", "Черновая печать техпроцесса"}, rows)
+        Dim items = Function() rows.Select(Function(r) If(r.Contains("|"), r.Split("|"c)(1) & " " & r.Split("|"c)(3), r)).ToArray()
         rows.Clear()
-        Behind.OnDialog = Sub(d) read(CType(d, D_TPDayV).DataGridViewD)
-        Raise(f.btnC2, "OnClick", EventArgs.Empty)
-        Assert.Equal({"1.1", "2.1"}, rows.Select(Function(r) r.Split("|"c)(3)))
+        view(f.btnC2, Function(d) {CType(d, D_TPDayV).DataGridViewD, CType(d, D_TPDayV).btnDP})
+        Assert.Equal({"03.03. 1.1", "03.03. 2.1", "Черновая печать техпроцесса"}, items())
         rows.Clear()
-        Behind.OnDialog = Sub(d) read(CType(d, D_TPPersonV).DataGridViewO)
-        Raise(f.btnC3, "OnClick", EventArgs.Empty)
-        Assert.Equal({"03.03.|1.1", "03.03.|2.1", "05.03.|2.2"}, rows.Select(Function(r) r.Split("|"c)(1) & "|" & r.Split("|"c)(3)))
+        view(f.btnC3, Function(d) {CType(d, D_TPPersonV).DataGridViewO, CType(d, D_TPPersonV).btnOP})
+        Assert.Equal({"03.03. 1.1", "03.03. 2.1", "05.03. 2.2", "Черновая печать техпроцесса"}, items())
         Assert.Empty(Behind.Shown)
     End Sub
 
@@ -572,10 +577,10 @@ Public Class TPJobsTests
         Cstate = 31
     End Sub
 
-    ' An item of the ТП base (row p) in slot n of worker r's day d, as the day ТП editor stores it:
-    ' the row number from 1, the item's time and the base template (31).
+    ' An item of the ТП base (row p) in slot n of worker r's day d, as the day ТП editor (D_TPMonth)
+    ' stores it: the row number from 1, the devices and the base template (31).
     Private Shared Sub Item(r As Integer, d As Integer, n As Integer, p As Integer)
-        M_TP(r, d, n, 1) = CStr(p + 1) : M_TP(r, d, n, 2) = TP(p, 6) : M_TP(r, d, n, 6) = "31"
+        M_TP(r, d, n, 1) = CStr(p + 1) : M_TP(r, d, n, 2) = "стр. " & (p + 1) : M_TP(r, d, n, 6) = "31"
     End Sub
 
     ' A crew of three for March 2025 as the staff editor keeps it (names in BD_RU(i, 1), the count in
