@@ -9,5 +9,9 @@ dotnet build Grafik.sln -nologo -v q
 grep -q 'updates\.example' /etc/hosts || echo '127.0.0.1 updates.example www.updates.example' >> /etc/hosts
 # The virtual printer (.ci/run sets it up) needs the CUPS scheduler running.
 pgrep -x cupsd >/dev/null || ! command -v cupsd >/dev/null || cupsd
+# The program starts a helper as "<its folder>\Resurse\<exe>"; Mono takes the helper's own folder
+# from that path only up to its last "/", the folder above the program's, so the helpers'
+# libraries (Module1.dll, OfficeStubs.dll) are found through MONO_PATH.
+export MONO_PATH="$PWD/tests/bin/Debug/Resurse"
 # A fresh HOME per run: Mono keeps the registry (HKCU) under it, so runs do not share settings.
 HOME="$(mktemp -d)" xvfb-run -a -s "-screen 0 1280x1024x24" dotnet test tests/Tests.vbproj --no-build --blame-hang-timeout 4m

@@ -60,6 +60,7 @@ Partial Public Class Form2
                 iniB(0) = NameFiGrT
                 iniB(1) = NameFiGrC
                 iniB(2) = TSLBrg.Text  'PRINT строка
+                iniB(5) = Trim("0") ' the TP plan's first variant, not the shift view left by mXGRprint
                 iniB(8) = txtRJ
                 iniB(9) = OaRJ
                 write_base_ini()

@@ -418,6 +418,7 @@ Partial Public Class Form2
         iniB(0) = NameFiGrT
         iniB(1) = NameFiGrC
         iniB(2) = TSLBrg.Text
+        iniB(5) = Trim("0") ' the TP plan's first variant, not the shift view left by mXGRprint
         write_base_ini()
         Process.Start(My.Application.Info.DirectoryPath & "\" & "Resurse\" & "mXTPprint.exe")
 

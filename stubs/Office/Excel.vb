@@ -2,9 +2,10 @@
 ' CreateObject("Excel.Application") makes the Application below (its ProgId), and 006 makes one with
 ' New. It keeps what the code writes: workbooks, sheets and cell values, with inserted and deleted
 ' rows and columns, readable back. SaveAs writes the workbook as plain text: an "Автор: " line, then
-' for each sheet a line "=== Лист: <name>" and its rows, cells separated by tabs (a line feed, tab or
-' backslash in a cell written as \n, \t, \\); Workbooks.Open reads such a file back. Formatting
-' (fonts, borders, colours, widths, merges, page setup) is accepted and ignored.
+' for each sheet a line "=== Лист: <name>" and its rows up to the last one used, cells separated by
+' tabs (a line feed, tab or backslash in a cell written as \n, \t, \\); Workbooks.Open reads such
+' a file back. Formatting (fonts, borders, colours, widths, merges, page setup) is accepted and
+' ignored.
 Imports System.Runtime.InteropServices
 
 Namespace Microsoft.Office.Interop.Excel
@@ -96,7 +97,7 @@ Public Class Workbook
             sw.WriteLine("Автор: " & Convert.ToString(BuiltinDocumentProperties("Author").Value))
             For Each sh In Worksheets.List
                 sw.WriteLine("=== Лист: " & sh.Name)
-                For Each r In sh.Data
+                For Each r In sh.Data.Take(sh.Data.FindLastIndex(Function(x) x.Exists(Function(v) v IsNot Nothing)) + 1)
                     sw.WriteLine(String.Join(vbTab, r.Select(Function(v) Escape(Convert.ToString(v)))))
                 Next
             Next

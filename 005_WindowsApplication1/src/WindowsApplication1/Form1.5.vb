@@ -65,19 +65,20 @@ Partial Public Class Form1
 
                                 If Val(M_TP(k, kl, i, 6)) = 31 Then str11 = Strings.Left(FD_NaU, 2) Else str11 = Strings.Left(RUTPTmp(Val(M_TP(k, kl, i, 6)), 2), 2)
 
-                                xlSheet.Cells(ktpr, 5).Font.Size = 9
-                                xlSheet.Cells(ktpr, 5).HorizontalAlignment = 2
-                                str22 = xlSheet.Cells(ktpr, 5).value
+                                xlSheet.Cells(ktpr + SHIFT, 5) = Trim(TP(j - 1, 4)) + " - " + Trim(TP(j - 1, 5)) + " - " + M_TP(k, kl, i, 2)
+                                xlSheet.Cells(ktpr + SHIFT, 5).Font.Size = 9
+                                xlSheet.Cells(ktpr + SHIFT, 5).HorizontalAlignment = 2
+                                str22 = xlSheet.Cells(ktpr + SHIFT, 5).value
 
                                 bbb = InStr(str22, Trim(TP(j - 1, 4)) + " - " + Trim(TP(j - 1, 5)) + " - ", CompareMethod.Binary)
                                 r = InStr(str22, M_TP(k, kl, i, 2), CompareMethod.Binary)
 
-                                xlSheet.Range("E" & ktpr).Characters(bbb, Len(Trim(TP(j - 1, 4)) + " - " + Trim(TP(j - 1, 5)) + " - ")).Font.color = RGB(75, 75, 75)
+                                xlSheet.Range("E" & ktpr + SHIFT).Characters(bbb, Len(Trim(TP(j - 1, 4)) + " - " + Trim(TP(j - 1, 5)) + " - ")).Font.color = RGB(75, 75, 75)
                                 ' Highlighting applies only when the match starts after the first
                                 ' character.
-                                If r > 1 Then xlSheet.Range("E" & ktpr).Characters(r, Len(M_TP(rk, kl, i, 2))).Font.Bold = True
-                                If r > 1 Then xlSheet.Range("E" & ktpr).Characters(r, Len(M_TP(rk, kl, i, 2))).Font.Italic = True
-                                If r > 1 Then xlSheet.Range("E" & ktpr).Characters(r, Len(M_TP(rk, kl, i, 2))).Font.size = 10
+                                If r > 1 Then xlSheet.Range("E" & ktpr + SHIFT).Characters(r, Len(M_TP(k, kl, i, 2))).Font.Bold = True
+                                If r > 1 Then xlSheet.Range("E" & ktpr + SHIFT).Characters(r, Len(M_TP(k, kl, i, 2))).Font.Italic = True
+                                If r > 1 Then xlSheet.Range("E" & ktpr + SHIFT).Characters(r, Len(M_TP(k, kl, i, 2))).Font.size = 10
                                 xlSheet.Cells(ktpr + SHIFT, 6) = Trim(strr)
                                 For sw = 1 To 8
                                     xlSheet.Cells(ktpr + SHIFT, sw).Borders(3).ThemeColor = 7
