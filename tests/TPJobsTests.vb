@@ -392,6 +392,14 @@ Public Class TPJobsTests
         Assert.Equal({"1.3", "2.4"}, pink())
         Assert.Equal("Иванов1 - 3-го, Иванов2 - 4-го, ", fFind)
         Assert.Equal(Color.LightPink, f.DataGridView1.Rows(0).DefaultCellStyle.BackColor)
+        ' The work-type box narrows the item search: 1.1 is of type ПО, not ЭП.
+        f.CBin.SelectedIndex = 2
+        Raise(f.btnT4, "OnMouseClick", Click())
+        Assert.Empty(pink())
+        f.CBin.SelectedIndex = 1
+        Raise(f.btnT4, "OnMouseClick", Click())
+        Assert.Equal({"1.3", "2.4"}, pink())
+        f.CBin.SelectedIndex = 0
         f.findText.Text = "11"
         Raise(f.btnT4, "OnMouseClick", Click())
         Assert.Equal({"ERROR!: неправильно введен номер пункта техпроцесса"}, Behind.Shown)
@@ -457,8 +465,8 @@ Public Class TPJobsTests
     End Sub
 
     ' Job 10. The template editor (btnTempTP → D_TPTemp) ticks the items a template keeps for the
-    ' year and rewrites an item's ТД text from the numbers of its sections; OK writes both to
-    ' TYTPData.tdbx, and the day list shows the new ТД text.
+    ' year (and the years after it) and rewrites an item's ТД text from the numbers of its sections;
+    ' OK writes both to TYTPData.tdbx, and the day list shows the new ТД text.
     <Fact>
     Public Sub TemplateEditorSavesTheTicksAndTheTDText()
         Crew() : Base()
@@ -472,6 +480,8 @@ Public Class TPJobsTests
                               Raise(g, "OnCellMouseClick", New DataGridViewCellMouseEventArgs(7, 3, 2, 2, Click()))
                               g(7, 3).Value = False
                               seen.Add(t.Label2.Text)
+                              ' The year's ticks repeated for the years after it.
+                              Raise(t.BtnP, "OnClick", EventArgs.Empty)
                               ' The ТД of 1.1 (row 1) cut to its second ТПЛ number.
                               Raise(g, "OnCellMouseClick", New DataGridViewCellMouseEventArgs(3, 1, 2, 2, Click()))
                               Raise(t.Button2, "OnClick", EventArgs.Empty)
@@ -488,12 +498,12 @@ Public Class TPJobsTests
                       "Из  4 пунктов техпроцесса отмечено  3",
                       "12345,23456 345 1.1 - Проверка стрелок",
                       "ТПЛ. 23456 True False"}, seen)
-        Dim saved = Function() {CStr(yTPTmp(31, 6, 0)), CStr(yTPTmp(31, 6, 1)), tpTXT_(0, 0), tpTXT_(1, 0) & ""}
-        Assert.Equal({"0", "1", "ТПЛ. 23456", ""}, saved())
+        Dim saved = Function() {CStr(yTPTmp(31, 6, 0)), CStr(yTPTmp(31, 6, 1)), CStr(yTPTmp(31, 10, 1)), CStr(yTPTmp(31, 5, 1)), tpTXT_(0, 0), tpTXT_(1, 0) & ""}
+        Assert.Equal({"0", "1", "1", "0", "ТПЛ. 23456", ""}, saved())
         Array.Clear(yTPTmp, 0, yTPTmp.Length)
         Array.Clear(tpTXT_, 0, tpTXT_.Length)
         Open_My_TPT()
-        Assert.Equal({"0", "1", "ТПЛ. 23456", ""}, saved())
+        Assert.Equal({"0", "1", "1", "0", "ТПЛ. 23456", ""}, saved())
         Cell(1, 3)
         Assert.Equal("ТПЛ. 23456", f.DataGridView1(4, 0).Value)
         Assert.Empty(Behind.Shown)
