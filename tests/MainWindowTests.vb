@@ -30,7 +30,7 @@ Public Class MainWindowTests
             End If
         Next
         ' The shipped template list holds one template; the worker panel shows the placeholder photo.
-        Assert.Equal("основной", f.TSCB_KU.SelectedItem)
+        Assert.Equal("базовый", f.TSCB_KU.SelectedItem)
         Assert.Equal(31, Cstate)
         Assert.NotNull(f.PictureBox_1.Image)
     End Sub
@@ -46,6 +46,6 @@ Public Class MainWindowTests
         Assert.Equal("0", PRO_Reg_A("23-edit/view"))
         Assert.Equal("0", PRO_Reg_A("26-при печати (OFFICE)"))
         Assert.Equal(before, Behind.Shown.Count)
-        Assert.Equal("основной", f.TSCB_KU.SelectedItem)
+        Assert.Equal("базовый", f.TSCB_KU.SelectedItem)
     End Sub
 End Class
