@@ -41,7 +41,8 @@ Public Class HelpersTests
         f.DGV1_View()
     End Sub
 
-    ' Job 1, "График (упрощенный) -> Word" and, with the hours rows, "График табель -> Word".
+    ' Job 1, "График (упрощенный) -> Word" and, with the hours rows, "График табель -> Word", also
+    ' before the summing setting (gtP) was ever saved.
     <Fact>
     Public Sub ScheduleToWord()
         Dim t = Print(0, "mGRprint5.exe")
@@ -54,7 +55,7 @@ Public Class HelpersTests
         Dim p = Row(t, "2", "Петров П.П.")
         Assert.Equal({" 20", "-8", " 12"}, {Below(t, p)(6), Below(t, p)(7), p(35)})
 
-        gtP = "0"
+        gtP = ""
         t = Print(10, "mGRprint5.exe")
         r = Row(t, "1", "Иванов И.И.")
         ' Below the two lines the day's hours and their sum, which starts again each Monday.
@@ -127,7 +128,7 @@ Public Class HelpersTests
     ' the renderer: variant 1 start above end, variant 3 "start-end" in one cell.
     <Fact>
     Public Sub WorkingTimeToExcel()
-        gtP = "0" : T_G_P = "0"
+        gtP = "" : T_G_P = "0"
         Dim v1, v3 As String()()
         Using wm = Process.Start(New ProcessStartInfo("matchbox-window-manager", "-use_titlebar no") With {.UseShellExecute = False})
             Try

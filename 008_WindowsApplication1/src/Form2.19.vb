@@ -145,8 +145,8 @@ Partial Public Class Form2
                 iniB(1) = NameFiGrC 'print GR
                 iniB(2) = TSLBrg.Text  'PRINT строка
                 iniB(6) = Trim("1")  ' 1 - U4Eb
-                ' Slot 9 mirrors gtP: "1" only when gtP is exactly 1, otherwise "0".
-                If gtP = 1 Then
+                ' Slot 9 mirrors gtP: "1" only when gtP is "1", otherwise "0", also while it is empty.
+                If gtP = "1" Then
                     iniB(9) = Trim("1")
                 Else
                     iniB(9) = Trim("0")
@@ -167,7 +167,7 @@ Partial Public Class Form2
                 iniB(6) = Trim("1")
                 iniB(7) = SHx
                 iniB(8) = Debil24
-                If gtP = 1 Then
+                If gtP = "1" Then
                     iniB(9) = Trim("1")
                 Else
                     iniB(9) = Trim("0")

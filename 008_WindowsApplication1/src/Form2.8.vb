@@ -532,7 +532,7 @@ Partial Public Class Form2
         iniB(2) = TSLBrg.Text
         iniB(6) = Trim("1")
         ' iniB(9) passes gtP as "1" or "0".
-        If gtP = 1 Then
+        If gtP = "1" Then
             iniB(9) = Trim("1")
         Else
             iniB(9) = Trim("0")
