@@ -129,6 +129,60 @@ Partial Public Class Form2
         cbtnDOClick()
     End Sub
 
+    ''' <summary>
+    ''' The redo list, as cbtnRe2 opens the undo list: the steps from the next one (cl + 1) down to
+    ''' the last one recorded (clDo). Clicking a step redoes it and every step above it.
+    ''' </summary>
+    Private Sub cbtnDO2_MouseClick(sender As Object, e As MouseEventArgs) Handles cbtnDO2.MouseClick, cbtnDO2d.MouseClick
+        If Panel1.Visible = True Then
+            PanelDo.Left = cbtnDO2.Location.X
+            PanelDo.Top = Me.cbtnDO2.Top + Me.cbtnDO2.Height + 1
+        Else
+            PanelDo.Left = Me.cbtnDO2d.Location.X
+            PanelDo.Top = Me.PanelBDostup.Top + Me.cbtnDO2d.Top + Me.cbtnDO2d.Height + 6
+        End If
+
+        If PanelDo.Visible = True Then
+            PanelDo.Visible = False
+        Else
+            ListBoxDo.Items.Clear()
+            For i As Integer = cl + 1 To clDo
+                ListBoxDo.Items.Add("вернуть " & clipStr(i))
+            Next
+            PanelDo.Visible = True
+            ListBoxDo.Focus()
+            ListBoxDo.ClearSelected()
+        End If
+        Labeldo.Text = "Вернуть  действий"
+        If ListBoxDo.Items.Count = 0 Then Return
+        Dim w As Integer = ListBoxDo.Items.Cast(Of String)().Max(Function(t) TextRenderer.MeasureText(t, ListBoxDo.Font).Width)
+        PanelDo.Size = New Size(w + 8, ListBoxDo.ItemHeight * (ListBoxDo.Items.Count + 1) + Labeldo.Height + 5)
+    End Sub
+
+    Private Sub ListBoxDo_MouseLeave(sender As Object, e As EventArgs) Handles ListBoxDo.MouseLeave
+        PanelDo.Visible = False
+    End Sub
+
+    Private Sub ListBoxDo_MouseMove(sender As Object, e As MouseEventArgs) Handles ListBoxDo.MouseMove
+        Dim i, zi As Int16
+        ListBoxDo.ClearSelected()
+        zi = ListBoxDo.IndexFromPoint(e.Location)
+        For i = 0 To zi
+            ListBoxDo.SetSelected(i, True)
+        Next
+        Labeldo.Text = "Вернуть " & Str(i) & " действий"
+    End Sub
+
+    Private Sub ListBoxDo_MouseClick(sender As Object, e As MouseEventArgs) Handles ListBoxDo.MouseClick
+        Dim c As Short = Me.ListBoxDo.SelectedIndex
+        PanelDo.Visible = False
+        Dim i As Int16
+        ' One redo step per list item down to the clicked one; each step redraws and recounts.
+        For i = 0 To c
+            cbtnDOClick()
+        Next
+    End Sub
+
 
     ''' <summary>
     ''' Undoes z+1 steps at once: z+1 list items are removed, and cl drops by z before the usual

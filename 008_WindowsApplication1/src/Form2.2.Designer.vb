@@ -110,6 +110,7 @@ Partial Class Form2
         Me.PanelCald.SuspendLayout()
         Me.ContextMenuPLAN.SuspendLayout()
         Me.PanelRe.SuspendLayout()
+        Me.PanelDo.SuspendLayout()
         Me.ContextMenuSMENA.SuspendLayout()
         Me.ContextMenuSetPrint.SuspendLayout()
         Me.TrBarPanel.SuspendLayout()

@@ -47,6 +47,9 @@ Partial Class Form2
     Friend WithEvents PanelRe As System.Windows.Forms.Panel
     Friend WithEvents ListBoxRe As System.Windows.Forms.ListBox
     Friend WithEvents Labelre As System.Windows.Forms.Label
+    Friend WithEvents PanelDo As System.Windows.Forms.Panel
+    Friend WithEvents ListBoxDo As System.Windows.Forms.ListBox
+    Friend WithEvents Labeldo As System.Windows.Forms.Label
     Friend WithEvents ContextMenuSMENA As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents tsmiNameMenu As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents tcmiSmE As System.Windows.Forms.ToolStripMenuItem

@@ -775,7 +775,7 @@ Partial Class Form2
         Me.cbtnDO2.TextImageRelation = System.Windows.Forms.TextImageRelation.TextAboveImage
         Me.ToolTip1.SetToolTip(Me.cbtnDO2, "Вернуть - Сделать выбор")
         Me.cbtnDO2.UseVisualStyleBackColor = True
-        Me.cbtnDO2.Visible = False
+        Me.cbtnDO2.Visible = True
         '
         'cbtnRe
         '

@@ -256,7 +256,7 @@ Partial Class Form2
         Me.cbtnDO2d.TextImageRelation = System.Windows.Forms.TextImageRelation.TextAboveImage
         Me.ToolTip1.SetToolTip(Me.cbtnDO2d, "Вернуть - Сделать выбор")
         Me.cbtnDO2d.UseVisualStyleBackColor = True
-        Me.cbtnDO2d.Visible = False
+        Me.cbtnDO2d.Visible = True
         '
         'cbtnRed
         '

@@ -877,6 +877,44 @@ Partial Class Form2
         Me.ListBoxRe.Size = New System.Drawing.Size(195, 26)
         Me.ListBoxRe.TabIndex = 58
         '
+        'PanelDo
+        '
+        Me.PanelDo.BackColor = System.Drawing.Color.LightGray
+        Me.PanelDo.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PanelDo.Controls.Add(Me.Labeldo)
+        Me.PanelDo.Controls.Add(Me.ListBoxDo)
+        Me.PanelDo.Location = New System.Drawing.Point(78, 339)
+        Me.PanelDo.Name = "PanelDo"
+        Me.PanelDo.Size = New System.Drawing.Size(196, 50)
+        Me.PanelDo.TabIndex = 171
+        Me.PanelDo.Visible = False
+        '
+        'Labeldo
+        '
+        Me.Labeldo.Anchor = CType(((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Labeldo.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.Labeldo.Location = New System.Drawing.Point(0, 27)
+        Me.Labeldo.Name = "Labeldo"
+        Me.Labeldo.Size = New System.Drawing.Size(195, 19)
+        Me.Labeldo.TabIndex = 1
+        Me.Labeldo.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'ListBoxDo
+        '
+        Me.ListBoxDo.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.ListBoxDo.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.ListBoxDo.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.ListBoxDo.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
+        Me.ListBoxDo.ForeColor = System.Drawing.Color.DimGray
+        Me.ListBoxDo.FormattingEnabled = True
+        Me.ListBoxDo.Location = New System.Drawing.Point(0, 0)
+        Me.ListBoxDo.Name = "ListBoxDo"
+        Me.ListBoxDo.SelectionMode = System.Windows.Forms.SelectionMode.MultiExtended
+        Me.ListBoxDo.Size = New System.Drawing.Size(195, 26)
+        Me.ListBoxDo.TabIndex = 58
+        '
         'ContextMenuSMENA
         '
         Me.ContextMenuSMENA.BackColor = System.Drawing.Color.WhiteSmoke
