@@ -158,6 +158,8 @@ Partial Public Class Form2
                     ' pattern.
                     dni = Int(BD_RU(i1, 56))
                     Sd = SKLZ(intYear - 2019, intMonth, dni)
+                    ' A code with no rotation this month leaves the row as it is.
+                    Usk1 = 0
 
                     If Sd = "4" Then : Usk1 = 1 : End If
                     If Sd = "8" Then : Usk1 = 2 : End If

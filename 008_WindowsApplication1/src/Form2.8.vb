@@ -231,11 +231,12 @@ Partial Public Class Form2
             NameTP = "MyYTPData.tdbx" '=== техпроцесс
             NULL_Grafic()
 
+            ' The grid is rebuilt by DGV1_View below, so the rows are not drawn here: the base may
+            ' hold more workers than the grid has rows.
             For i As Int16 = 1 To Int(BD_U(1, 13))
                 LRK(i) = 0 'для выборочного рабочего журнала
 
                 Rasthet(i)
-                F_Load3(i)
             Next
             Open_My_TPYear()
 
