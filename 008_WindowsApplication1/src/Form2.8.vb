@@ -287,6 +287,9 @@ Partial Public Class Form2
 
             DataGridView1.Rows.Clear()
             DataGridView2.Rows.Clear()
+            ' The Табель grid holds its rows itself (no new-row line) and a click on the grid selects
+            ' its row 0, so it is laid again for the new month.
+            TABEL_V()
             ProgressBar2.Value = pb1
             ProgressBar2.Visible = False
 
