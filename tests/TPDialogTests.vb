@@ -135,6 +135,78 @@ Public Class TPDialogTests
         Assert.Equal("", Y_TP(y, 4, 1, 1))
     End Sub
 
+    ' The plan of a year other than the main window's, exported with "в Excel": helper 002 (the
+    ' build's Resurse\mXTPYprint.exe) saves the sheet of that year, the monthly item with its year of
+    ' execution and its planned months filled red (colour index 3). Without a monthly item in the
+    ' template the sheet is saved without the month header.
+    <Fact>
+    Public Sub YearlyPlanIsExportedThrough002()
+        Dim main = Behind.OpenMainWindow()
+        Items()
+        Dim rows = Export(main, Sub(d)
+                                    d.dgvY(4, 1).Value = "2028"
+                                    d.dgvY(5 + 3, 1).Value = True
+                                    d.dgvY(5 + 9, 1).Value = True
+                                End Sub)
+        Dim item = rows.First(Function(r) r(0) = "08.02.03")
+        Assert.Equal({"ТК 202", "ШНС", "", "2028", "Проверка изоляции рельсовых цепей"}, item.Skip(1).Take(5))
+        Assert.Equal({"", "", "{3}", "", "", "", "", "", "{3}", "", "", ""}, item.Skip(6).Take(12))
+        Assert.Contains(rows, Function(r) r.Length > 17 AndAlso r(6) = MonthName(1, True) AndAlso r(17) = MonthName(12, True))
+
+        yTPTmp(Cstate, 2028 - 2019, 1) = 1
+        rows = Export(main, Sub(d) d.dgvY(5 + 3, 0).Value = True)
+        yTPTmp(Cstate, 2028 - 2019, 1) = 0
+        Assert.Equal({"08.01.01", "00.09.13"}, rows.Where(Function(r) r(0).StartsWith("0")).Select(Function(r) r(0)))
+        Assert.DoesNotContain(rows, Function(r) r.Length > 6 AndAlso r(6) = MonthName(1, True))
+    End Sub
+
+    ' The yearly plan opened from the main window, year 2028 chosen, edited by act and exported; 002
+    ' starts when its window is activated, so a window manager runs meanwhile. The sheet it saved,
+    ' its rows split at the tabs.
+    Private Shared Function Export(main As Form2, act As Action(Of D_TPYear)) As String()()
+        Dim folder = WindowsApplication1.My.MyProject.Application.Info.DirectoryPath
+        Dim built = Path.Combine(Path.GetDirectoryName(New Uri(GetType(TPDialogTests).Assembly.CodeBase).LocalPath), "..", "..", "..", "bin", "Resurse")
+        For Each p In Directory.GetFiles(built)
+            File.Copy(p, Path.Combine(folder, "Resurse", Path.GetFileName(p)), True)
+        Next
+        Dim saved = Path.Combine(folder, "графики в печать", main.TSLBrg.Text & "-" & RUTPTmp(Cstate, 2) & "-2028.xlsx")
+        File.Delete(saved)
+        Behind.OnDialog = Sub(f)
+                              Dim d = CType(f, D_TPYear)
+                              d.CboxY.SelectedIndex = 2028 - 2019
+                              act(d)
+                              d.BtnE.PerformClick()
+                          End Sub
+        Using wm = Process.Start(New ProcessStartInfo("matchbox-window-manager", "-use_titlebar no") With {.UseShellExecute = False})
+            Try
+                main.ГодовойТехпроцессToolStripMenuItem.PerformClick()
+                Dim until = Date.Now.AddMinutes(2)
+                Do
+                    Dim helper = Process.GetProcesses().FirstOrDefault(Function(p) CommandLine(p).Contains("mXTPYprint.exe"))
+                    If helper IsNot Nothing Then
+                        If Not helper.WaitForExit(120000) Then helper.Kill()
+                        Exit Do
+                    End If
+                    If File.Exists(saved) Then Exit Do
+                    Threading.Thread.Sleep(100)
+                Loop While Date.Now < until
+            Finally
+                wm.Kill()
+            End Try
+        End Using
+        Dim rows = File.ReadAllLines(saved).Select(Function(l) l.Split(CChar(vbTab))).ToArray()
+        File.Delete(saved)
+        Return rows
+    End Function
+
+    Private Shared Function CommandLine(p As Process) As String
+        Try
+            Return File.ReadAllText("/proc/" & p.Id & "/cmdline")
+        Catch ex As Exception
+            Return ""
+        End Try
+    End Function
+
     <Fact>
     Public Sub InfoShowsTheItemOfTheClickedRow()
         Dim main = Behind.OpenMainWindow()

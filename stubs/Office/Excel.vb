@@ -5,7 +5,8 @@
 ' for each sheet a line "=== Лист: <name>" and its rows up to the last one used, cells separated by
 ' tabs (a line feed, tab or backslash in a cell written as \n, \t, \\); Workbooks.Open reads such
 ' a file back. Formatting (fonts, borders, colours, widths, merges, page setup) is accepted and
-' ignored.
+' ignored, except a cell's fill colour index (Interior.ColorIndex, with which 002 marks the planned
+' months), kept with its row and written before the cell's text in braces, e.g. "{3}".
 Imports System.Runtime.InteropServices
 
 Namespace Microsoft.Office.Interop.Excel
@@ -98,7 +99,7 @@ Public Class Workbook
             For Each sh In Worksheets.List
                 sw.WriteLine("=== Лист: " & sh.Name)
                 For Each r In sh.Data.Take(sh.Data.FindLastIndex(Function(x) x.Exists(Function(v) v IsNot Nothing)) + 1)
-                    sw.WriteLine(String.Join(vbTab, r.Select(Function(v) Escape(Convert.ToString(v)))))
+                    sw.WriteLine(String.Join(vbTab, r.Select(Function(v, c) If(sh.Fills.ContainsKey(r) AndAlso sh.Fills(r).ContainsKey(c + 1), "{" & Convert.ToString(sh.Fills(r)(c + 1)) & "}", "") & Escape(Convert.ToString(v)))))
                 Next
             Next
         End Using
@@ -190,6 +191,8 @@ End Class
 Public Class Worksheet
     Friend Const MaxRow As Integer = 1048576, MaxCol As Integer = 16384
     Friend ReadOnly Data As New List(Of List(Of Object))
+    ' Fill colour indexes by row (its list, so that they move with inserted and deleted rows) and column.
+    Friend ReadOnly Fills As New Dictionary(Of List(Of Object), Dictionary(Of Integer, Object))
     Public Property Name As String
     Public ReadOnly Property PageSetup As New PageSetup
 
@@ -370,7 +373,21 @@ Public Class Range
     End Property
 
     Public ReadOnly Property Font As New Font
-    Public ReadOnly Property Interior As New Interior
+    Public ReadOnly Property Interior As Interior
+        Get
+            Return New Interior(Me)
+        End Get
+    End Property
+
+    Friend Sub SetFill(v As Object)
+        For r = R1 To R2
+            For c = C1 To C2
+                sheet.SetValue(r, c, sheet.GetValue(r, c))
+                If Not sheet.Fills.ContainsKey(sheet.Data(r - 1)) Then sheet.Fills(sheet.Data(r - 1)) = New Dictionary(Of Integer, Object)
+                sheet.Fills(sheet.Data(r - 1))(c) = v
+            Next
+        Next
+    End Sub
     Public Property HorizontalAlignment As Object
     Public Property VerticalAlignment As Object
     Public Property WrapText As Object
@@ -393,8 +410,18 @@ Public Class Font
 End Class
 
 Public Class Interior
+    Private ReadOnly cells As Range
     Public Property Color As Object
-    Public Property ColorIndex As Object
+
+    Friend Sub New(r As Range)
+        cells = r
+    End Sub
+
+    Public WriteOnly Property ColorIndex As Object
+        Set(v As Object)
+            cells.SetFill(v)
+        End Set
+    End Property
 End Class
 
 Public Class Border
