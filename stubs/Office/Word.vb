@@ -5,7 +5,8 @@
 ' vertical merge keeps the column numbers of the rows it covers. SaveAs writes the document as plain
 ' text: each paragraph on a line, each table after a line "=== Таблица", one line per row with its
 ' cells separated by tabs (a covered cell empty; a line feed, tab or backslash in a cell written as
-' \n, \t, \\). Formatting (fonts, borders, shading, widths, page setup) is accepted and ignored.
+' \n, \t, \\). Find replaces text in the paragraphs. Formatting (fonts, borders, shading, widths,
+' page setup) is accepted and ignored.
 Namespace Global.Microsoft.Office.Interop.Word
 
     Public Class Application
@@ -118,6 +119,13 @@ Namespace Global.Microsoft.Office.Interop.Word
         Public Sub EndOf(Optional Unit As Object = Nothing, Optional Extend As Object = Nothing)
         End Sub
 
+        ' To the end of the document, out of any table.
+        Public Sub EndKey(Optional Unit As Object = Nothing, Optional Extend As Object = Nothing)
+            InCell = Nothing
+        End Sub
+
+        Public ReadOnly Property Find As New Find(Me)
+
         ' Down from a cell leaves its table, as from the table's last row.
         Public Sub MoveDown(Optional Unit As Object = Nothing, Optional Count As Object = Nothing, Optional Extend As Object = Nothing)
             InCell = Nothing
@@ -142,6 +150,26 @@ Namespace Global.Microsoft.Office.Interop.Word
                 t.Grid.Insert(rowsTo, row)
             Next
         End Sub
+    End Class
+
+    ''' <summary>Find, and replace all, over the paragraphs of the active document.</summary>
+    Public Class Find
+        Private ReadOnly sel As Selection
+
+        Friend Sub New(s As Selection)
+            sel = s
+        End Sub
+
+        Public Function Execute(Optional FindText As Object = Nothing, Optional Wrap As Object = Nothing, Optional ReplaceWith As Object = Nothing, Optional Replace As Object = Nothing) As Boolean
+            Dim found = False
+            For Each p In sel.Application.ActiveDocument.Content.OfType(Of Text.StringBuilder)()
+                If p.ToString().Contains(CStr(FindText)) Then
+                    found = True
+                    If Equals(Replace, WdReplace.wdReplaceAll) Then p.Replace(CStr(FindText), CStr(ReplaceWith))
+                End If
+            Next
+            Return found
+        End Function
     End Class
 
     Public Class Tables
@@ -339,6 +367,19 @@ Namespace Global.Microsoft.Office.Interop.Word
         Public Property LineWidth As WdLineWidth
         Public Property Color As WdColor
     End Class
+
+    Public Enum WdReplace
+        wdReplaceNone = 0
+        wdReplaceAll = 2
+    End Enum
+
+    Public Enum WdFindWrap
+        wdFindContinue = 1
+    End Enum
+
+    Public Enum WdUnits
+        wdStory = 6
+    End Enum
 
     Public Enum WdBorderType
         wdBorderTop = -1
