@@ -80,6 +80,7 @@ Public Class TPDialogTests
         Write_MyGRAFIC2()
         M_TP(1, 5, 2, 1) = ""
         Open_MyGRAFIC2()
+        File.Delete(NameFiGr)
         Assert.Equal("2", M_TP(1, 5, 2, 1))
         Assert.Equal("РЦ 1П-3П", M_TP(1, 5, 2, 2))
     End Sub
