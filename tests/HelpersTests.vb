@@ -123,6 +123,28 @@ Public Class HelpersTests
         Assert.Equal("Петров П.П.", Row(Read(Path.Combine(Out, books(1))), "3/ 4." & MonthName(3, True), "")(5))
     End Sub
 
+    ' "Техпроцесс на месяц -> Word" (mTPprint5, 001 started under that name): below the title a
+    ' table, a row a day TP item with its station, point, work and worker.
+    <Fact>
+    Public Sub MonthPlanToWord()
+        Dim t = Print(3, "mTPprint5.exe")
+        Assert.Contains(t, Function(l) l(0) = "План-график техпроцесса на март 2026 года")
+        Assert.Equal({"Ст. А", "1.1", "1 раз в месяц - Проверка стрелок - стр. 1-5", "Иванов И.И."}, Row(t, "2." & MonthName(3, True), "").Skip(2).Take(4))
+        Assert.Equal({"Ст. Б", "1.2", "1 раз в год - Замена ламп - лампы", "Петров П.П."}, Row(t, "3/ 4." & MonthName(3, True), "").Skip(2).Take(4))
+    End Sub
+
+    ' "Персональный ШУ-ВР (Ф-Ш-3) -> Word" (mRJprint) for the worker marked in the grid: his
+    ' journal alone, its night item dated from the evening before.
+    <Fact>
+    Public Sub PersonalPlansToWord()
+        OaRJ = "0" : Behind.Answer = DialogResult.Yes
+        Raise(f.dgv1, "OnCellMouseDown", New DataGridViewCellMouseEventArgs(0, 1, 5, 5, Click()))
+        Dim t = Print(7, "mRJprint.exe")
+        Assert.Equal({"Околоток:   - Петров П.П.", "=== Таблица"}, t.Select(Function(l) l(0)).Where(Function(l) l.StartsWith("Околоток") Or l.StartsWith("===")))
+        Assert.Equal({"Ст. Б", "1.2", "1 раз в год - Замена ламп - лампы", "Петров П.П."}, Row(t, "3/ 4." & MonthName(3, True), "").Skip(2).Take(4))
+        Assert.DoesNotContain(t, Function(l) l.Contains("Иванов И.И."))
+    End Sub
+
     ' Job 6, "График рабочего времени -> Excel" (007), which starts when its window is activated,
     ' so a window manager runs meanwhile. The shift display chosen in the settings (iniB(5)) picks
     ' the renderer: variant 1 start above end, variant 3 "start-end" in one cell.

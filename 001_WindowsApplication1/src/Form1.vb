@@ -53,7 +53,7 @@ Public Class Form1
             '
             NotifyIcon1.Text = "идет процесс...3"
             '
-            OKey()
+            OKeyW()
             save_file()
             '
             DocWord.Saved = True
@@ -76,9 +76,13 @@ Public Class Form1
             End
         End Try
         Try
-            ' Only these iniB(3) values open the saved document. Every other value just plays
-            ' x.wav.
-            If iniB(3) = "1" Or iniB(3) = "5" Or iniB(3) = "6" Or iniB(3) = "7" Or iniB(3) = "11" Or iniB(3) = "13" Or iniB(3) = "14" Or iniB(3) = "15" Then
+            ' Only these iniB(3) values open the saved document (those of the TP plan and of the
+            ' journals when started as their exes). Every other value just plays x.wav.
+            If sName = "техпроцесс " Then
+                If iniB(3) = "2" Or iniB(3) = "5" Or iniB(3) = "8" Or iniB(3) = "9" Or iniB(3) = "11" Or iniB(3) = "12" Or iniB(3) = "13" Or iniB(3) = "15" Then Process.Start(fna & ".doc", 3) Else My.Computer.Audio.Play(My.Application.Info.DirectoryPath & "\" & "x.wav", AudioPlayMode.WaitToComplete)
+            ElseIf sName = "ШУ-ВР " Then
+                If iniB(3) = "3" Or iniB(3) = "6" Or iniB(3) = "8" Or iniB(3) = "10" Or iniB(3) = "11" Or iniB(3) = "12" Or iniB(3) = "14" Or iniB(3) = "15" Then Process.Start(fna & ".doc", 3) Else My.Computer.Audio.Play(My.Application.Info.DirectoryPath & "\" & "x.wav", AudioPlayMode.WaitToComplete)
+            ElseIf iniB(3) = "1" Or iniB(3) = "5" Or iniB(3) = "6" Or iniB(3) = "7" Or iniB(3) = "11" Or iniB(3) = "13" Or iniB(3) = "14" Or iniB(3) = "15" Then
                 ' fna is set by save_file, and it includes the time suffix if the first save
                 ' failed.
                 Process.Start(fna & ".doc", 3)
@@ -459,16 +463,16 @@ Public Class Form1
 
     End Sub
     ''' <summary>
-    ''' The file name is iniB(1) + "упрощенный " + year_monthname_BD_U(1, 12), plus ".doc".
+    ''' The file name is iniB(1) + sName ("упрощенный ", "техпроцесс ", "ШУ-ВР ") + year_monthname_BD_U(1, 12), plus ".doc".
     ''' </summary>
     Private Sub save_file()
         Try
-            fna = iniB(1) & "упрощенный " & strYear & "_" & MonthName(Val(strMonth)) & "_" & BD_U(1, 12)
+            fna = iniB(1) & sName & strYear & "_" & MonthName(Val(strMonth)) & "_" & BD_U(1, 12)
             DocWord.SaveAs(fna & ".doc")
         Catch ex As Exception
             ' If the first SaveAs throws, for example because that file is open, the save is
             ' retried with an HHmmss suffix. A second failure goes to grprint's handler.
-            fna = iniB(1) & "упрощенный " & strYear & "_" & MonthName(Val(strMonth)) & "_" & BD_U(1, 12) & " " & Format(Now, "HHmmss")
+            fna = iniB(1) & sName & strYear & "_" & MonthName(Val(strMonth)) & "_" & BD_U(1, 12) & " " & Format(Now, "HHmmss")
             DocWord.SaveAs(fna & ".doc")
         End Try
     End Sub
