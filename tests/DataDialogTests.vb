@@ -101,6 +101,52 @@ Public Class DataDialogTests
     End Sub
 
     <Fact>
+    Public Sub TheReportIsWrittenForHelper004AndMadeThroughWord()
+        Behind.Watch()
+        Behind.OpenMainWindow()
+        Dim dir = WindowsApplication1.My.MyProject.Application.Info.DirectoryPath
+        ' The helpers as the build lays them down in bin/Resurse.
+        Dim built = IO.Path.Combine(IO.Path.GetDirectoryName(New Uri(GetType(DataDialogTests).Assembly.CodeBase).LocalPath), "..", "..", "..", "bin", "Resurse")
+        For Each p In IO.Directory.GetFiles(built)
+            IO.File.Copy(p, IO.Path.Combine(dir, "Resurse", IO.Path.GetFileName(p)), True)
+        Next
+        Dim doc = IO.Path.Combine(dir, "графики в печать", "Отчёт_" & MonthName(intMonth) & "-" & Trim(strYear) & ".doc")
+        IO.File.Delete(doc)
+        FO = "0"
+        Behind.OnDialog = Sub(f)
+                              Dim d = CType(f, D_Ot)
+                              d.TBoxUch.Text = "Участок №3 Пробный"
+                              d.dgvOt.Item(1, 0).Value = "все пункты выполнены"
+                              d.dgvOt.Item(1, 6).Value = "замечаний нет"
+                              d.dgv8.Rows.Add("", "", "", "")
+                              d.dgv8.Rows.Add("Иванов И.И.", "05.01", "06.01", "03.02")
+                              d.dgv9.Rows.Add("Петров П.П.", "12.01", "12.01", "10.02")
+                              d.OK_Button.PerformClick()
+                          End Sub
+        Forms.D_Ot.ShowDialog()
+        ' GOT.tgr in the layout 004 reads: 31 lines of Oth, then OthTU row by row, 11 a row; the
+        ' empty table row is not counted.
+        Dim got = IO.File.ReadAllLines(IO.Path.Combine(dir, "Resurse", "GOT.tgr"), System.Text.Encoding.GetEncoding(1251))
+        Assert.Equal(31 + 31 * 11, got.Length)
+        Assert.Equal("все пункты выполнены", got(2))
+        Assert.Equal({"1", "1"}, {got(31), got(32)})
+        Assert.Equal({"Иванов И.И.", "03.02", "Петров П.П.", "10.02"}, {got(42), got(45), got(46), got(49)})
+        For i = 1 To 600
+            If IO.File.Exists(doc) Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Threading.Thread.Sleep(500)
+        Dim made = IO.File.ReadAllText(doc)
+        Assert.Contains("о работе за " & MonthName(intMonth) & " " & Trim(strYear) & vbLf & "Участок №3 Пробный" & vbLf, made)
+        Assert.Contains("1. Выполнение графика технологического процесса: все пункты выполнены" & vbLf, made)
+        Assert.Contains("7. Прочее: замечаний нет" & vbLf, made)
+        Assert.Contains("8. Техническая учеба в техническом кабинете: " & vbLf & "=== Таблица" & vbLf & "ФИО" & vbTab, made)
+        Assert.Contains(vbLf & "Иванов И.И." & vbTab & "05.01" & vbTab & "06.01" & vbTab & "03.02" & vbLf, made)
+        Assert.Contains(vbLf & "Петров П.П." & vbTab & "12.01" & vbTab & "12.01" & vbTab & "10.02" & vbLf, made)
+        Assert.Contains(BD_RU(1, 10) & " ___________ " & BD_RU(1, 1), made)
+    End Sub
+
+    <Fact>
     Public Sub TheInstructionListCountsTheItemsReferringToEach()
         Behind.Watch()
         Dim keep(2, 32) As String
