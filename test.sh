@@ -13,5 +13,27 @@ pgrep -x cupsd >/dev/null || ! command -v cupsd >/dev/null || cupsd
 # from that path only up to its last "/", the folder above the program's, so the helpers'
 # libraries (Module1.dll, OfficeStubs.dll) are found through MONO_PATH.
 export MONO_PATH="$PWD/tests/bin/Debug/Resurse"
-# A fresh HOME per run: Mono keeps the registry (HKCU) under it, so runs do not share settings.
-HOME="$(mktemp -d)" xvfb-run -a -s "-screen 0 1280x1024x24" dotnet test tests/Tests.vbproj --no-build --blame-hang-timeout 4m
+# Each test class runs in a test host of its own (Mono's WinForms and GDI+ state grows with every
+# window a host opens), with a fresh HOME: Mono keeps the registry (HKCU) under it. Now and then
+# Mono itself aborts a host in native code (SIGABRT, "double free or corruption", seen in various
+# classes); a class whose host aborted is run once more. A failed test is never run again.
+run_class() {
+  HOME="$(mktemp -d)" xvfb-run -a -s "-screen 0 1280x1024x24" dotnet test tests/Tests.vbproj --no-build \
+    --blame-hang-timeout 4m --filter "FullyQualifiedName~Tests.$1." 2>&1
+}
+failed=0; passed=0
+for class in $(sed -n 's/^Public Class \([A-Za-z]*Tests\)$/\1/p' tests/*.vb); do
+  out="$(run_class "$class")" || true
+  if echo "$out" | grep -q 'Test host process crashed'; then
+    echo "$out" | grep -E 'crashed|running when the crash|^Tests\.' | head -3
+    echo "$class: the test host aborted in Mono's native code; running the class once more"
+    out="$(run_class "$class")" || true
+  fi
+  echo "$out" | grep -v '^Программа Grafik+' | grep -v '^$' || true
+  p=$(echo "$out" | sed -n 's/.*Passed: *\([0-9]*\),.*/\1/p' | tail -1)
+  f=$(echo "$out" | sed -n 's/.*Failed: *\([0-9]*\),.*/\1/p' | tail -1)
+  if [ -z "$p" ] || echo "$out" | grep -q 'Test Run Aborted'; then echo "$class: test host aborted"; f=$((${f:-0} + 1)); fi
+  passed=$((passed + ${p:-0})); failed=$((failed + ${f:-0}))
+done
+echo "$passed passed, $failed failed"
+[ "$failed" -eq 0 ] && [ "$passed" -gt 0 ]

@@ -27,6 +27,7 @@ Public Module Behind
         Dim boxes = forms.Where(Function(b) b.GetType().Name = "MessageBoxForm").ToList()
         For Each f As Form In If(boxes.Count > 0, boxes, forms)
             If Not f.Modal OrElse Not f.Visible OrElse acting.Contains(f) Then Continue For
+            FileListDone(f)
             If f.GetType().Name = "MessageBoxForm" Then
                 Dim fi = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                 Shown.Add(f.Text & ": " & CStr(If(fi Is Nothing, "", fi.GetValue(f))))
@@ -52,6 +53,36 @@ Public Module Behind
             End If
         Next
     End Sub
+
+    ' Mono's file and folder dialogs fill their lists on a worker thread; closing one under it ends
+    ' the process. So a dialog is acted on once that thread has finished (messages pumped meanwhile).
+    Private Sub FileListDone(f As Form)
+        Dim flags = BindingFlags.NonPublic Or BindingFlags.Instance
+        Dim until = Now.AddSeconds(20)
+        For Each c In Descendants(f)
+            Dim vfsField = c.GetType().GetField("vfs", flags)
+            If vfsField Is Nothing OrElse vfsField.GetValue(c) Is Nothing Then Continue For
+            Dim vfs = vfsField.GetValue(c)
+            Dim started = Now.AddMilliseconds(300)
+            Do While Now < started
+                Application.DoEvents() : Threading.Thread.Sleep(50)
+            Loop
+            Do
+                Dim worker = CType(vfs.GetType().GetField("worker", flags).GetValue(vfs), Threading.Thread)
+                If worker Is Nothing OrElse Not worker.IsAlive OrElse Now > until Then Exit Do
+                Application.DoEvents() : Threading.Thread.Sleep(50)
+            Loop
+        Next
+    End Sub
+
+    Private Iterator Function Descendants(c As Control) As IEnumerable(Of Control)
+        For Each k As Control In c.Controls
+            Yield k
+            For Each x In Descendants(k)
+                Yield x
+            Next
+        Next
+    End Function
 
     ' The main window behind the licence check. Form2_Load calls starT, whose first step PRO ends
     ' the process here, so the Load handler is detached and its steps after PRO are run in their

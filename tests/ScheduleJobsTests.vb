@@ -126,11 +126,8 @@ Public Class ScheduleJobsTests
     End Function
 
     ' Answers the next open or save dialog as the user does: types the file name, presses the button.
-    ' Mono's file list starts a thread that walks its items for thumbnails; closing the dialog under
-    ' it ends the process, so the dialog is left to it for a moment first, as a user's reading would.
     Private Sub Pick(path As String)
         Behind.OnDialog = Sub(d As Form)
-                              Threading.Thread.Sleep(500)
                               All(d).OfType(Of ComboBox)().First(Function(c) c.GetType() = GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
                               All(d).OfType(Of Button)().First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
                           End Sub
