@@ -16,7 +16,7 @@ export MONO_PATH="$PWD/tests/bin/Debug/Resurse"
 # Each test class runs in a test host of its own (Mono's WinForms and GDI+ state grows with every
 # window a host opens), with a fresh HOME: Mono keeps the registry (HKCU) under it. Now and then
 # Mono itself aborts a host in native code (SIGABRT, "double free or corruption", seen in various
-# classes); a class whose host aborted is run once more. A failed test is never run again.
+# classes); a class whose host aborted is run again, at most twice. A failed test is never run again.
 run_class() {
   HOME="$(mktemp -d)" xvfb-run -a -s "-screen 0 1280x1024x24" dotnet test tests/Tests.vbproj --no-build \
     --blame-hang-timeout 4m --filter "FullyQualifiedName~Tests.$1." 2>&1
@@ -24,11 +24,12 @@ run_class() {
 failed=0; passed=0
 for class in $(sed -n 's/^Public Class \([A-Za-z]*Tests\)$/\1/p' tests/*.vb); do
   out="$(run_class "$class")" || true
-  if echo "$out" | grep -q 'Test host process crashed'; then
-    echo "$out" | grep -E 'crashed|running when the crash|^Tests\.' | head -3
-    echo "$class: the test host aborted in Mono's native code; running the class once more"
+  for again in 1 2; do
+    echo "$out" | grep -q 'Test host process crashed' || break
+    echo "$out" | grep -A1 'running when the crash' | tail -1
+    echo "$class: the test host aborted in Mono's native code; running the class again"
     out="$(run_class "$class")" || true
-  fi
+  done
   echo "$out" | grep -v '^Программа Grafik+' | grep -v '^$' || true
   p=$(echo "$out" | sed -n 's/.*Passed: *\([0-9]*\),.*/\1/p' | tail -1)
   f=$(echo "$out" | sed -n 's/.*Failed: *\([0-9]*\),.*/\1/p' | tail -1)
