@@ -25,15 +25,15 @@ failed=0; passed=0
 for class in $(sed -n 's/^Public Class \([A-Za-z]*Tests\)$/\1/p' tests/*.vb); do
   out="$(run_class "$class")" || true
   for again in 1 2; do
-    echo "$out" | grep -q 'Test host process crashed' || break
-    echo "$out" | grep -A1 'running when the crash' | tail -1
+    grep -q 'Test host process crashed' <<< "$out" || break
+    grep -A1 'running when the crash' <<< "$out" | tail -1 || true
     echo "$class: the test host aborted in Mono's native code; running the class again"
     out="$(run_class "$class")" || true
   done
   echo "$out" | grep -v '^Программа Grafik+' | grep -v '^$' || true
   p=$(echo "$out" | sed -n 's/.*Passed: *\([0-9]*\),.*/\1/p' | tail -1)
   f=$(echo "$out" | sed -n 's/.*Failed: *\([0-9]*\),.*/\1/p' | tail -1)
-  if [ -z "$p" ] || echo "$out" | grep -q 'Test Run Aborted'; then echo "$class: test host aborted"; f=$((${f:-0} + 1)); fi
+  if [ -z "$p" ] || grep -q 'Test Run Aborted' <<< "$out"; then echo "$class: test host aborted"; f=$((${f:-0} + 1)); fi
   passed=$((passed + ${p:-0})); failed=$((failed + ${f:-0}))
 done
 echo "$passed passed, $failed failed"
