@@ -16,7 +16,7 @@ export MONO_PATH="$PWD/tests/bin/Debug/Resurse"
 # Each test class runs in a test host of its own (Mono's WinForms and GDI+ state grows with every
 # window a host opens), with a fresh HOME: Mono keeps the registry (HKCU) under it. Now and then
 # Mono itself aborts a host in native code (SIGABRT, "double free or corruption", seen in various
-# classes); a class whose host aborted is run again, at most twice. A failed test is never run again.
+# classes); a class whose host aborted is run again, at most three times. A failed test is never run again.
 run_class() {
   HOME="$(mktemp -d)" xvfb-run -a -s "-screen 0 1280x1024x24" dotnet test tests/Tests.vbproj --no-build \
     --blame-hang-timeout 4m --filter "FullyQualifiedName~Tests.$1." 2>&1
@@ -24,7 +24,7 @@ run_class() {
 failed=0; passed=0
 for class in $(sed -n 's/^Public Class \([A-Za-z]*Tests\)$/\1/p' tests/*.vb); do
   out="$(run_class "$class")" || true
-  for again in 1 2; do
+  for again in 1 2 3; do
     grep -q 'Test host process crashed' <<< "$out" || break
     grep -A1 'running when the crash' <<< "$out" | tail -1 || true
     echo "$class: the test host aborted in Mono's native code; running the class again"
