@@ -285,4 +285,18 @@ Public Module Behind
         f.view_Plan()
         Member("NAME_WIN_G").Invoke(f, Nothing)
     End Sub
+
+    ' Raises a control's event as the user's action does, through its protected On... method.
+    Public Sub Raise(target As Object, method As String, e As EventArgs)
+        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
+    End Sub
+
+    ' The command line a process was started with ("" once it has gone).
+    Public Function CommandLine(p As Process) As String
+        Try
+            Return IO.File.ReadAllText("/proc/" & p.Id & "/cmdline")
+        Catch ex As Exception
+            Return ""
+        End Try
+    End Function
 End Module

@@ -635,8 +635,4 @@ Public Class DataJobsTests
         Next
         Throw New TimeoutException("port 80 stays busy")
     End Function
-
-    Private Shared Sub Raise(target As Object, method As String, e As EventArgs)
-        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
-    End Sub
 End Class

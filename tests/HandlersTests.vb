@@ -210,10 +210,6 @@ Public Class HandlersTests
         Raise(menu, "OnItemClicked", New ToolStripItemClickedEventArgs(item))
     End Sub
 
-    Friend Shared Sub Raise(target As Object, method As String, e As EventArgs)
-        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
-    End Sub
-
     Private Shared Function Member(name As String) As MethodInfo
         Return GetType(Form2).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance)
     End Function

@@ -235,14 +235,6 @@ Public Class HelpersTests
         Return File.ReadAllLines(saved).Select(Function(l) l.Split(CChar(vbTab)).Select(Function(c) c.Replace("\n", vbLf)).ToArray()).ToArray()
     End Function
 
-    Private Shared Function CommandLine(p As Process) As String
-        Try
-            Return File.ReadAllText("/proc/" & p.Id & "/cmdline")
-        Catch ex As Exception
-            Return ""
-        End Try
-    End Function
-
     ' The first row whose first cells are a and b ("" for any b).
     Private Shared Function Row(t As String()(), a As String, b As String) As String()
         Return t.First(Function(r) r(0) = a AndAlso (b = "" OrElse r.Length > 1 AndAlso r(1) = b))
@@ -261,9 +253,4 @@ Public Class HelpersTests
     Private Shared Function Click() As MouseEventArgs
         Return New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)
     End Function
-
-    ' Raises a control's event as the user's action does, through its protected On... method.
-    Private Shared Sub Raise(target As Object, method As String, e As EventArgs)
-        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
-    End Sub
 End Class

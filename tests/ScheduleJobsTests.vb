@@ -48,11 +48,6 @@ Public Class ScheduleJobsTests
         If iChoice = 1 Then Raise(f.cbtnEDIT, "OnClick", EventArgs.Empty)
     End Sub
 
-    ' Raises a control's event as the user's action does, through its protected On... method.
-    Private Shared Sub Raise(target As Object, onName As String, e As EventArgs)
-        target.GetType().GetMethod(onName, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
-    End Sub
-
     Private Shared Function Mouse(Optional b As MouseButtons = MouseButtons.Left) As MouseEventArgs
         Return New MouseEventArgs(b, 1, 5, 5, 0)
     End Function

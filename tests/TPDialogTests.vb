@@ -200,14 +200,6 @@ Public Class TPDialogTests
         Return rows
     End Function
 
-    Private Shared Function CommandLine(p As Process) As String
-        Try
-            Return File.ReadAllText("/proc/" & p.Id & "/cmdline")
-        Catch ex As Exception
-            Return ""
-        End Try
-    End Function
-
     <Fact>
     Public Sub InfoShowsTheItemOfTheClickedRow()
         Dim main = Behind.OpenMainWindow()

@@ -633,9 +633,4 @@ Public Class TPJobsTests
     Private Shared Function Click() As MouseEventArgs
         Return New MouseEventArgs(MouseButtons.Left, 1, 2, 2, 0)
     End Function
-
-    ' Raises a control's event as the user's action does, through its protected On... method.
-    Private Shared Sub Raise(target As Object, method As String, e As EventArgs)
-        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
-    End Sub
 End Class
