@@ -39,7 +39,6 @@ Public Class PrintTests
                                .UseShellExecute = False, .RedirectStandardOutput = True, .StandardOutputEncoding = System.Text.Encoding.UTF8})
         Dim text = Regex.Replace(gs.StandardOutput.ReadToEnd(), "\s+", " ")
         gs.WaitForExit()
-        IO.File.WriteAllText("/tmp/hx/gs.txt", text)
         File.Delete(ps)
         ' The schedule is wider than a page: its days go on two pages, each under the heading and
         ' with the worker. (Mono prints text larger than it measures it, so long texts are cut.)
