@@ -1,5 +1,5 @@
-Imports System.Drawing.Printing
 Imports System.IO
+Imports System.Reflection
 Imports System.Text.RegularExpressions
 Imports Xunit
 Imports WindowsApplication1
@@ -9,31 +9,44 @@ Imports WindowsApplication1
 <Collection("UI")>
 Public Class PrintTests
 
-    ' The schedule grid opens in the print preview as "Черновая печать графика". Its pages, rendered
-    ' by a standard print controller into a PostScript file (read back with Ghostscript), hold the
-    ' heading, the day headers and the cells, the worker's name (a frozen column) on every page;
-    ' at zoom 120 % the print is refused with the callers' warning.
+    ' The schedule grid goes to the standard print dialog, for the job "Черновая печать графика".
+    ' Cancel prints nothing. "Print to file" and OK make the program print into the file named in
+    ' the save dialog that follows: its pages in PostScript (read back with Ghostscript) hold the
+    ' heading, the day headers and the cells, the worker's name (a frozen column) on every page.
+    ' At zoom 120 % the print is refused with the callers' warning.
     <Fact>
     Public Sub TheDraftPrintOfTheScheduleHoldsHeadingAndCells()
         Dim f = Behind.OpenMainWindow()
         HandlersTests.WithOneWorker(f, Sub() DraftPrint(f))
     End Sub
 
+    ' The document of an open print dialog (Mono's form of the dialog keeps the dialog as owner).
+    Friend Shared Function Document(d As Form) As Drawing.Printing.PrintDocument
+        Return CType(d.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(d), PrintDialog).Document
+    End Function
+
     Private Shared Sub DraftPrint(f As Form2)
         Dim ps = Path.Combine(Path.GetTempPath(), "draft-" & Process.GetCurrentProcess().Id & ".ps")
-        Dim title As String = Nothing
+        Dim job As String = Nothing
+        Dim press = Sub(d As Form, button As String) ScheduleJobsTests.All(d).OfType(Of Button)().Single(Function(b) b.Text = button).PerformClick()
         Behind.OnDialog = Sub(d)
-                              title = d.Text
-                              Dim doc = CType(d, PrintPreviewDialog).Document
+                              Dim doc = Document(d)
+                              job = doc.DocumentName
                               doc.PrinterSettings.PrintToFile = True
                               doc.PrinterSettings.PrintFileName = ps
-                              doc.PrintController = New StandardPrintController()
-                              doc.Print()
+                              press(d, "Cancel")
                           End Sub
         LeavePrint = 0
         f.ЧерноваяПечатьГрафикаToolStripMenuItem1.PerformClick()
-        Assert.Equal("Черновая печать графика", title)
+        Assert.Equal("Черновая печать графика", job)
+        Assert.False(File.Exists(ps))
 
+        Behind.OnDialog = Sub(d)
+                              ScheduleJobsTests.All(d).OfType(Of CheckBox)().Single(Function(c) c.Text = "Print to fil&e").Checked = True
+                              ScheduleJobsTests.Pick(ps)
+                              press(d, "OK")
+                          End Sub
+        f.ЧерноваяПечатьГрафикаToolStripMenuItem1.PerformClick()
         Dim pages = File.ReadAllLines(ps).Count(Function(l) l.StartsWith("%%Page:"))
         Dim gs = Process.Start(New ProcessStartInfo("gs", "-q -dNOPAUSE -dBATCH -sDEVICE=txtwrite -sOutputFile=- """ & ps & """") With {
                                .UseShellExecute = False, .RedirectStandardOutput = True, .StandardOutputEncoding = System.Text.Encoding.UTF8})

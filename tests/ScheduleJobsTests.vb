@@ -111,7 +111,7 @@ Public Class ScheduleJobsTests
         f.DGV1_View()
     End Sub
 
-    Private Iterator Function All(c As Control) As IEnumerable(Of Control)
+    Friend Shared Iterator Function All(c As Control) As IEnumerable(Of Control)
         Yield c
         For Each k As Control In c.Controls
             For Each x In All(k)
@@ -121,7 +121,7 @@ Public Class ScheduleJobsTests
     End Function
 
     ' Answers the next open or save dialog as the user does: types the file name, presses the button.
-    Private Sub Pick(path As String)
+    Friend Shared Sub Pick(path As String)
         Behind.OnDialog = Sub(d As Form)
                               All(d).OfType(Of ComboBox)().First(Function(c) c.GetType() = GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
                               All(d).OfType(Of Button)().First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()

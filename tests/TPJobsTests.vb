@@ -340,7 +340,7 @@ Public Class TPJobsTests
 
     ' Job 7. The ТП views of the month (btnC1), the selected day (btnC2) and the selected worker
     ' (btnC3) list the items of the schedule; their find button opens the search window and their
-    ' print button the draft print's preview.
+    ' print button the draft print's dialog.
     <Fact>
     Public Sub TPViewsListTheMonthTheDayAndTheWorker()
         Crew() : Base()
@@ -356,7 +356,7 @@ Public Class TPJobsTests
                                                  rows.Add(App.Forms.D_Find.Visible.ToString())
                                                  App.Forms.D_Find.Close()
                                              End If
-                                             Behind.OnDialog = Sub(p) rows.Add(p.Text)
+                                             Behind.OnDialog = Sub(p) rows.Add(PrintTests.Document(p).DocumentName)
                                              Raise(c(1), "OnClick", EventArgs.Empty)
                                          End Sub
                        Raise(button, "OnClick", EventArgs.Empty)

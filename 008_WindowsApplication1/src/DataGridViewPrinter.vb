@@ -24,26 +24,24 @@ Public Class DataGridViewPrinter
     End Sub
 
     ''' <summary>
-    ''' Opens the standard print preview of the grid; its print button sends the pages to the
-    ''' printer. centerOnPage centres the table between the margins, withTitle prints title over it
+    ''' Opens the standard print dialog for the grid; its OK sends the pages to the chosen
+    ''' printer, its Cancel prints nothing. centerOnPage centres the table between the margins, withTitle prints title over it
     ''' on every page (the callers pass False, True); docName names the print job.
     ''' </summary>
     Public Shared Sub StartPrint(ByVal grid As DataGridView, ByVal centerOnPage As Boolean, ByVal withTitle As Boolean, ByVal title As String, ByVal docName As String)
         Try
-            ' The preview is laid out for the printer's page, so it too needs one installed.
+            ' The pages are laid out for the printer's page, so one must be installed.
             If PrinterSettings.InstalledPrinters.Count = 0 Then
                 MessageBox.Show("Не установлен ни один принтер.", docName, MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Exit Sub
             End If
             Dim p As New DataGridViewPrinter(grid, centerOnPage, withTitle, title)
-            Using doc As New PrintDocument(), dlg As New PrintPreviewDialog()
+            Using doc As New PrintDocument(), dlg As New PrintDialog()
                 doc.DocumentName = docName
                 AddHandler doc.BeginPrint, AddressOf p.BeginPrint
                 AddHandler doc.PrintPage, AddressOf p.PrintPage
                 dlg.Document = doc
-                dlg.Text = docName
-                dlg.WindowState = FormWindowState.Maximized
-                dlg.ShowDialog()
+                If dlg.ShowDialog() = DialogResult.OK Then doc.Print()
             End Using
         Catch ex As Exception
             MessageBox.Show("Ошибка печати: " & ex.Message, docName, MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -51,7 +49,7 @@ Public Class DataGridViewPrinter
         End Try
     End Sub
 
-    ' Every pass (the preview, then the printer) starts again from the first page.
+    ' Every pass starts again from the first page.
     Private Sub BeginPrint(sender As Object, e As PrintEventArgs)
         rows = grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) r.Visible AndAlso Not r.IsNewRow).ToList()
         groups = Nothing
