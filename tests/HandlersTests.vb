@@ -69,14 +69,16 @@ Public Class HandlersTests
         Field("edcls").SetValue(f, 0S)
     End Sub
 
-    ' The theme menu marks the chosen theme and recolours the window and, through
-    ' CustomProfessionalColors, the menus; the settings tab keeps its active look.
+    ' The theme button (btnCOLOR, shown on a wide window) opens the theme menu, which marks the chosen
+    ' theme and recolours the window and, through CustomProfessionalColors, the menus; the settings
+    ' tab keeps its active look.
     <Fact>
     Public Sub TheThemeMenuChangesTheColours()
         Dim f = Behind.OpenMainWindow()
         Dim before = TcGR
-        f.btnCOLOR.FlatAppearance.BorderSize = 1
-        f.ContextMenuBtnColor.Show(f, New Point(200, 200))
+        Raise(f.btnCOLOR, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+        Assert.True(f.ContextMenuBtnColor.Visible)
+        Assert.Equal(1, f.btnCOLOR.FlatAppearance.BorderSize)
         Pick(f.ContextMenuBtnColor, f.tsmiCOLOR2)
         f.ContextMenuBtnColor.Close(ToolStripDropDownCloseReason.ItemClicked)
         Application.DoEvents()

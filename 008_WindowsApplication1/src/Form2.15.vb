@@ -473,7 +473,7 @@ Partial Public Class Form2
     End Sub
 
 
-    Private Sub btnCOLOR_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnCOLORs.MouseClick
+    Private Sub btnCOLOR_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnCOLORs.MouseClick, btnCOLOR.MouseClick
         If e.Button = Windows.Forms.MouseButtons.Left Then              'при нажатии левой кнопки мыши
             ' Same placement rule as the plan menu, with its own fixed offsets; the border set
             ' below is cleared in ContextMenuBtnColor_Closed.
