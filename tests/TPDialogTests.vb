@@ -118,13 +118,19 @@ Public Class TPDialogTests
         For m = 0 To 12
             Y_TP(y, m, 1, 1) = ""
         Next
+        ' The table kind starts on the one chosen in the print settings (YtpP).
+        Dim kind = YtpP, table = -1
+        YtpP = "2"
         Behind.OnDialog = Sub(f)
                               Dim d = CType(f, D_TPYear)
+                              table = d.CboxT.SelectedIndex
                               d.dgvY(5 + 3, 1).Value = True
                               d.dgvY(5 + 9, 1).Value = True
                               d.OK_Button.PerformClick()
                           End Sub
         main.ГодовойТехпроцессToolStripMenuItem.PerformClick()
+        YtpP = kind
+        Assert.Equal(2, table)
 
         ' The base TP (Cstate 31, chBYTP 0) is saved into MyYTPData.tdbx, as BtnOKDate saves it.
         Assert.Equal("1", Y_TP(y, 3, 1, 1))

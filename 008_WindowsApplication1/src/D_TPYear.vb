@@ -16,7 +16,7 @@ Public Class D_TPYear
                 dgvY.Columns.Add(New DataGridViewCheckBoxColumn With {.HeaderText = MonthName(m, True), .Width = 32})
             Next
         End If
-        CboxT.SelectedIndex = 0
+        CboxT.SelectedIndex = Val(YtpP)
         CboxY.SelectedIndex = -1
         CboxY.SelectedIndex = intYear - 2019
     End Sub
