@@ -94,6 +94,8 @@ Public Class HelpersTests
         iniB(5) = "2"
         Dim t = Print(4, "mXTPprint.exe")
         Assert.Equal("План-график техпроцесса" & vbLf & "на март 2026 года" & vbLf & f.TSLBrg.Text, t(3)(0))
+        Assert.Contains(t, Function(l) String.Join("|", l).StartsWith("-7 Дистанция СЦБ ДИ|||||Утверждаю:" & vbLf & "ШЧ-7_______________Сидоров С.С."))
+        Assert.Contains(t, Function(l) l(0).EndsWith("Проверил:ШЧИТ _______Козлов К.К."))
         Dim r = Row(t, "2." & MonthName(3, True), "")
         Assert.Equal({"ТПЛ. 12345", "1.1" & vbLf & "тк:ТПЛ. 12345", "1 раз в месяц - Проверка стрелок - стр. 1-5", "Иванов И.И."}, r.Skip(2).Take(4))
         Assert.Equal("Петров П.П.", Row(t, "4." & MonthName(3, True), "")(5))
@@ -129,6 +131,8 @@ Public Class HelpersTests
     Public Sub MonthPlanToWord()
         Dim t = Print(3, "mTPprint5.exe")
         Assert.Contains(t, Function(l) l(0) = "План-график техпроцесса на март 2026 года")
+        Assert.Equal({"Утверждаю: ШЧ-7 _______________ Сидоров С.С.", "-7 Дистанция СЦБ ДИ"}, t.Select(Function(l) l(0)).Where(Function(l) l.Contains("-7")))
+        Assert.Contains(t, Function(l) l(0).EndsWith("Проверил:ШЧИТ _______Козлов К.К."))
         Assert.Equal({"Ст. А", "1.1", "1 раз в месяц - Проверка стрелок - стр. 1-5", "Иванов И.И."}, Row(t, "2." & MonthName(3, True), "").Skip(2).Take(4))
         Assert.Equal({"Ст. Б", "1.2", "1 раз в год - Замена ламп - лампы", "Петров П.П."}, Row(t, "3/ 4." & MonthName(3, True), "").Skip(2).Take(4))
     End Sub
@@ -173,7 +177,7 @@ Public Class HelpersTests
     ' ends on the 4th; TP items on the 2nd (worker 1) and the 4th (worker 2).
     Private Sub Crew()
         Dim who = {{"Иванов И.И.", "101", "электромеханик"}, {"Петров П.П.", "102", "ст. электромеханик"}}
-        BD_U(1, 13) = "2" : BD_U(1, 12) = "Юг"
+        BD_U(1, 13) = "2" : BD_U(1, 12) = "Юг" : BD_U(1, 2) = "-7" : BD_U(1, 3) = "Сидоров С.С." : BD_U(1, 6) = "Козлов К.К."
         For i = 1 To 2
             For k = 0 To 300 : BD_RU(i, k) = "" : Next
             BD_RU(i, 0) = CStr(i) : BD_RU(i, 1) = who(i - 1, 0) : BD_RU(i, 5) = who(i - 1, 1) : BD_RU(i, 10) = "ШН"

@@ -202,6 +202,8 @@ Public Module Module1
                         BD_U(j, i) = tSF.ReadLine()
                     Next
                 Next
+                ' Row 1 of BD_U holds the section's header, kept by the main program in these slots.
+                FD_ND = BD_U(1, 2) : FD_Boss = BD_U(1, 3) : FD_Ing = BD_U(1, 6) : FD_NaU = BD_U(1, 12)
                 ' =======================================================
                 For j = 0 To 10
                     For i = 0 To 12
