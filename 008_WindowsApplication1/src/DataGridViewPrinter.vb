@@ -25,8 +25,9 @@ Public Class DataGridViewPrinter
 
     ''' <summary>
     ''' Opens the standard print dialog for the grid; its OK sends the pages to the chosen
-    ''' printer, its Cancel prints nothing. centerOnPage centres the table between the margins, withTitle prints title over it
-    ''' on every page (the callers pass False, True); docName names the print job.
+    ''' printer, its Cancel prints nothing. centerOnPage centres the table between the margins,
+    ''' withTitle prints title over it on every page (the callers pass False, True); docName names
+    ''' the print job.
     ''' </summary>
     Public Shared Sub StartPrint(ByVal grid As DataGridView, ByVal centerOnPage As Boolean, ByVal withTitle As Boolean, ByVal title As String, ByVal docName As String)
         Try
@@ -57,15 +58,13 @@ Public Class DataGridViewPrinter
         rowN = 0
     End Sub
 
-    ' The grid's pixels are taken as hundredths of an inch: the preview draws in those, the printer
-    ' in points (pt = 0.72). In other page units Mono puts text and lines on different scales (its
-    ' PostScript printing in any but points, its preview in points), and its printing draws no text
-    ' laid out in a rectangle, so text goes at a point.
-    Private pt As Single
+    ' The grid's pixels are taken as hundredths of an inch, drawn in points (pt = 0.72). In other
+    ' page units Mono's PostScript printing puts text and lines on different scales, and it draws
+    ' no text laid out in a rectangle, so text goes at a point.
+    Private Const pt As Single = 0.72F
 
     Private Sub PrintPage(sender As Object, e As PrintPageEventArgs)
-        pt = If(CType(sender, PrintDocument).PrintController.IsPreview, 1.0F, 0.72F)
-        If pt < 1 Then e.Graphics.PageUnit = GraphicsUnit.Point
+        e.Graphics.PageUnit = GraphicsUnit.Point
         Dim m As Rectangle = e.MarginBounds
         If groups Is Nothing Then groups = ColumnGroups(m.Width)
         Dim cols As List(Of DataGridViewColumn) = groups(grp)
