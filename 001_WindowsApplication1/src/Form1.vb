@@ -63,11 +63,15 @@ Public Class Form1
             WordApp = Nothing
             NotifyIcon1.Text = "процесс завершен"
         Catch ex As Exception
-            DocWord.Saved = True
-            DocWord.Close(False)
-            DocWord = Nothing
-            WordApp.Quit()
-            WordApp = Nothing
+            If DocWord IsNot Nothing Then
+                DocWord.Saved = True
+                DocWord.Close(False)
+                DocWord = Nothing
+            End If
+            If WordApp IsNot Nothing Then
+                WordApp.Quit()
+                WordApp = Nothing
+            End If
 
             ' After logging, End stops the program, so nothing is opened or played when building
             ' fails.
@@ -79,13 +83,13 @@ Public Class Form1
             ' Only these iniB(3) values open the saved document (those of the TP plan and of the
             ' journals when started as their exes). Every other value just plays x.wav.
             If sName = "техпроцесс " Then
-                If iniB(3) = "2" Or iniB(3) = "5" Or iniB(3) = "8" Or iniB(3) = "9" Or iniB(3) = "11" Or iniB(3) = "12" Or iniB(3) = "13" Or iniB(3) = "15" Then Process.Start(fna & ".doc", 3) Else My.Computer.Audio.Play(My.Application.Info.DirectoryPath & "\" & "x.wav", AudioPlayMode.WaitToComplete)
+                If iniB(3) = "2" Or iniB(3) = "5" Or iniB(3) = "8" Or iniB(3) = "9" Or iniB(3) = "11" Or iniB(3) = "12" Or iniB(3) = "13" Or iniB(3) = "15" Then Process.Start(New ProcessStartInfo(fna & ".doc") With {.WindowStyle = ProcessWindowStyle.Maximized}) Else My.Computer.Audio.Play(My.Application.Info.DirectoryPath & "\" & "x.wav", AudioPlayMode.WaitToComplete)
             ElseIf sName = "ШУ-ВР " Then
-                If iniB(3) = "3" Or iniB(3) = "6" Or iniB(3) = "8" Or iniB(3) = "10" Or iniB(3) = "11" Or iniB(3) = "12" Or iniB(3) = "14" Or iniB(3) = "15" Then Process.Start(fna & ".doc", 3) Else My.Computer.Audio.Play(My.Application.Info.DirectoryPath & "\" & "x.wav", AudioPlayMode.WaitToComplete)
+                If iniB(3) = "3" Or iniB(3) = "6" Or iniB(3) = "8" Or iniB(3) = "10" Or iniB(3) = "11" Or iniB(3) = "12" Or iniB(3) = "14" Or iniB(3) = "15" Then Process.Start(New ProcessStartInfo(fna & ".doc") With {.WindowStyle = ProcessWindowStyle.Maximized}) Else My.Computer.Audio.Play(My.Application.Info.DirectoryPath & "\" & "x.wav", AudioPlayMode.WaitToComplete)
             ElseIf iniB(3) = "1" Or iniB(3) = "5" Or iniB(3) = "6" Or iniB(3) = "7" Or iniB(3) = "11" Or iniB(3) = "13" Or iniB(3) = "14" Or iniB(3) = "15" Then
                 ' fna is set by save_file, and it includes the time suffix if the first save
                 ' failed.
-                Process.Start(fna & ".doc", 3)
+                Process.Start(New ProcessStartInfo(fna & ".doc") With {.WindowStyle = ProcessWindowStyle.Maximized})
             Else
                 ' WaitToComplete lets the sound finish before End stops the process.
                 My.Computer.Audio.Play(My.Application.Info.DirectoryPath & "\" & "x.wav", AudioPlayMode.WaitToComplete)
@@ -698,7 +702,7 @@ Public Class Form1
             TableWord.Cell(im * 2, ch + 4).Range.ParagraphFormat.Alignment = Microsoft.Office.Interop.Word.WdParagraphAlignment.wdAlignParagraphCenter
             TableWord.Cell(im * 2, ch + 4).Range.Text = "НВ"
             '
-        ElseIf GR(im, ch, 1) = 50 And GR(im, ch, 2) = 50 And GR(im, ch, 3) = 50 Or GR(im, ch, 3) = 24 Or GR(im, ch, 1) = 51 And GR(im, ch, 2) = 51 And GR(im, ch, 3) = 51 Or GR(im, ch, 3) = 24 Then ' OT
+        ElseIf (GR(im, ch, 1) = 50 And GR(im, ch, 2) = 50 And (GR(im, ch, 3) = 50 Or GR(im, ch, 3) = 24)) Or (GR(im, ch, 1) = 51 And GR(im, ch, 2) = 51 And (GR(im, ch, 3) = 51 Or GR(im, ch, 3) = 24)) Then ' OT
             TableWord.Cell(im * 2, ch + 4).Range.Font.Size = 8
             TableWord.Cell(im * 2, ch + 4).Range.Font.Color = Microsoft.Office.Interop.Word.WdColor.wdColorAqua
             TableWord.Cell(im * 2, ch + 4).Merge(TableWord.Cell(im * 2 + 1, ch + 4))
@@ -832,6 +836,7 @@ Public Class Form1
                 End If
                 '
                 If GR(ch2, chi, 1) > 0 And GR(ch2, chi, 1) < 50 And GR(ch2, chi, 3) = 0 Then 'проставляем все три строки
+                    h9 = 0
                     If GR(ch2, chi, 2) = 20 And GR(ch2, chi, 5) = 1 Then
                         h9 = (GR(ch2, chi, 2) - GR(ch2, chi, 1)) ' типовые часы
                     End If

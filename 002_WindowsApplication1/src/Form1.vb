@@ -118,7 +118,7 @@ Partial Public Class Form1
         Try
             If iniB(3) = "4" Or iniB(3) = "7" Or iniB(3) = "9" Or iniB(3) = "10" Or iniB(3) = "12" Or iniB(3) = "13" Or iniB(3) = "14" Or iniB(3) = "15" Then
                 ' Only these iniB(3) values open the saved workbook; all others only play x.wav.
-                Process.Start(sDirName + sWbName + ".xlsx", 3)
+                Process.Start(New ProcessStartInfo(sDirName + sWbName + ".xlsx") With {.WindowStyle = ProcessWindowStyle.Maximized})
             Else
                 My.Computer.Audio.Play(My.Application.Info.DirectoryPath + "\x.wav", AudioPlayMode.WaitToComplete)
 

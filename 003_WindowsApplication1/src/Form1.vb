@@ -130,7 +130,7 @@ Partial Public Class Form1
             If iniB(3) = "1" Or iniB(3) = "5" Or iniB(3) = "6" Or iniB(3) = "7" Or iniB(3) = "11" Or iniB(3) = "13" Or iniB(3) = "14" Or iniB(3) = "15" Then
                 ' Opening the file depends on the setting in iniB(3) being one of the listed
                 ' codes.
-                Process.Start(fna + ".xlsx", 3)
+                Process.Start(New ProcessStartInfo(fna + ".xlsx") With {.WindowStyle = ProcessWindowStyle.Maximized})
             Else
                 ' WaitToComplete keeps the sound playing to the end before End terminates the
                 ' application.

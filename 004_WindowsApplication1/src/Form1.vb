@@ -93,7 +93,7 @@ Public Class Form1
 
                 ' iniB(1) is joined directly to the file name, so it must end with a path
                 ' separator: Oth(29)="май" and iniB(10)="2025" give "Отчёт_май-2025.doc".
-                Process.Start(iniB(1) & "Отчёт_" & Oth(29) & "-" & Trim(iniB(10)) & ".doc", 3)
+                Process.Start(New ProcessStartInfo(iniB(1) & "Отчёт_" & Oth(29) & "-" & Trim(iniB(10)) & ".doc") With {.WindowStyle = ProcessWindowStyle.Maximized})
 
             Else
                 ' WaitToComplete blocks until the sound ends; with an async play, the End that
@@ -359,7 +359,7 @@ Public Class Form1
 
 
             If iniB(4) = "1" Then
-                Process.Start(iniB(1) & "Отчёт_" & Oth(29) & "-" & Trim(iniB(10)) & ".doc", 3)
+                Process.Start(New ProcessStartInfo(iniB(1) & "Отчёт_" & Oth(29) & "-" & Trim(iniB(10)) & ".doc") With {.WindowStyle = ProcessWindowStyle.Maximized})
             Else
                 My.Computer.Audio.Play(
                                  My.Application.Info.DirectoryPath + "\x.wav", AudioPlayMode.WaitToComplete)

@@ -144,7 +144,7 @@ Partial Public Class Form1
             If iniB(3) = "1" Or iniB(3) = "5" Or iniB(3) = "6" Or iniB(3) = "7" Or iniB(3) = "11" Or iniB(3) = "13" Or iniB(3) = "14" Or iniB(3) = "15" Then
                 ' The path must match the one used by SaveAs, because Save_XlBook sets sDirName
                 ' just before saving.
-                Process.Start(sDirName & sWbName & ".xlsx", 3)
+                Process.Start(New ProcessStartInfo(sDirName & sWbName & ".xlsx") With {.WindowStyle = ProcessWindowStyle.Maximized})
             Else
                 ' WaitToComplete blocks until the sound ends, so Close below does not cut it
                 ' short.

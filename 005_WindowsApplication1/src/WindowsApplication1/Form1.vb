@@ -111,7 +111,7 @@ Partial Public Class Form1
             ' Only these iniB(3) codes open the workbook; any other value plays x.wav instead.
             If iniB(3) = "2" Or iniB(3) = "5" Or iniB(3) = "8" Or iniB(3) = "9" Or iniB(3) = "11" Or iniB(3) = "12" Or iniB(3) = "13" Or iniB(3) = "15" Then
                 ' Открыть в офисе
-                Process.Start(fna & ".xlsx", 3)
+                Process.Start(New ProcessStartInfo(fna & ".xlsx") With {.WindowStyle = ProcessWindowStyle.Maximized})
             Else
                 My.Computer.Audio.Play(My.Application.Info.DirectoryPath & "\x.wav", AudioPlayMode.WaitToComplete)
             End If
