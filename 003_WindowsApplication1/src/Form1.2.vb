@@ -222,7 +222,7 @@ Partial Public Class Form1
 
                         End If
 
-                        If k = 38 Then
+                        If k = 38 And rsm = 4 Then
                             .Cells(i * rsm - 2, 38).Borders(2).LineStyle = 1
                         End If
                         If k = 38 Then
