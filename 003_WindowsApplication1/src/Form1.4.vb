@@ -35,7 +35,7 @@ Partial Public Class Form1
                                 If KTP > 1 Then
                                     For ii As Double = 1 To Val(iniG(1024, 3))
                                         If TP(p1, 2) = TP(Val(KTP8(ii, 1)), 2) Then
-                                            .Cells(KOL * rsm + ccsm + ii + 1, i + 1).Font.Size = 8
+                                            .Cells(KOL * rsm + ccsm + ii + 1, i + 4).Font.Size = 8
                                             .Cells(KOL * rsm + ccsm + ii + 1, i + 4) = "x"
                                             .Cells(KOL * rsm + ccsm + ii + 1, i + 4).Interior.Color = Color.WhiteSmoke
                                             .Cells(KOL * rsm + ccsm + ii + 1, i + 4).Font.Size = 8
