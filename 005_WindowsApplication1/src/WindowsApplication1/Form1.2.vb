@@ -6,7 +6,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Fills the active sheet with the approval and signature blocks, the title and one row per
-    ''' planned task. Any exception ends the run with only a beep, leaving the sheet partly filled.
+    ''' planned task. Any exception is passed on to the caller after a beep, leaving the sheet partly filled.
     ''' </summary>
     Public Sub ITabRJ()
         Try
@@ -374,6 +374,7 @@ Partial Public Class Form1
             End With
         Catch ex As Exception
             Beep()
+            Throw
         End Try
     End Sub
 End Class
