@@ -282,6 +282,7 @@ Module Module1
         ' one value per line, so reordering a loop or changing a bound shifts every value after
         ' it.
         NameFiGrT = iniB(0)
+        ERRzGR = 0
         Try
             Using FileReader As StreamReader = New StreamReader(NameFiGrT, System.Text.Encoding.GetEncoding(1251))
                 vFGx = FileReader.ReadLine
