@@ -229,8 +229,9 @@ Partial Public Class Form1
             xlSheet.Cells(ktpr + 2, 6) = "Утвердил:" & vbLf & BD_RU(1, 10) & " ___________ " & BD_RU(1, 53) & vbLf & """__"" ___________ 20__"
 
         Catch ex As Exception
-            ' Any failure stops filling where it was and leaves only a beep.
+            ' Any failure stops filling where it was, beeps and is passed on to the caller.
             Beep()
+            Throw
         End Try
     End Sub
 End Class
