@@ -122,6 +122,7 @@ Partial Public Class Form1
             End With
         Catch ex As Exception
             MessageBox.Show(ex.Message + vbCr + vbCr + Str(ka) + vbCr + Str(ktpr) + vbCr + Str(Ppp))
+            Throw
         End Try
     End Sub
     Private sub KOL_VO_TP()

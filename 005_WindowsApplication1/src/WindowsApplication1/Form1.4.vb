@@ -103,6 +103,7 @@ Partial Public Class Form1
         Catch ex As Exception
             ' Shows tk, ktpr and z to locate the row that failed.
             MessageBox.Show(ex.Message & vbCr & vbCr & Str(tk) & vbCr & Str(ktpr) & vbCr & Str(z))
+            Throw
         End Try
     End Sub
 #End Region

@@ -111,8 +111,9 @@ Partial Public Class Form1
 
         Catch ex As System.Exception
             ' k, ktpr and j are shown to locate the entry that failed; any error stops the rest of
-            ' the sheet.
+            ' the sheet and is passed on, so the book is not saved.
             System.Windows.Forms.MessageBox.Show(ex.Message & Chr(13) & Chr(13) & Str(k) & Chr(13) & Str(ktpr) & Chr(13) & Str(j))
+            Throw
         End Try
     End Sub
 End Class
