@@ -50,7 +50,7 @@ Partial Public Class Form1
                         For j = 1 To KOL
                             For op = 1 To 10
                                 p1 = VB.Val(M_TP(j, i, op, 1)) - 1
-                                If p1 > 0 Then
+                                If p1 > -1 Then
                                     If TP(p1, 2) <> "" Then
                                         If TP(p1, 2) = "08.01.08" Or TP(p1, 2) = "08.01.09" Then
                                             .Cells(KOL * rsm + ccsm + 1, i + 4).Interior.Color = Color.Gray
