@@ -111,6 +111,7 @@ Partial Public Class Form1
                         ' are not counted as hours. Example: start 8, end 17, column 5 = 0, OB = 1
                         ' gives 8.0.
                         If GR(i, chi, 1) > 0 And GR(i, chi, 1) < 50 And GR(i, chi, 3) = 0 Then
+                            OD1 = 0
                             If GR(i, chi, 2) = 20 And GR(i, chi, 5) = 1 Then
                                 OD1 = GR(i, chi, 2) - GR(i, chi, 1)
                             End If

@@ -66,6 +66,7 @@ Partial Public Class Form1
                             ' The OB deduction applies only when the end is 13 to 21 and flag 5 is
                             ' 0. An end of exactly 20 with flag 1, or an end before 13, counts the
                             ' span in full.
+                            hh1 = 0
                             If GR(row, chi, 2) = 20 And GR(row, chi, 5) = 1 Then hh1 = GR(row, chi, 2) - GR(row, chi, 1)
                             If GR(row, chi, 2) <= 21 And GR(row, chi, 2) > 12 And GR(row, chi, 5) = 0 Then hh1 = GR(row, chi, 2) - GR(row, chi, 1) - OB(Val(BD_RU(row, 23)))
                             If GR(row, chi, 2) < 13 Then hh1 = GR(row, chi, 2) - GR(row, chi, 1)
