@@ -322,11 +322,9 @@ Partial Public Class Form1
                                                     .cells(im * im_, ch + 4) = "НВ"
 
                                                 Else
-                                                    ' The branches above already take most third values
-                                                    ' from 1 to 24. A 24 lands here only when the first
-                                                    ' two values fit none of their patterns, for example
-                                                    ' a first value of 15 with a second of 5.
-                                                    If ((GR(im, ch, 1) = 50 And GR(im, ch, 2) = 50 And GR(im, ch, 3) = 50) Or (GR(im, ch, 3) = 24 Or ((GR(im, ch, 1) = 51 And GR(im, ch, 2) = 51 And GR(im, ch, 3) = 51) Or (GR(im, ch, 3) = 24)))) Then
+                                                    ' Only the 50 and 51 days, each also with 24 as its
+                                                    ' third value, get "OT".
+                                                    If ((GR(im, ch, 1) = 50 And GR(im, ch, 2) = 50 And (GR(im, ch, 3) = 50 Or GR(im, ch, 3) = 24)) Or (GR(im, ch, 1) = 51 And GR(im, ch, 2) = 51 And (GR(im, ch, 3) = 51 Or GR(im, ch, 3) = 24))) Then
 
                                                         .cells(im * im_, ch + 4).Font.Size = 8
                                                         .cells(im * im_, ch + 4).Font.Color = Color.Aqua

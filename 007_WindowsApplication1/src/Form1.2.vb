@@ -334,11 +334,10 @@ M1:     sheet.Cells(im * rowStep, 3).WrapText = True
                                     GoTo M2
                                 End If
 
-                                ' Besides the 50 and 51 triples, any day still unmatched whose
-                                ' third value is 24 gets "OT" here.
-                                If (GR(im, ch, 1) = 50 And GR(im, ch, 2) = 50 And GR(im, ch, 3) = 50) Or GR(im, ch, 3) = 24 _
-                                   Or (GR(im, ch, 1) = 51 And GR(im, ch, 2) = 51 And GR(im, ch, 3) = 51 _
-                                   Or GR(im, ch, 3) = 24) Then    ''' 10,05,2016
+                                ' The 50 and 51 days, each also with 24 as its third value, get "OT" here.
+                                If (GR(im, ch, 1) = 50 And GR(im, ch, 2) = 50 And (GR(im, ch, 3) = 50 Or GR(im, ch, 3) = 24)) _
+                                   Or (GR(im, ch, 1) = 51 And GR(im, ch, 2) = 51 And (GR(im, ch, 3) = 51 _
+                                   Or GR(im, ch, 3) = 24)) Then    ''' 10,05,2016
                                     sheet.Cells(im * rowStep, ch + 4).Font.Size = 11
                                     sheet.Cells(im * rowStep, ch + 4).Font.Color = System.Drawing.Color.DarkBlue
                                     sheet.Range(sheet.Cells(im * rowStep, ch + 4), sheet.Cells(im * rowStep + 1, ch + 4)).MergeCells = True

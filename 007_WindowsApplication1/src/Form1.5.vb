@@ -594,7 +594,7 @@ Partial Public Class Form1
                             .Range(.Cells(im * coll, ch + 4), .Cells(im * coll + 1, ch + 4)).MergeCells = True
                             .Cells(im * coll, ch + 4).HorizontalAlignment = 3
                             .Cells(im * coll, ch + 4) = "НВ"
-                        ElseIf GR(im, ch, 1) = 50 And GR(im, ch, 2) = 50 And GR(im, ch, 3) = 50 Or GR(im, ch, 3) = 24 Or (GR(im, ch, 1) = 51 And GR(im, ch, 2) = 51 And GR(im, ch, 3) = 51 Or GR(im, ch, 3) = 24) Then
+                        ElseIf GR(im, ch, 1) = 50 And GR(im, ch, 2) = 50 And (GR(im, ch, 3) = 50 Or GR(im, ch, 3) = 24) Or (GR(im, ch, 1) = 51 And GR(im, ch, 2) = 51 And (GR(im, ch, 3) = 51 Or GR(im, ch, 3) = 24)) Then
                             .Cells(im * coll, ch + 4).Font.Size = 9
                             .Cells(im * coll, ch + 4).Font.Color = Color.DarkBlue
                             .Range(.Cells(im * coll, ch + 4), .Cells(im * coll + 1, ch + 4)).MergeCells = True

@@ -362,8 +362,8 @@ Partial Public Class Form1
                         .Cells(im * KS, ch + 4).HorizontalAlignment = 3
                         .Cells(im * KS, ch + 4) = "НВ"
 
-                    ElseIf GR(im, ch, 1) = 50 And GR(im, ch, 2) = 50 And GR(im, ch, 3) = 50 Or GR(im, ch, 3) = 24 Or _
-                        GR(im, ch, 1) = 51 And GR(im, ch, 2) = 51 And GR(im, ch, 3) = 51 Or GR(im, ch, 3) = 24 Then
+                    ElseIf GR(im, ch, 1) = 50 And GR(im, ch, 2) = 50 And (GR(im, ch, 3) = 50 Or GR(im, ch, 3) = 24) Or _
+                        GR(im, ch, 1) = 51 And GR(im, ch, 2) = 51 And (GR(im, ch, 3) = 51 Or GR(im, ch, 3) = 24) Then
                         .Cells(im * KS, ch + 4).Font.Size = 9
                         .Cells(im * KS, ch + 4).Font.Color = Color.DarkBlue
 

@@ -632,10 +632,9 @@ Partial Public Class Form1
                                 .Cells(im * ind_vx, ch + 4) = "НВ"
 
                             Else
-                                ' And binds tighter than Or. A third slot of 24 therefore
-                                ' gives "OT" on its own, whatever slots 1 and 2 hold, as long
-                                ' as no earlier branch exited for this day.
-                                If GR(im, ch, 1) = 50 And GR(im, ch, 2) = 50 And GR(im, ch, 3) = 50 Or GR(im, ch, 3) = 24 Or GR(im, ch, 1) = 51 And GR(im, ch, 2) = 51 And GR(im, ch, 3) = 51 Or GR(im, ch, 3) = 24 Then 'граф нормально заполнен
+                                ' Only the 50 and 51 days, each also with 24 as its third
+                                ' value, get "OT".
+                                If GR(im, ch, 1) = 50 And GR(im, ch, 2) = 50 And (GR(im, ch, 3) = 50 Or GR(im, ch, 3) = 24) Or GR(im, ch, 1) = 51 And GR(im, ch, 2) = 51 And (GR(im, ch, 3) = 51 Or GR(im, ch, 3) = 24) Then 'граф нормально заполнен
                                     .Cells(im * ind_vx, ch + 4).Font.Size = 9
                                     .Cells(im * ind_vx, ch + 4).Font.Color = System.Drawing.Color.DarkBlue
 

@@ -570,7 +570,7 @@ Partial Public Class Form1
                 xlSheet.Range(xlSheet.Cells(im * DH, ch + 4), xlSheet.Cells(im * DH + 1, ch + 4)).MergeCells = True
                 xlSheet.Cells(im * DH, ch + 4).HorizontalAlignment = 3
                 xlSheet.Cells(im * DH, ch + 4) = "НВ"
-            ElseIf (GR(im, ch, 1) = 50 And GR(im, ch, 2) = 50 And GR(im, ch, 3) = 50) Or GR(im, ch, 3) = 24 Or (GR(im, ch, 1) = 51 And GR(im, ch, 2) = 51 And GR(im, ch, 3) = 51) Or GR(im, ch, 3) = 24 Then
+            ElseIf (GR(im, ch, 1) = 50 And GR(im, ch, 2) = 50 And (GR(im, ch, 3) = 50 Or GR(im, ch, 3) = 24)) Or (GR(im, ch, 1) = 51 And GR(im, ch, 2) = 51 And (GR(im, ch, 3) = 51 Or GR(im, ch, 3) = 24)) Then
 
                 xlSheet.Cells(im * DH, ch + 4).Font.Size = 9
                 xlSheet.Cells(im * DH, ch + 4).Font.Color = System.Drawing.Color.DarkBlue
