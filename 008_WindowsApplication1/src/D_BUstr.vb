@@ -151,10 +151,10 @@ Public Class D_BUstr
     Private Sub save()
         Dim i As Integer
 
-        ' At 899 or more entries nothing is written back, and the list and the table differ until
+        ' At 901 or more entries nothing is written back, and the list and the table differ until
         ' the next F_load.
         i = ListBox1.Items.Count
-        If i > 898 Then
+        If i > 900 Then
             MsgBox("База переполнена", MsgBoxStyle.OkCancel + MsgBoxStyle.Exclamation, "Предупреждение!")
             Exit Sub
         End If
@@ -173,9 +173,9 @@ Public Class D_BUstr
     Private Sub save2()
         Dim i As Integer
 
-        ' For example, 100 stations give 1000, which is refused.
+        ' For example, 102 stations give 1002, which is refused.
         i = ListBox2.Items.Count + 900
-        If i > 999 Then
+        If i > 1001 Then
             MsgBox("База переполнена", MsgBoxStyle.OkCancel + MsgBoxStyle.Exclamation, "Предупреждение!")
             Exit Sub
         End If
@@ -239,6 +239,7 @@ Public Class D_BUstr
         ' Text is read before RemoveAt, because removing the selected item changes the selection
         ' and the handler overwrites Text1.
         s = Text1.Text
+        If s = "" Then Exit Sub
 
         If ListBox1.SelectedIndex > -1 Then
             ListBox1.Items.RemoveAt(i)
@@ -257,6 +258,7 @@ Public Class D_BUstr
 
         i = ListBox2.SelectedIndex
         s = Text2.Text
+        If s = "" Then Exit Sub
 
         If ListBox2.SelectedIndex > -1 Then
             ListBox2.Items.RemoveAt(i)
