@@ -68,12 +68,12 @@ Public Class D_Brigada
         Next
         ' Items are added in distRu order from index 0, so SelectedIndex in the handlers below
         ' maps straight to a distRu column.
-        For i = 0 To i2
+        For i = 0 To i2 - 1
             CBas1.Items.Add(distRu(1, i))
             CBas2.Items.Add(distRu(1, i))
         Next
 
-        For i = 0 To i1
+        For i = 0 To i1 - 1
             CBas3.Items.Add((distRa(2, i)))
         Next
         T_Array()
