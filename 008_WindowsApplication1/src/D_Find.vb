@@ -77,7 +77,7 @@ Public Class D_Find
         ' MET2 runs over every staff and day before any DeepPink is set, so the marks below are
         ' laid over what MET2 leaves.
         For Bi = 1 To Int(BD_U(1, 13)) Step 1
-            If BD_RU(Bi, 1) <> "вакансия" Or BD_RU(Bi, 1) <> "Вакансия" Or BD_RU(Bi, 1) <> "ВАКАНСИЯ" Then
+            If BD_RU(Bi, 1) <> "вакансия" And BD_RU(Bi, 1) <> "Вакансия" And BD_RU(Bi, 1) <> "ВАКАНСИЯ" Then
                 For Ci = 1 To LearnMonth(intMonth)
                     MET2(Bi, Ci)
 
@@ -86,7 +86,7 @@ Public Class D_Find
         Next
 
         For Bi = 1 To Int(BD_U(1, 13)) Step 1
-            If BD_RU(Bi, 1) <> "вакансия" Or BD_RU(Bi, 1) <> "Вакансия" Or BD_RU(Bi, 1) <> "ВАКАНСИЯ" Then
+            If BD_RU(Bi, 1) <> "вакансия" And BD_RU(Bi, 1) <> "Вакансия" And BD_RU(Bi, 1) <> "ВАКАНСИЯ" Then
                 For Ci = 1 To LearnMonth(intMonth)
                     ' Each staff and day cell holds at most 10 slots, and the first empty slot
                     ' ends the list.
@@ -633,7 +633,7 @@ Public Class D_Find
             TFind = NumFIND
 
             For Bi = 1 To Int(BD_U(1, 13)) Step 1
-                If BD_RU(Bi, 1) <> "вакансия" Or BD_RU(Bi, 1) <> "Вакансия" Or BD_RU(Bi, 1) <> "ВАКАНСИЯ" Then
+                If BD_RU(Bi, 1) <> "вакансия" And BD_RU(Bi, 1) <> "Вакансия" And BD_RU(Bi, 1) <> "ВАКАНСИЯ" Then
                     For Ci = 1 To LearnMonth(intMonth)
                         MET2(Bi, Ci)
                     Next
@@ -642,7 +642,7 @@ Public Class D_Find
 
 
             For Bi = 1 To Int(BD_U(1, 13)) Step 1
-                If BD_RU(Bi, 1) <> "вакансия" Or BD_RU(Bi, 1) <> "Вакансия" Or BD_RU(Bi, 1) <> "ВАКАНСИЯ" Then
+                If BD_RU(Bi, 1) <> "вакансия" And BD_RU(Bi, 1) <> "Вакансия" And BD_RU(Bi, 1) <> "ВАКАНСИЯ" Then
                     For Ci = 1 To LearnMonth(intMonth)
                         For Ai = 1 To 10
                             If M_TP(Bi, Ci, Ai, 1) = "" Then
@@ -709,11 +709,13 @@ Public Class D_Find
     End Sub
     Private Sub dgvF_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgvF.KeyUp
 
+        If Me.dgvF.CurrentCell Is Nothing Then Exit Sub
         rowFIND = Me.dgvF.CurrentCell.RowIndex
 
     End Sub
     Private Sub dgvF2_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgvF2.KeyUp
 
+        If Me.dgvF2.CurrentCell Is Nothing Then Exit Sub
         rowFIND = Me.dgvF2.CurrentCell.RowIndex
 
     End Sub
@@ -726,6 +728,7 @@ Public Class D_Find
     End Sub
 
     Private Sub dgvF_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgvF.KeyDown
+        If Me.dgvF.CurrentCell Is Nothing Then Exit Sub
         rowFIND = Me.dgvF.CurrentCell.RowIndex
         dgvF.ClearSelection()
 
