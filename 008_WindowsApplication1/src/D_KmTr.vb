@@ -146,6 +146,7 @@ Public Class D_KmTr
         iM = CShort(Val(dMo))
         iY = CShort(Val(dYe) - 2019)
         Label1.Text = dDat.ToString
+        TextBox2.Text = tY_km_tr(iY, iM, iD)
         TextBox1.Text = dictS(tY_km_tr(iY, iM, iD))
         MonthCalendar1.UpdateBoldedDates()
         DataGridView1.ClearSelection()
@@ -257,7 +258,9 @@ Public Class D_KmTr
         For DD = 1 To 31
             tY_km_tr(iY, iM, DD) = ""
             DataGridView1.Item(DD, iM - 1).Value = ""
+            If DD <= Date.DaysInMonth(iY + 2019, iM) Then MonthCalendar1.RemoveBoldedDate(New Date(iY + 2019, iM, DD))
         Next
+        MonthCalendar1.UpdateBoldedDates()
     End Sub
 
     Private Sub TSB1_CheckStateChanged(sender As Object, e As EventArgs) Handles TSB1.CheckStateChanged
