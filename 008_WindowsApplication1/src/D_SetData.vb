@@ -132,7 +132,7 @@ Public Class D_SetData
                         ListBox1.Items.Add(Path.GetFileName(s))
                     Next
                     Dim y As Short = ListBox1.Items.Count - 1
-                    If y < 1 Then errorCopye = 1
+                    If y < 0 Then errorCopye = 1
                     ' After this loop i1 equals y + 1, the number of files copied. With an empty
                     ' folder y is -1 and nothing is copied.
                     For i1 = 0 To y
@@ -208,12 +208,10 @@ Public Class D_SetData
                             ' Trim is needed to build the file name.
                             If File.Exists(dbs(1) + "\" + Trim(Str(z1)) + ("YTPData.tdbx")) Then
                                 File.Copy(Path.Combine(dbs(1), Trim(Str(z1)) + "YTPData.tdbx"), Path.Combine(My.Application.Info.DirectoryPath + "\GData\", Trim(Str(z1)) + "YTPData.tdbx"), True)
-                                ' i1 and errorCopye are overwritten on each pass, so i1 reflects
-                                ' only the last file checked. One missing file anywhere still sets
-                                ' errorCopye to 1.
-                                i1 = 1
+                                ' i1 counts the files restored. One missing file anywhere still
+                                ' sets errorCopye to 1.
+                                i1 = i1 + 1
                             Else
-                                i1 = 0
                                 errorCopye = 1
                             End If
                         Next z1
@@ -382,11 +380,10 @@ Public Class D_SetData
 
         Catch ex As Exception
             MsgBox(" ОШИБКА: " + ex.Message, vbExclamation, "ВНИМАНИЕ!")
-        Finally
-            ' Exit Sub inside the Try still runs this Finally, so the program restarts after an
-            ' error and also when the folder dialog is cancelled.
-            Application.Restart()
+            Exit Sub
         End Try
+        ' The program restarts only after a completed transfer.
+        Application.Restart()
 
     End Sub
 End Class
