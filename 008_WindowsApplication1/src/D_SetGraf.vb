@@ -203,6 +203,7 @@ Public Class D_SetGraf
                     kp = kp - 1
                     tiniG(ac, 0) = ""
                     CIFRA()
+                    tiniG(1024, 3) = Trim(Str(kp))
                 Else
                     kp = kp - 1
                     tiniG(1024, 3) = Trim(Str(kp)) '****** 1024-й массив
@@ -290,6 +291,7 @@ Public Class D_SetGraf
                 End If
             Next
         Next
+        kp = 0
         View_dgvT_Edit()
     End Sub
 
