@@ -18,8 +18,6 @@ Public Class D_TM
             k = 0
         End If
 
-        MET_T1(clM100) = ListB1.SelectedIndex
-        MET_T(clM100) = ListB1.SelectedItem
         write_km_tr()
 
         'F2
@@ -239,14 +237,33 @@ Public Class D_TM
     Private Sub btnMd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMd.Click
 
 
+        Dim d, m As Integer
+
         ' Entry 0 and an empty selection are never deleted.
         If ListB1.SelectedIndex < 1 Then
             Exit Sub
         Else
+            d = ListB1.SelectedIndex
             ListB1.Items.RemoveAt(ListB1.SelectedIndex)
         End If
 
+        ' Markers keep pointing at the same entries after the list is compacted; a marker on the
+        ' removed entry falls back to entry 0.
+        For m = 1 To 6
+            If MET_T1(m) > d Then
+                MET_T1(m) = MET_T1(m) - 1
+            ElseIf MET_T1(m) = d Then
+                MET_T1(m) = 0
+            End If
+        Next
+
         save()
+        rbM1.Text = MET_Tb(MET_T1(1))
+        rbM2.Text = MET_Tb(MET_T1(2))
+        rbM3.Text = MET_Tb(MET_T1(3))
+        rbM4.Text = MET_Tb(MET_T1(4))
+        rbM5.Text = MET_Tb(MET_T1(5))
+        rbM6.Text = MET_Tb(MET_T1(6))
         write_km_tr()
     End Sub
 
@@ -260,7 +277,7 @@ Public Class D_TM
 
         j = ListB1.Items.Count
 
-        If j > 99 Then
+        If j > 100 Then
             MsgBox("Список переполнен", vbCritical + vbOKCancel + vbQuestion, "Предупреждение!")
             Exit Sub
         End If
@@ -275,15 +292,19 @@ Public Class D_TM
     End Sub
     Private Sub tbM_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tbM.KeyPress
 
-        ' KeyPress fires before the typed character reaches Text, so this tests the text as it was
-        ' before the key.
+        ' KeyPress fires before the typed character reaches Text, so the test is posted to run
+        ' after the key has been applied.
+        Me.BeginInvoke(New MethodInvoker(AddressOf tbM_TextCheck))
+
+    End Sub
+
+    Private Sub tbM_TextCheck()
         If tbM.Text <> "" Then
             btnMa.Enabled = True
         Else
             btnMa.Enabled = False
             btnMd.Enabled = False
         End If
-
     End Sub
 
     Private Sub ListB1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListB1.SelectedIndexChanged
