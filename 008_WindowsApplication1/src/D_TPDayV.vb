@@ -57,7 +57,7 @@ Public Class D_TPDayV
         For jjr = col1 To col1
             If jjr < 10 Then szapt = "0" & Trim(Str(jjr)) Else szapt = Trim(Str(jjr))
             For i1 = 1 To Int(BD_U(1, 13))
-                If BD_RU(i1, 1) <> "вакансия" Or BD_RU(i1, 1) <> "Вакансия" Or BD_RU(i1, 1) <> "ВАКАНСИЯ" Then
+                If BD_RU(i1, 1) <> "вакансия" And BD_RU(i1, 1) <> "Вакансия" And BD_RU(i1, 1) <> "ВАКАНСИЯ" Then
                     For i2 = 1 To 10
                         ' Slots 1 to 10 are read per worker. Val of an empty or zero slot gives
                         ' ide = -1, which ends that worker's list, so any slot after the first
@@ -123,6 +123,7 @@ Public Class D_TPDayV
                                 Me.DataGridViewD.Rows(Me.DataGridViewD.Rows.Count - 1).Cells(9).Style.BackColor = Color.White
                             End If
                         End If
+                        If Val(M_TP(i1, jjr, i2, 8)) <> 0 Then Continue For
                         ii = 0 : si = ""
                         si = sFind
                         ' Only TP(ide, 3) texts of at least 5 characters after Trim are searched.
