@@ -153,7 +153,7 @@ Public Class D_Find
                         CIi = CBin.SelectedIndex
 
                         If CBin.SelectedIndex = 0 Then                                  'определяем тип работы и проверяем условия поиска для него ===================== все
-                            If (nFind = 0 And TP(ii, 2) = sFind) Or (nFind = 1 And Val(TFind3) = Val(sFind)) Then         'условие поиска
+                            If (nFind = 0 And TP(ii, 2) = sFind) Or (nFind = 1 And TFind3 <> "" And Val(TFind3) = Val(sFind)) Then         'условие поиска
                                 ' Staff are numbered from 1 while grid rows start at 0. The day
                                 ' number is used directly as the column index, so column 0 is not
                                 ' a day.
@@ -176,7 +176,7 @@ Public Class D_Find
                         If CBin.SelectedIndex <> 0 Then                               'определяем тип работы и проверяем условия поиска для него ===================== не все(конкретный тип)
                             ' And binds tighter than Or, so the work-type filter only narrows the
                             ' item-number search. A card-number match passes whatever the type.
-                            If (TP(ii, 8) = TIi) And (nFind = 0 And TP(ii, 2) = sFind) Or (nFind = 1 And Val(TFind3) = Val(sFind)) Then         'условие поиска
+                            If (TP(ii, 8) = TIi) And (nFind = 0 And TP(ii, 2) = sFind) Or (nFind = 1 And TFind3 <> "" And Val(TFind3) = Val(sFind)) Then         'условие поиска
                                 Form2.dgv1.Rows(Bi - 1).Cells(Ci).Style.BackColor = Color.DeepPink
 
                                 counterF += 1     'счетчик найденных результатов

@@ -2,13 +2,19 @@ Imports System.Text.RegularExpressions
 
 Public Class D_TPDayV
     Dim s1 As String
+    Dim fPrev, pPrev As Boolean
     Declare Function GetAsyncKeyState Lib "user32.dll" (ByVal vKey As System.Windows.Forms.Keys) As Short
     Private Sub Timer1_Tick_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Try
             ' Hotkeys are polled by Timer1 through GetAsyncKeyState, so Ctrl+F and Ctrl+P work
-            ' only while the timer runs.
-            If (GetAsyncKeyState(Keys.LControlKey) And GetAsyncKeyState(Keys.F)) Then findd()
-            If (GetAsyncKeyState(Keys.LControlKey) And GetAsyncKeyState(Keys.P)) Then btnDP_Click(sender, e)
+            ' only while the timer runs. Each fires once when both keys go down while this form
+            ' is active.
+            Dim fWas As Boolean = fPrev
+            fPrev = Form.ActiveForm Is Me AndAlso GetAsyncKeyState(Keys.LControlKey) < 0 AndAlso GetAsyncKeyState(Keys.F) < 0
+            If fPrev And Not fWas Then findd()
+            Dim pWas As Boolean = pPrev
+            pPrev = Form.ActiveForm Is Me AndAlso GetAsyncKeyState(Keys.LControlKey) < 0 AndAlso GetAsyncKeyState(Keys.P) < 0
+            If pPrev And Not pWas Then btnDP_Click(sender, e)
         Catch ex As Exception
         End Try
     End Sub
@@ -146,7 +152,7 @@ Public Class D_TPDayV
                         ' TP(ide, 2) with sFind as text, and nFind 1 compares the number taken
                         ' from TP(ide, 3).
                         If TIi = "все" Or TIi = "" Then
-                            If nFind = 0 And TP(ide, 2) = sFind Or nFind = 1 And Val(iFun2) = Val(sFind) Then
+                            If nFind = 0 And TP(ide, 2) = sFind Or nFind = 1 And iFun2 <> "" And Val(iFun2) = Val(sFind) Then
                                 ' The highlight goes on the row just added and replaces the yellow
                                 ' and green marks set above. Cell 1 is LightCoral rather than
                                 ' LightPink, and the checks after the loop and in Activated test
@@ -164,7 +170,7 @@ Public Class D_TPDayV
                                 Me.DataGridViewD.Rows(Me.DataGridViewD.Rows.Count - 1).Cells(10).Style.BackColor = Color.LightPink
                             End If
                         Else
-                            If TP(ide, 8) = TIi And (nFind = 0 And TP(ide, 2) = sFind) Or nFind = 1 And Val(iFun2) = Val(sFind) Then
+                            If TP(ide, 8) = TIi And (nFind = 0 And TP(ide, 2) = sFind) Or nFind = 1 And iFun2 <> "" And Val(iFun2) = Val(sFind) Then
                                 Me.DataGridViewD.Rows(Me.DataGridViewD.Rows.Count - 1).Cells(0).Style.BackColor = Color.LightPink
                                 Me.DataGridViewD.Rows(Me.DataGridViewD.Rows.Count - 1).Cells(1).Style.BackColor = Color.LightCoral
                                 Me.DataGridViewD.Rows(Me.DataGridViewD.Rows.Count - 1).Cells(2).Style.BackColor = Color.LightPink

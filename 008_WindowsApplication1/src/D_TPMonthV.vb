@@ -2,15 +2,19 @@ Imports System.Text.RegularExpressions
 
 Public Class D_TPMonthV
     Private s1 As String
+    Private fPrev, pPrev As Boolean
     Declare Function GetAsyncKeyState Lib "user32.dll" (ByVal vKey As System.Windows.Forms.Keys) As Short
 
     Private Sub Timer1_Tick_1(sender As Object, e As EventArgs) Handles Timer1.Tick
         Try
-            ' The And is bitwise on the two Short states, so it is nonzero only when both keys
-            ' share a set bit; the high bit means the key is down now. Only left Ctrl counts. The
-            ' check repeats on every tick while the keys are held.
-            If (GetAsyncKeyState(Keys.LControlKey) And GetAsyncKeyState(Keys.F)) Then findd()
-            If (GetAsyncKeyState(Keys.LControlKey) And GetAsyncKeyState(Keys.P)) Then btnMP_Click(sender, e)
+            ' The high bit of a state means the key is down now. Each shortcut fires once when
+            ' both keys go down while this form is active. Only left Ctrl counts.
+            Dim fWas As Boolean = fPrev
+            fPrev = Form.ActiveForm Is Me AndAlso GetAsyncKeyState(Keys.LControlKey) < 0 AndAlso GetAsyncKeyState(Keys.F) < 0
+            If fPrev And Not fWas Then findd()
+            Dim pWas As Boolean = pPrev
+            pPrev = Form.ActiveForm Is Me AndAlso GetAsyncKeyState(Keys.LControlKey) < 0 AndAlso GetAsyncKeyState(Keys.P) < 0
+            If pPrev And Not pWas Then btnMP_Click(sender, e)
         Catch ex As Exception
 
         End Try
@@ -166,7 +170,7 @@ Public Class D_TPMonthV
                         If TIi = "все" Or TIi = "" Then
                             ' nFind 0 compares TP(n, 2) exactly with sFind. nFind 1 compares
                             ' numerically with the number found in the description.
-                            If Val(M_TP(i, t, k, 8)) = 0 And ((nFind = 0 And TP(n, 2) = sFind) Or (nFind = 1 And Val(s9) = Val(sFind))) Then
+                            If Val(M_TP(i, t, k, 8)) = 0 And ((nFind = 0 And TP(n, 2) = sFind) Or (nFind = 1 And s9 <> "" And Val(s9) = Val(sFind))) Then
                                 DataGridViewM.Rows(DataGridViewM.Rows.Count - 1).Cells(0).Style.BackColor = Color.LightPink
                                 ' The date cell gets LightCoral rather than LightPink, and the
                                 ' default-colour pass below relies on that difference.
@@ -182,7 +186,7 @@ Public Class D_TPMonthV
                                 DataGridViewM.Rows(DataGridViewM.Rows.Count - 1).Cells(10).Style.BackColor = Color.LightPink
                             End If
                         Else
-                            If Val(M_TP(i, t, k, 8)) = 0 And TP(n, 8) = TIi And ((nFind = 0 And TP(n, 2) = sFind) Or (nFind = 1 And Val(s9) = Val(sFind))) Then
+                            If Val(M_TP(i, t, k, 8)) = 0 And TP(n, 8) = TIi And ((nFind = 0 And TP(n, 2) = sFind) Or (nFind = 1 And s9 <> "" And Val(s9) = Val(sFind))) Then
                                 DataGridViewM.Rows(DataGridViewM.Rows.Count - 1).Cells(0).Style.BackColor = Color.LightPink
                                 DataGridViewM.Rows(DataGridViewM.Rows.Count - 1).Cells(1).Style.BackColor = Color.LightCoral
                                 DataGridViewM.Rows(DataGridViewM.Rows.Count - 1).Cells(2).Style.BackColor = Color.LightPink

@@ -2,19 +2,24 @@ Option Strict Off
 Imports System.Text.RegularExpressions
 Public Class D_TPPersonV
     Private s1 As String
+    Private fPrev, pPrev As Boolean
 
     Public Declare Function GetAsyncKeyState Lib "user32.dll" (ByVal vKey As System.Windows.Forms.Keys) As Short
 
     Private Sub Timer1_Tick_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Try
             ' The timer polls the keys so that Ctrl+F and Ctrl+P work whichever control has focus.
-            ' The bitwise And of the two results is nonzero only when both keys report a common
-            ' state bit, such as both being held down. Only the left Ctrl key is checked.
-            If (GetAsyncKeyState(Keys.LControlKey) And GetAsyncKeyState(Keys.F)) <> 0 Then
+            ' Each shortcut fires once when both keys go down while this form is active.
+            ' Only the left Ctrl key is checked.
+            Dim fWas As Boolean = fPrev
+            fPrev = Form.ActiveForm Is Me AndAlso GetAsyncKeyState(Keys.LControlKey) < 0 AndAlso GetAsyncKeyState(Keys.F) < 0
+            If fPrev And Not fWas Then
                 findd()
             End If
 
-            If (GetAsyncKeyState(Keys.LControlKey) And GetAsyncKeyState(Keys.P)) <> 0 Then
+            Dim pWas As Boolean = pPrev
+            pPrev = Form.ActiveForm Is Me AndAlso GetAsyncKeyState(Keys.LControlKey) < 0 AndAlso GetAsyncKeyState(Keys.P) < 0
+            If pPrev And Not pWas Then
                 btnOP_Click(sender, e)
             End If
 
@@ -75,7 +80,7 @@ Public Class D_TPPersonV
 
             ' Only the worker at row1 is shown.
             For i = row1 To row1
-                If BD_RU(i, 1) <> "вакансия" Or BD_RU(i, 1) <> "Вакансия" Or BD_RU(i, 1) <> "ВАКАНСИЯ" Then
+                If BD_RU(i, 1) <> "вакансия" And BD_RU(i, 1) <> "Вакансия" And BD_RU(i, 1) <> "ВАКАНСИЯ" Then
 
                     For ii = 1 To 10
                         ' The stored task number is one-based. An empty or zero value gives -1 and
@@ -176,6 +181,7 @@ Public Class D_TPPersonV
 
                         End If
 
+                        If Val(M_TP(i, day, ii, 8)) <> 0 Then Continue For
                         icou = 0
                         s22 = ""
                         Dim s01 As String = sFind
@@ -221,7 +227,7 @@ Public Class D_TPPersonV
                         ' numerically.
                         If (TIi = "все") Or (TIi = "") Then
 
-                            If ((nFind = 0 And TP(nom1, 2) = sFind) Or (nFind = 1 And Val(Tmp1Str) = Val(sFind))) Then
+                            If ((nFind = 0 And TP(nom1, 2) = sFind) Or (nFind = 1 And Tmp1Str <> "" And Val(Tmp1Str) = Val(sFind))) Then
 
                                 ' LightCoral in cell 1 and LightPink in cell 0 mark a match. The
                                 ' loop below and the Activated handler test exactly these colours,
@@ -239,7 +245,7 @@ Public Class D_TPPersonV
                                 DataGridViewO.Rows(DataGridViewO.Rows.Count - 1).Cells(10).Style.BackColor = System.Drawing.Color.LightPink
                             End If
                         Else
-                            If (TP(nom1, 8) = TIi) And ((nFind = 0 And TP(nom1, 2) = sFind) Or (nFind = 1 And Val(Tmp1Str) = Val(sFind))) Then
+                            If (TP(nom1, 8) = TIi) And ((nFind = 0 And TP(nom1, 2) = sFind) Or (nFind = 1 And Tmp1Str <> "" And Val(Tmp1Str) = Val(sFind))) Then
                                 DataGridViewO.Rows(DataGridViewO.Rows.Count - 1).Cells(0).Style.BackColor = System.Drawing.Color.LightPink
                                 DataGridViewO.Rows(DataGridViewO.Rows.Count - 1).Cells(1).Style.BackColor = System.Drawing.Color.LightCoral
                                 DataGridViewO.Rows(DataGridViewO.Rows.Count - 1).Cells(2).Style.BackColor = System.Drawing.Color.LightPink
