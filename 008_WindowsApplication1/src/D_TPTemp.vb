@@ -183,7 +183,7 @@ Public Class D_TPTemp
                         If xNZ = j Then 'проверка для того чтобы выводить по значению xNZ
                             k = Len(TP(p, 5))
                             'цвет строки если V
-                            If yTPTmp(TTT, YY, p) <> 1 Then
+                            If t_yTPTmp(TTT, YY, p) <> 1 Then
                                 If pp2 <> xNZ Then
                                     pp3 += 1
                                     If pp3 = 11 Then pp3 = 1
@@ -400,6 +400,7 @@ Public Class D_TPTemp
     End Sub
 
     Private Sub BtnD_Click(sender As Object, e As EventArgs) Handles BtnD.Click 'выбрать все пункты
+        CLIK = 0
         Dim i As Integer
         For i = 0 To 1023
             t_yTPTmp(TTT, YY, i) = 0
@@ -469,6 +470,7 @@ Public Class D_TPTemp
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click 'сбросить все пункты в этом году
+        CLIK = 0
         Dim i As Integer
         For i = 0 To 1023
             t_yTPTmp(TTT, YY, i) = 1
@@ -975,6 +977,7 @@ Public Class D_TPTemp
         ' An empty TextBox1 stores "", which brings back the original №ТД and clears the column 9
         ' tick on the next draw.
         t_tpTXT_(bb, 0) = Trim(TextBox1.Text)
+        CLIK = 0
         Me.Cursor = System.Windows.Forms.Cursors.AppStarting
         View_dgvT_Edit()
         ' Redrawing resets the grid order and scroll, so it scrolls back to the row index of the
