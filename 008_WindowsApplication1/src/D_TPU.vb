@@ -60,15 +60,15 @@ Public Class D_TPU
     Private Sub CLB_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CLB.SelectedIndexChanged
         If CLB.GetItemCheckState(CLB.SelectedIndex) = CheckState.Checked Then
             ' Section rows start at 1, while list indices start at 0.
+            If tRUTPTmp(CLB.SelectedIndex + 1, 1) <> "1" Then Trab += 1
             tRUTPTmp(CLB.SelectedIndex + 1, 1) = "1"
 
             tRUTPTmp(CLB.SelectedIndex + 1, 2) = CLB.SelectedItem
-            Trab += 1
 
         Else
+            If tRUTPTmp(CLB.SelectedIndex + 1, 1) = "1" Then Trab -= 1
             tRUTPTmp(CLB.SelectedIndex + 1, 1) = ""
             tRUTPTmp(CLB.SelectedIndex + 1, 2) = ""
-            Trab -= 1
             ' Keeps the section count from going negative.
             If Trab < 0 Then Trab = 0
         End If
@@ -84,7 +84,7 @@ Public Class D_TPU
         Tstate = 1
         tRUTPTmp(31, 2) = TextBox1.Text : tRUTPTmp(32, 2) = TextBox2.Text : tRUTPTmp(33, 2) = TextBox3.Text : tRUTPTmp(34, 2) = TextBox4.Text : tRUTPTmp(35, 2) = TextBox5.Text
         tRUTPTmp(36, 2) = TextBox6.Text : tRUTPTmp(37, 2) = TextBox7.Text : tRUTPTmp(38, 2) = TextBox8.Text : tRUTPTmp(39, 2) = TextBox9.Text
-        If cb2.Checked = True Then tRUTPTmp(31, 1) = "1"
+        tRUTPTmp(31, 1) = "1"
         If cb2.Checked = True Then tRUTPTmp(32, 1) = "1" : Tstate = Tstate + 1 Else tRUTPTmp(32, 1) = "" : tRUTPTmp(32, 2) = ""
         If cb3.Checked = True Then tRUTPTmp(33, 1) = "1" : Tstate = Tstate + 1 Else tRUTPTmp(33, 1) = "" : tRUTPTmp(33, 2) = ""
         If cb4.Checked = True Then tRUTPTmp(34, 1) = "1" : Tstate = Tstate + 1 Else tRUTPTmp(34, 1) = "" : tRUTPTmp(34, 2) = ""
