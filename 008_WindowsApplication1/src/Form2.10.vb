@@ -47,14 +47,14 @@ Partial Public Class Form2
             Case 2
                 edcls = 1
                 col3 = Ncol
-                colM1 = Kcol
+                colTPend = Kcol
                 If col3 < 1 Then
                     col3 = 1
                 End If
-                If colM1 > LearnMonth(intMonth) Then
-                    colM1 = LearnMonth(intMonth)
+                If colTPend > LearnMonth(intMonth) Then
+                    colTPend = LearnMonth(intMonth)
                 End If
-                NULL_PersonaCOPYtehproc(row1, col3, colM1)
+                NULL_PersonaCOPYtehproc(row1, col3, colTPend)
 
                 BackNULL(row1) = 0
 
@@ -156,7 +156,7 @@ Partial Public Class Form2
     End Sub
 
     Private Sub ContextMenuBtnPaste_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles ContextMenuBtnPaste.ItemClicked
-        Dim result, rr, ch As Int16
+        Dim result, rr, ch, colT2 As Int16
 
         ' Vacancy rows are never pasted into.
         If BD_RU(row2, 1) = "вакансия" Or BD_RU(row2, 1) = "Вакансия" Or BD_RU(row2, 1) = "ВАКАНСИЯ" Then
@@ -207,17 +207,15 @@ Partial Public Class Form2
 
                 edcls = 1
                 col4 = Ncol
-                ' colM2 is also the end of the last shift copy, so this paste end becomes the
-                ' source end of a later shift paste.
-                colM2 = Kcol
+                colT2 = Kcol
                 If col4 < 1 Then
                     col4 = 1
                 End If
-                If colM2 > LearnMonth(intMonth) Then
-                    colM2 = LearnMonth(intMonth)
+                If colT2 > LearnMonth(intMonth) Then
+                    colT2 = LearnMonth(intMonth)
                 End If
                 ' The source range is the one stored by the last tech-process copy.
-                NULL_PersonaPASTEtehproc(row1, col4, colM2, col3, colM1)
+                NULL_PersonaPASTEtehproc(row1, col4, colT2, col3, colTPend)
 
                 BackNULL(row1) = 0
 
@@ -227,14 +225,14 @@ Partial Public Class Form2
 
                 edcls = 1
                 col4 = Ncol
-                colM2 = Kcol
+                colT2 = Kcol
                 If col4 < 1 Then
                     col4 = 1
                 End If
-                If colM2 > LearnMonth(intMonth) Then
-                    colM2 = LearnMonth(intMonth)
+                If colT2 > LearnMonth(intMonth) Then
+                    colT2 = LearnMonth(intMonth)
                 End If
-                Second_PasteTP(row1, col4, colM2, col3, colM1)
+                Second_PasteTP(row1, col4, colT2, col3, colTPend)
 
                 BackNULL(row1) = 0
         End Select

@@ -7,13 +7,15 @@ Partial Public Class Form2
 
 #Region "!! ~SB сетка График !~ 2"
 
+    Private colTPend As Short
+
     Private Sub ContextMenuStrip1_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles ContextMenuStrip1.ItemClicked
         'контестное меню таблицы
 
         Call GetSelectInfoC(dgv1)
 
         Dim i, j, k As Short
-        Dim Cmen, RuSMid As Short
+        Dim Cmen, RuSMid, colT2 As Short
         Dim SM1, SM2 As String
 
         ' Vacancy rows ignore every item. The name is matched only in these three spellings.
@@ -134,15 +136,14 @@ Partial Public Class Form2
 
             Case 7      ' копировать техпроцесс
                 edcls = 1
-                ' colM1 is also the end of the shift clipboard range. Here it becomes the end of
-                ' the work-process range, so a later shift paste reads this value as its source
-                ' end.
+                ' colTPend holds the end of the work-process range, kept apart from the shift
+                ' clipboard range.
                 col3 = colN
-                colM1 = colK
+                colTPend = colK
 
                 If col3 < 1 Then col3 = 1
-                If colM1 > LearnMonth(intMonth) Then colM1 = LearnMonth(intMonth)
-                Call NULL_PersonaCOPYtehproc(row1, col3, colM1)
+                If colTPend > LearnMonth(intMonth) Then colTPend = LearnMonth(intMonth)
+                Call NULL_PersonaCOPYtehproc(row1, col3, colTPend)
                 BackNULL(row1) = 0
 
                 tsmi_PasteTPz.Enabled = True
@@ -162,12 +163,12 @@ Partial Public Class Form2
 
                 edcls = 1
                 col3 = colN
-                colM1 = colK
+                colTPend = colK
 
 
                 If col3 < 1 Then col3 = 1
-                If colM1 > LearnMonth(intMonth) Then colM1 = LearnMonth(intMonth)
-                Call NULL_PersonaCUTtehproc(row1, col3, colM1)
+                If colTPend > LearnMonth(intMonth) Then colTPend = LearnMonth(intMonth)
+                Call NULL_PersonaCUTtehproc(row1, col3, colTPend)
                 BackNULL(row1) = 2
 
                 tsmi_PasteTPz.Enabled = True
@@ -185,12 +186,12 @@ Partial Public Class Form2
 
                 edcls = 1
                 col4 = colN
-                colM2 = colK
+                colT2 = colK
                 If col4 < 1 Then col4 = 1
-                If colM2 > LearnMonth(intMonth) Then colM2 = LearnMonth(intMonth)
-                ' The source range is col3..colM1 from the last work-process copy or cut, not from
+                If colT2 > LearnMonth(intMonth) Then colT2 = LearnMonth(intMonth)
+                ' The source range is col3..colTPend from the last work-process copy or cut, not from
                 ' the shift clipboard.
-                Call NULL_PersonaPASTEtehproc(row1, col4, colM2, col3, colM1)
+                Call NULL_PersonaPASTEtehproc(row1, col4, colT2, col3, colTPend)
 
                 BackNULL(row1) = 0
 
@@ -202,10 +203,10 @@ Partial Public Class Form2
 
                 edcls = 1
                 col4 = colN
-                colM2 = colK
+                colT2 = colK
                 If col4 < 1 Then col4 = 1
-                If colM2 > LearnMonth(intMonth) Then colM2 = LearnMonth(intMonth)
-                Call Second_PasteTP(row1, col4, colM2, col3, colM1)
+                If colT2 > LearnMonth(intMonth) Then colT2 = LearnMonth(intMonth)
+                Call Second_PasteTP(row1, col4, colT2, col3, colTPend)
 
                 BackNULL(row1) = 0
 
