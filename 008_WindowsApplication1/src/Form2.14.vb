@@ -12,7 +12,7 @@ Partial Public Class Form2
         If str0 = "" Then Exit Sub
 
         For j = 1 To Int(BD_U(1, 13))
-            If BD_RU(j, 1) <> "вакансия" Or BD_RU(j, 1) <> "Вакансия" Or BD_RU(j, 1) <> "ВАКАНСИЯ" Then
+            If BD_RU(j, 1) <> "вакансия" And BD_RU(j, 1) <> "Вакансия" And BD_RU(j, 1) <> "ВАКАНСИЯ" Then
 
                 For kTP = 1 To LearnMonth(intMonth)
                     ' A day holds at most 10 item slots, read until the first empty one.
@@ -26,8 +26,8 @@ Partial Public Class Form2
                         ' The match is on the exact trimmed text of TP column 2, so "9.10" does
                         ' not match "9.1".
                         If str2 = str0 Then
-                            k = 1
-                            If k = 5 Then
+                            k = k + 1
+                            If k Mod 5 = 0 Then
                                 tpicp(j, kTP) = BD_RU(j, 2) & " - " & LTrim(Trim(Str(kTP))) & "-го, " & vbLf
                             Else
                                 tpicp(j, kTP) = BD_RU(j, 2) & " - " & LTrim(Trim(Str(kTP))) & "-го, "
@@ -196,6 +196,7 @@ Partial Public Class Form2
                 Else
                     view_ListTP_all()
                 End If
+                Exit Sub
             End If
 
 
@@ -231,7 +232,7 @@ Partial Public Class Form2
 
 
         For i = 1 To Int(BD_U(1, 13))
-            If BD_RU(i, 1) <> "вакансия" Or BD_RU(i, 1) <> "Вакансия" Or BD_RU(i, 1) <> "ВАКАНСИЯ" Then
+            If BD_RU(i, 1) <> "вакансия" And BD_RU(i, 1) <> "Вакансия" And BD_RU(i, 1) <> "ВАКАНСИЯ" Then
 
                 For j = 1 To LearnMonth(intMonth)
                     For m = 1 To 10
