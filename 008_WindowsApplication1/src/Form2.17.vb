@@ -91,14 +91,18 @@ Partial Public Class Form2
         ' Silver instead of the system highlight.
         Dim SelectBackColor As Color = If((Object.Equals(e.BackColor, ListBoxRe.BackColor)), ListBoxRe.BackColor, Color.Silver)
 
-        e.Graphics.FillRectangle(New SolidBrush(SelectBackColor), e.Bounds)
+        Using selBrush As New SolidBrush(SelectBackColor)
+            e.Graphics.FillRectangle(selBrush, e.Bounds)
+        End Using
 
-        e.Graphics.DrawString(ListBoxRe.Items(e.Index).ToString(), ListBoxRe.Font, Brushes.Black, e.Bounds, New StringFormat With {
+        Using sf As New StringFormat With {
             .Alignment = StringAlignment.Near,
             .LineAlignment = StringAlignment.Center,
             .Trimming = StringTrimming.None,
             .FormatFlags = StringFormatFlags.NoWrap
-        })
+        }
+            e.Graphics.DrawString(ListBoxRe.Items(e.Index).ToString(), ListBoxRe.Font, Brushes.Black, e.Bounds, sf)
+        End Using
     End Sub
 
     Private Sub ListBoxRe_MouseClick(sender As Object, e As MouseEventArgs) Handles ListBoxRe.MouseClick
