@@ -160,9 +160,9 @@ Partial Public Class Form2
         Me.cbtnPRINT.FlatAppearance.BorderSize = 0
     End Sub
     Private Sub cbtnEDIT_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbtnEDIT.Click, РедакторToolStripMenuItem.Click
-        ' The mode follows cbtnEDIT's check state as it stands when the event fires, whether the
-        ' button or the menu item raised it.
-        If Me.cbtnEDIT.CheckState = CheckState.Unchecked Then
+        ' A button click follows cbtnEDIT's check state as it stands when the event fires; the
+        ' menu item always switches to edit mode.
+        If Me.cbtnEDIT.CheckState = CheckState.Unchecked AndAlso sender IsNot Me.РедакторToolStripMenuItem Then
             EDIT_VIEW(0)
         Else
             EDIT_VIEW(1)
