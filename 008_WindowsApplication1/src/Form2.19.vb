@@ -323,8 +323,8 @@ Partial Public Class Form2
                         LRK(cnt1) = 0
                         F_Load3(cnt1)
                         ' Per-worker progress starts at 60 and adds 1 per worker with Maximum 100,
-                        ' e.g. worker 5 gives 65. Value may not exceed Maximum.
-                        ProgressBar1.Value = Pb1 * (0.6 + cnt1 * 0.01)
+                        ' e.g. worker 5 gives 65. Value may not exceed Maximum, so it is capped there.
+                        ProgressBar1.Value = Min(Pb1 * (0.6 + cnt1 * 0.01), ProgressBar1.Maximum)
                     Next cnt1
                     ' The first worker becomes current, so row1 is 1 and the check at the tab
                     ' caption below always takes its first branch here.
