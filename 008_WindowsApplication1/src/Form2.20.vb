@@ -270,7 +270,7 @@ Partial Public Class Form2
     Private Sub Form1_Base_MouseWheel(sender As Object, e As MouseEventArgs) Handles Me.MouseWheel
         Dim vel As Integer
         vel = e.Delta * SystemInformation.MouseWheelScrollLines / 60
-        Dim test(254) As Byte
+        Dim test(255) As Byte
         Call GetKeyboardState(test(0))
 
 

@@ -541,7 +541,7 @@ Partial Module Mod_SM_Paste
                 '________________________ alt+9 если в  последний день месяца
                 If col1 = LearnMonth(intMonth) Then
                     '++++++++++++ узнаем статут capslock
-                    Dim keyState(0 To 254) As Byte
+                    Dim keyState(0 To 255) As Byte
                     ' Index 20 is the Caps Lock virtual-key code. The byte is tested as a Boolean,
                     ' so any nonzero value counts, whether the toggle bit or the key-down bit is
                     ' set.

@@ -1,5 +1,5 @@
 Partial Module Mod_SM_Paste
-    Public kState(254) As Byte
+    Public kState(255) As Byte
     Public rPP As Short
     Public cPP As Short
     Sub PICT_View()
