@@ -239,7 +239,9 @@ Public Class D_Brigada2
             ' back to test_no_delet.jpg.
             Dim fs As New System.IO.FileStream(My.Application.Info.DirectoryPath & "\GData\Photo\" & TBox_TablN1.Text & ".jpg", IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.Delete)
             Try
-                PictureBox2.Image = Drawing.Bitmap.FromStream(fs)
+                Using img As Drawing.Image = Drawing.Bitmap.FromStream(fs)
+                    PictureBox2.Image = New Drawing.Bitmap(img)
+                End Using
             Finally
                 If Not fs Is Nothing Then
                     fs.Dispose()

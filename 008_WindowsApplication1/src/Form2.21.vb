@@ -190,7 +190,9 @@ Partial Public Class Form2
             ' The photo file is named by column 5. FileShare.Delete lets the file be deleted while
             ' it is open.
             Using fs As New FileStream(My.Application.Info.DirectoryPath & "\GData\Photo\" & BD_RU(S, 5) & ".jpg", FileMode.Open, FileAccess.Read, FileShare.Delete)
-                PictureBox_1.Image = Image.FromStream(fs) : PictureBox1.Image = Image.FromStream(fs)
+                Using img As Image = Image.FromStream(fs)
+                    PictureBox_1.Image = New Bitmap(img) : PictureBox1.Image = New Bitmap(img)
+                End Using
             End Using
         Catch ex As Exception
             ' Any failure, whether a missing file or an unreadable image, shows the placeholder.
