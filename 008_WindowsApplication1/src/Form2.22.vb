@@ -41,7 +41,7 @@ Partial Public Class Form2
             L_HoD.Text = GR(sS, 34, 4)
             L_HoD1.Text = GR(sS, 34, 4)
             L_HoH.Text = Math.Round(GR(sS, 34, 5), 1)
-            L_HoH1.Text = GR(sS, 34, 5)
+            L_HoH1.Text = Math.Round(GR(sS, 34, 5), 1)
             L_BoD.Text = GR(sS, 34, 2)
             L_BoD1.Text = GR(sS, 34, 2)
             L_BoH.Text = GR(sS, 32, 5)
