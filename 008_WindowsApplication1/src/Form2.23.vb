@@ -223,7 +223,8 @@ Partial Public Class Form2
             ' Shown once after all workers, and only when no exception occurred.
             MsgBox("Не забудте установить дополнительные выходные! Руководствуйтесь утвержденным типовым графиком сменности на год")
         Catch ex As Exception
-            MsgBox("ERROR")
+            MsgBox("ERROR" & vbLf & ex.Message)
+            Logi("Событие: " & Format(Now(), "yyyy-MM-dd HH-mm-ss") & " sub=auto_smena " & vbLf & "Ошибка: " & vbLf & ex.ToString & vbLf & " ------------------------------------------" & vbLf)
         End Try
 
     End Sub
