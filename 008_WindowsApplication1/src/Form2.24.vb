@@ -170,6 +170,7 @@ Partial Class Form2
                 ' 2 = 12 gives 4.0. With field 2 from 13 to 21 and field 5 = 0, OB of the
                 ' employee's column 23 is also taken off.
                 If GR(row1, c, 1) > 0 And GR(row1, c, 1) < 50 And GR(row1, c, 3) = 0 Then
+                    nh = 0
                     If GR(row1, c, 2) = 20 And GR(row1, c, 5) = 1 Then nh = GR(row1, c, 2) - GR(row1, c, 1)
                     If GR(row1, c, 2) <= 21 And GR(row1, c, 2) > 12 And GR(row1, c, 5) = 0 Then nh = GR(row1, c, 2) - GR(row1, c, 1) - OB(Val(BD_RU(row1, 23)))
                     If GR(row1, c, 2) < 13 Then nh = GR(row1, c, 2) - GR(row1, c, 1)
