@@ -283,7 +283,7 @@ Partial Public Class Form2
                         ' Index 0 of CBin means no filter; any other index requires TP column 8 to
                         ' equal the selected text.
                         If CBin.SelectedIndex = 0 Then
-                            If (nFind = 0 And TP(Kscan, 2) = sFind) Or (nFind = 1 And Val(str1) = Val(sFind)) Then 'отработка совпадения при обработке базы
+                            If (nFind = 0 And TP(Kscan, 2) = sFind) Or (nFind = 1 And str1 <> "" And Val(str1) = Val(sFind)) Then 'отработка совпадения при обработке базы
 
                                 ' Employees are 1-based but grid rows are 0-based, so employee i
                                 ' is row i - 1; column j is day j, and column 0 holds no day.
@@ -303,7 +303,7 @@ Partial Public Class Form2
 
                         If CBin.SelectedIndex <> 0 Then
 
-                            If (TP(Kscan, 8) = TIi And (nFind = 0 And TP(Kscan, 2) = sFind) Or (nFind = 1 And Val(str1) = Val(sFind))) Then
+                            If (TP(Kscan, 8) = TIi And (nFind = 0 And TP(Kscan, 2) = sFind) Or (nFind = 1 And str1 <> "" And Val(str1) = Val(sFind))) Then
                                 dgv1.Rows(i - 1).Cells(j).Style.BackColor = Color.DeepPink
                                 k = k + 1
                                 If k / 4 = Int(k / 4) Then

@@ -259,6 +259,7 @@ Partial Public Class Form2
 
                 End If
 
+                If Val(M_TP(rowCeng, col2, ddm, 8)) <> 0 Then Continue For
                 fsub = TP(dm, 3)
                 fsubNo = ""
                 Dim gg() As String
@@ -284,7 +285,7 @@ Partial Public Class Form2
                 ' nFind 0 searches by exact text of TP(dm, 2); nFind 1 searches by a number found
                 ' in the name. Only the most recently added row is tinted.
                 If (nFind = 0 And TP(dm, 2) = sFind) _
-                    Or (nFind = 1 And Val(fsubNo) = Val(sFind)) Then
+                    Or (nFind = 1 And fsubNo <> "" And Val(fsubNo) = Val(sFind)) Then
                     DataGridView1.Rows(DataGridView1.Rows.Count - 1).DefaultCellStyle.BackColor = Color.LightPink
                 End If
 

@@ -28,7 +28,7 @@ Partial Public Class Form2
             ' Slot 1 holds the work item's row in TP plus one, so "5" reads TP row 4. An empty
             ' slot gives Val 0, so n = -1.
             Dim n As Int32 = (Val(M_TP(row2, col2, i, 1)) - 1) ' индекс в массиве до вставки добавлено единица !!  
-            If n <> 0 Then
+            If n >= 0 Then
                 g_txt_plus.Add(M_TP(row2, col2, i, 1))
                 mylist.Add(M_TP(row2, col2, i, 1))
             End If
@@ -141,11 +141,11 @@ Partial Public Class Form2
             ' 2) must equal sFind as text. With nFind = 1 a number in the item text must equal
             ' sFind by value. Pink replaces the colour set above.
             If TIi = "все" Or TIi = "" Then
-                If nFind = 0 And TP(n, 2) = sFind Or nFind = 1 And Val(m) = Val(sFind) Then
+                If nFind = 0 And TP(n, 2) = sFind Or nFind = 1 And m <> "" And Val(m) = Val(sFind) Then
                     DataGridView1.Rows(DataGridView1.Rows.Count - 1).DefaultCellStyle.BackColor = Color.LightPink
                 End If
             Else
-                If TP(n, 8) = TIi And (nFind = 0 And TP(n, 2) = sFind) Or nFind = 1 And Val(m) = Val(sFind) Then
+                If TP(n, 8) = TIi And (nFind = 0 And TP(n, 2) = sFind) Or nFind = 1 And m <> "" And Val(m) = Val(sFind) Then
                     DataGridView1.Rows(DataGridView1.Rows.Count - 1).DefaultCellStyle.BackColor = Color.LightPink
                 End If
             End If
@@ -198,7 +198,7 @@ Partial Public Class Form2
         End If
 
         For x As Integer = Nrow To Krow
-            If BD_RU(x, 1) <> "вакансия" Or BD_RU(x, 1) <> "Вакансия" Or BD_RU(x, 1) <> "ВАКАНСИЯ" Then
+            If BD_RU(x, 1) <> "вакансия" And BD_RU(x, 1) <> "Вакансия" And BD_RU(x, 1) <> "ВАКАНСИЯ" Then
                 For y = 1 To 10
 
                     Dim n As Int32 = (Val(M_TP(x, col2, y, 1)) - 1) ' индекс в массиве до вставки добавлено единица !! 
@@ -235,7 +235,7 @@ Partial Public Class Form2
         DataGridView1.Rows.Clear()
 
         For x As Integer = Nrow To Krow
-            If BD_RU(x, 1) <> "вакансия" Or BD_RU(x, 1) <> "Вакансия" Or BD_RU(x, 1) <> "ВАКАНСИЯ" Then
+            If BD_RU(x, 1) <> "вакансия" And BD_RU(x, 1) <> "Вакансия" And BD_RU(x, 1) <> "ВАКАНСИЯ" Then
                 For y = 1 To 10
 
                     Dim n As Int32 = (Val(M_TP(x, col2, y, 1)) - 1) ' индекс в массиве до вставки добавлено единица !!
@@ -298,6 +298,7 @@ Partial Public Class Form2
                         DataGridView1.Rows(DataGridView1.Rows.Count - 1).Cells(6).Style.BackColor = Color.Moccasin
                         DataGridView1.Rows(DataGridView1.Rows.Count - 1).Cells(7).Style.BackColor = Color.Moccasin
                     End If
+                    If Val(M_TP(x, col2, y, 8)) <> 0 Then Continue For
                     ' Unlike the single-employee view, the whole TP(n, 3) text is searched here,
                     ' not a 5-character window.
                     Dim s_1 As String = TP(n, 3)
@@ -312,12 +313,12 @@ Partial Public Class Form2
                         If Val(splitted(c)) = Val(sFind) Then m = Trim(splitted(c))
                     Next
                     If TIi = "все" Or TIi = "" Then
-                        If nFind = 0 And TP(n, 2) = sFind Or nFind = 1 And Val(m) = Val(sFind) Then
+                        If nFind = 0 And TP(n, 2) = sFind Or nFind = 1 And m <> "" And Val(m) = Val(sFind) Then
                             DataGridView1.Rows(DataGridView1.Rows.Count - 1).DefaultCellStyle.BackColor = Color.LightPink
                         End If
                     Else
 
-                        If TP(n, 8) = TIi And (nFind = 0 And TP(n, 2) = sFind) Or nFind = 1 And Val(m) = Val(sFind) Then
+                        If TP(n, 8) = TIi And (nFind = 0 And TP(n, 2) = sFind) Or nFind = 1 And m <> "" And Val(m) = Val(sFind) Then
                             DataGridView1.Rows(DataGridView1.Rows.Count - 1).DefaultCellStyle.BackColor = Color.LightPink
                         End If
                     End If
