@@ -93,6 +93,7 @@ Partial Public Class Form2
                 Panel01.Top = SplitContainer3.Top + SplitContainer3.Panel1.Height - 150
                 Dim Dc As Graphics
                 Dc = Panel01.Parent.CreateGraphics
+                Dc.Dispose()
 
                 ' Showing the panel raises Panel01_VisibleChanged, which indexes by riv, row1 and
                 ' col1, so these must already point at this row.
@@ -263,7 +264,10 @@ Partial Public Class Form2
             End If
 
         Catch ex As Exception
-
+            Logi("Событие: " & Format(Now(), "yyyy-MM-dd HH-mm-ss") & " sub=BtnOKDate_Click " & vbLf &
+                "Ошибка: " & vbLf & ex.ToString & vbLf &
+                " ------------------------------------------" & vbLf)
+            MsgBox(" ОШИБКА: " & ex.Message, MsgBoxStyle.Exclamation, "ВНИМАНИЕ!")
             Panel01.Visible = False
         End Try
 
@@ -315,6 +319,10 @@ Partial Public Class Form2
             End If
 
         Catch ex As Exception
+            Logi("Событие: " & Format(Now(), "yyyy-MM-dd HH-mm-ss") & " sub=BtnCancelDate_Click " & vbLf &
+                "Ошибка: " & vbLf & ex.ToString & vbLf &
+                " ------------------------------------------" & vbLf)
+            MsgBox(" ОШИБКА: " & ex.Message, MsgBoxStyle.Exclamation, "ВНИМАНИЕ!")
             Panel01.Visible = False
         End Try
         Panel01.Visible = False
