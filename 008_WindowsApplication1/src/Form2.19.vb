@@ -224,6 +224,7 @@ Partial Public Class Form2
             Call Write_MyGRAFIC2()
             Call PRO_RegS_A("20-последний гр.", NameFiGr)
             MessageBoxTimeOut(Me.Handle, "График работы сохранен", "Программа Grafik+", vbInformation, 0, 500)
+            edcls = 0
         End If
         ' On Cancel NameFiGr is unchanged, so this re-assigns the previous name and the title is
         ' refreshed anyway.
@@ -257,7 +258,6 @@ Partial Public Class Form2
         Call Write_MyGRAFIC2()
         Call PRO_RegS_A("20-последний гр.", NameFiGr)
         MessageBoxTimeOut(Me.Handle, "График работы сохранен", "Программа Grafik+", vbInformation, 0, 500)
-        ' edcls is reset only by Save, not by Save As.
         edcls = 0
         NameFiGrO = NameFiGr
         NAME_WIN_G()

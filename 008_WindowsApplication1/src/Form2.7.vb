@@ -87,7 +87,7 @@ Partial Public Class Form2
                         Else
                             I = (FD_KOL2 + 1) * 32 + 10
                         End If
-                        If Me.Height > 945 And Int(BD_U(1, 13)) > 17 Then
+                        If Me.Height > 945 And Int(BD_U(1, 13)) > 14 Then
                             I = x * 32 + 10
                         End If
                         SplitContainer3.SplitterDistance = I + 1
@@ -506,6 +506,7 @@ Partial Public Class Form2
 
             PRO_RegS_A("20-последний гр.", NameFiGr)
             MessageBoxTimeOut(Me.Handle, "График работы сохранен", "Программа Grafik+", MsgBoxStyle.Information, 0, 1000)
+            edcls = 0
         End If
         ' Also runs when the dialog is cancelled. NameFiGrO then takes whatever NameFiGr held
         ' before.
