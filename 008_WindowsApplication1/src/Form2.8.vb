@@ -87,7 +87,7 @@ Partial Public Class Form2
                         ' refuse to run until at least one LRK entry is made non-zero again.
                         LRK(i) = 0 'для выборочного рабочего журнала
                         F_Load3(i)
-                        ProgressBar1.Value = pb1 * (0.6 + i * 0.01)
+                        ProgressBar2.Value = Math.Min(pb1, pb1 * (0.6 + i * 0.01))
                     Next
                     row1 = 1
                     row = 1
