@@ -169,6 +169,7 @@ Partial Public Class Form2
                 If col3 < 1 Then col3 = 1
                 If colTPend > LearnMonth(intMonth) Then colTPend = LearnMonth(intMonth)
                 Call NULL_PersonaCUTtehproc(row1, col3, colTPend)
+                If checkTP2(row1, col3, colTPend) <> "" Then Exit Select
                 BackNULL(row1) = 2
 
                 tsmi_PasteTPz.Enabled = True

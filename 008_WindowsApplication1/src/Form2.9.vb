@@ -63,6 +63,7 @@ Partial Public Class Form2
 
         ' Runs on both paths, so the wait cursor is always reset.
         Me.Cursor = Cursors.Default
+        client.Dispose()
 
     End Sub
 
@@ -245,10 +246,11 @@ Partial Public Class Form2
                 Clip()
                 edcls = 1
                 col3 = Ncol
-                colM1 = Kcol
+                colTPend = Kcol
                 If col3 < 1 Then col3 = 1
-                If colM1 > LearnMonth(intMonth) Then colM1 = LearnMonth(intMonth)
-                NULL_PersonaCUTtehproc(row1, col3, colM1)
+                If colTPend > LearnMonth(intMonth) Then colTPend = LearnMonth(intMonth)
+                NULL_PersonaCUTtehproc(row1, col3, colTPend)
+                If checkTP2(row1, col3, colTPend) <> "" Then Exit Select
                 BackNULL(row1) = 2
                 tsmi_PasteTPz.Enabled = True : tsmiPasteTpZ.Enabled = True
                 ' Paste-to-all is enabled only when the cut covers a single day.
