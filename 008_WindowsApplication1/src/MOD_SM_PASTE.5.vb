@@ -434,6 +434,21 @@ Partial Module Mod_SM_Paste
                     colIm = col1
                     PICT_View()
                     Exit Select
+                Else
+
+                    If SM3 = 1 Then
+                        GR(row1, col1, 1) = s1
+                        GR(row1, col1, 2) = s2
+                        GR(row1, col1, 4) = SM4
+                        GR(row1, col1, 5) = 0
+                        If even(col1) = True Then
+                            NFicon = LTrim(Str(GR(row1, col1, 1))) + "_" + LTrim(Str(GR(row1, col1, 2))) + "U_" + LTrim(Str(GR(row1, col1, 3))) + "D.ico"
+                        Else
+                            NFicon = LTrim(Str(GR(row1, col1, 1))) + "_" + LTrim(Str(GR(row1, col1, 2))) + "D_" + LTrim(Str(GR(row1, col1, 3))) + "U.ico"
+                        End If
+                        colIm = col1
+                        PICT_View()
+                    End If
                 End If
         End Select
     End Sub
