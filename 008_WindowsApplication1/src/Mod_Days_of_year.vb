@@ -18,7 +18,7 @@ Module Mod_Days_of_year
         End If
     End Function
     Public Function even4(ByVal icol As Short) As Boolean
-        If icol = Int(icol / 4) + Int(icol / 4) Then
+        If icol = 4 * Int(icol / 4) Then
             Return True
         Else
             Return False
