@@ -642,10 +642,10 @@ L0:
     End Sub
 
     Public Sub Write_My_TPT()
-        ' pb1 is set to D_TPU.PB1.Maximum either way, and Value is always set on D_TPU.PB1. PrBar
-        ' only chooses which form's bar is shown and hidden. Fractions of at most 0.8 keep Value
-        ' within Maximum.
-        If PrBar = 1 Then pb1 = D_TPU.PB1.Maximum Else pb1 = D_TPU.PB1.Maximum
+        ' PrBar chooses the bar: D_TPU.PB1 when it is 1, D_TPTemp.PB1 otherwise. pb1 is that
+        ' bar's Maximum, and the same bar is shown, updated and hidden. Fractions of at most 0.8
+        ' keep Value within Maximum.
+        If PrBar = 1 Then pb1 = D_TPU.PB1.Maximum Else pb1 = D_TPTemp.PB1.Maximum
         If PrBar = 1 Then D_TPU.PB1.Visible = True Else D_TPTemp.PB1.Visible = True
         Try
             ' The layout must match Open_My_TPT: header, then yTPTmp at 41*11*1025, then RUTPTmp
@@ -658,18 +658,18 @@ L0:
                         For j = 0 To 1024
                             SW.WriteLine(yTPTmp(k, i, j)) 'Выходной файл
                         Next
-                        If PrBar = 1 Then D_TPU.PB1.Value = pb1 * (0.3) Else D_TPU.PB1.Value = pb1 * (0.3)
+                        If PrBar = 1 Then D_TPU.PB1.Value = pb1 * (0.3) Else D_TPTemp.PB1.Value = pb1 * (0.3)
                     Next
-                    If PrBar = 1 Then D_TPU.PB1.Value = pb1 * (0.4) Else D_TPU.PB1.Value = pb1 * (0.4)
+                    If PrBar = 1 Then D_TPU.PB1.Value = pb1 * (0.4) Else D_TPTemp.PB1.Value = pb1 * (0.4)
                 Next
-                If PrBar = 1 Then D_TPU.PB1.Value = pb1 * (0.5) Else D_TPU.PB1.Value = pb1 * (0.5)
+                If PrBar = 1 Then D_TPU.PB1.Value = pb1 * (0.5) Else D_TPTemp.PB1.Value = pb1 * (0.5)
                 For i = 0 To 40
                     For j = 0 To 10
                         SW.WriteLine(RUTPTmp(i, j)) 'Выходной файл
                     Next
-                    If PrBar = 1 Then D_TPU.PB1.Value = pb1 * (0.6) Else D_TPU.PB1.Value = pb1 * (0.6)
+                    If PrBar = 1 Then D_TPU.PB1.Value = pb1 * (0.6) Else D_TPTemp.PB1.Value = pb1 * (0.6)
                 Next
-                If PrBar = 1 Then D_TPU.PB1.Value = pb1 * (0.8) Else D_TPU.PB1.Value = pb1 * (0.8)
+                If PrBar = 1 Then D_TPU.PB1.Value = pb1 * (0.8) Else D_TPTemp.PB1.Value = pb1 * (0.8)
                 For i = 0 To 1024
                     For j = 0 To 3
                         SW.WriteLine(tpTXT_(i, j)) 'Выходной файл
