@@ -154,7 +154,7 @@ Module Mod_Rasthet
                 If Val(BD_RU(row1, 23)) = 3 And Mod_Days_of_year.HATemp(NNNN, 1) = 0 Then
                     ' The norm for BD_RU(row1, 23) = 3 grows only on days that hold a shift, since
                     ' this sits inside the all-below-50 test. Four days at 8.3 plus one at 6.8
-                    ' make 40.0. The 7.3 and 5.8 rates used for HATemp 2 and 21 to 24 are each one
+                    ' make 40.0. The 7.3 and 5.8 rates used for HATemp 2 and 21 to 25 are each one
                     ' hour lower than their counterparts.
                     If Mod_Days_of_year.LearnDay(NNNN) <= 4 Then SNORM = SNORM + 8.3
                     If Mod_Days_of_year.LearnDay(NNNN) = 5 Then SNORM = SNORM + 6.8
@@ -163,7 +163,7 @@ Module Mod_Rasthet
                 If Val(BD_RU(row1, 23)) = 3 And (Mod_Days_of_year.HATemp(NNNN, 1) > 10 And Mod_Days_of_year.HATemp(NNNN, 1) < 15) Then SNORM = SNORM + 8.3
                 If Val(BD_RU(row1, 23)) = 3 And Mod_Days_of_year.HATemp(NNNN, 1) = 15 Then SNORM = SNORM + 6.8
 
-                If Val(BD_RU(row1, 23)) = 3 And (Mod_Days_of_year.HATemp(NNNN, 1) = 2 Or (Mod_Days_of_year.HATemp(NNNN, 1) > 20 And Mod_Days_of_year.HATemp(NNNN, 1) < 25)) Then
+                If Val(BD_RU(row1, 23)) = 3 And (Mod_Days_of_year.HATemp(NNNN, 1) = 2 Or (Mod_Days_of_year.HATemp(NNNN, 1) > 20 And Mod_Days_of_year.HATemp(NNNN, 1) < 26)) Then
                     If Mod_Days_of_year.LearnDay(NNNN) <= 4 Then SNORM = SNORM + 7.3
                     If Mod_Days_of_year.LearnDay(NNNN) = 5 Then SNORM = SNORM + 5.8
                     If Mod_Days_of_year.LearnDay(NNNN) > 5 Then
@@ -713,7 +713,7 @@ Module Mod_Rasthet
             If SM1 > 6 And SM2 > 12 Then
                 If ((GRt(row1, MSS + 1, 1) = 0 Or GRt(row1, MSS + 1, 1) > 49) And
                    (GRt(row1, MSS + 1, 2) = 0 Or GRt(row1, MSS + 1, 2) > 49) And
-                   (GRt(row1, MSS + 2, 1) > 0 Or GRt(row1, MSS + 2, 1) < 50)) Then SUt = SUt + 1
+                   (GRt(row1, MSS + 2, 1) > 0 And GRt(row1, MSS + 2, 1) < 50)) Then SUt = SUt + 1
             End If
         End If
 
@@ -925,7 +925,7 @@ W2:     SS = col1 - 1 : TT = col1 + 1
                 If (GRt(row1, MSS, 1) > 6 And GRt(row1, MSS, 2) > 12) Then
                     If ((GRt(row1, MSS + 1, 1) = 0 Or GRt(row1, MSS + 1, 1) > 49) And
                         (GRt(row1, MSS + 1, 2) = 0 Or GRt(row1, MSS + 1, 2) > 49) And
-                        (GRt(row1, MSS + 2, 1) > 0 Or GRt(row1, MSS + 2, 1) < 50)) Then d2 = d2 + 1
+                        (GRt(row1, MSS + 2, 1) > 0 And GRt(row1, MSS + 2, 1) < 50)) Then d2 = d2 + 1
                 End If
             End If
 
@@ -940,7 +940,7 @@ W2:     SS = col1 - 1 : TT = col1 + 1
                     If (GRt(row1, MSS + 1, 1) < 0) Then h2 = h2 + 1 : d2 = d2 + 1
 
                     If (GRt(row1, MSS + 1, 1) > 0 And GRt(row1, MSS + 1, 1) < 50) Then h2 = h2 + 1 : d2 = d2 + 1
-                    If (GRt(row1, MSS + 1, 1) = 0 And GRt(row1, MSS + 1, 2) = 0 And (GRt(row1, MSS + 1, 3) > 0 And GRt(row1, MSS + 1, 1) < 50)) Then d2 = d2 + 2
+                    If (GRt(row1, MSS + 1, 1) = 0 And GRt(row1, MSS + 1, 2) = 0 And (GRt(row1, MSS + 1, 3) > 0 And GRt(row1, MSS + 1, 3) < 50)) Then d2 = d2 + 2
                 End If
 
                 If (GRt(row1, MSS, 1) = 0 Or GRt(row1, MSS, 1) > 49) And (GRt(row1, MSS, 3) = 0 Or GRt(row1, MSS, 3) > 49) Then
@@ -1017,12 +1017,12 @@ CD:
             If GRt(row1, MSS, 1) = 0 Then
                 If ((GRt(row1, MSS - 1, 1) = 0 Or GRt(row1, MSS - 1, 1) > 49) And
                         (GRt(row1, MSS - 1, 2) = 0 Or GRt(row1, MSS - 1, 2) > 49) And
-                        (GRt(row1, MSS - 1, 3) = 0 Or GRt(row1, MSS - 1, 2) > 49)) Then w1 = MSS : GoTo C7
+                        (GRt(row1, MSS - 1, 3) = 0 Or GRt(row1, MSS - 1, 3) > 49)) Then w1 = MSS : GoTo C7
             End If
 
             If MSS = 2 Then 'Так как мы находимся здесь, то нам не надо проверять 1 переход
                 If ((GRt(row1, MSS - 1, 1) = 0 Or GRt(row1, MSS - 1, 1) > 49) And
-                        (GRt(row1, MSS - 1, 2) = 0 Or GRt(row1, MSS - 1, 2) > 49)) Then w1 = MSS + 1 : GoTo C7
+                        (GRt(row1, MSS - 1, 2) = 0 Or GRt(row1, MSS - 1, 2) > 49)) Then w1 = MSS : GoTo C7
             End If
 
             '2-дня назад положительные числа "проверка на двойные смены"
@@ -1372,7 +1372,7 @@ C7:
 
                     If GR(i, j, 1) <= -6 And GR(i, j, 3) = 0 Then
                         h1 = h1 + 1
-                        If ((GR(i, j + 1, 1) = 0 Or GR(i, j + 1, 1) > 49) And (GR(i, j + 1, 3) = 0 Or GR(i, j + 1, 3) > 49) And (GR(i, j + 2, 1) > 6 Or GR(i, j + 1, 1) > 49 Or GR(i, j + 2, 1) = 0)) Then
+                        If ((GR(i, j + 1, 1) = 0 Or GR(i, j + 1, 1) > 49) And (GR(i, j + 1, 3) = 0 Or GR(i, j + 1, 3) > 49) And (GR(i, j + 2, 1) > 6 Or GR(i, j + 2, 1) > 49 Or GR(i, j + 2, 1) = 0)) Then
                             If h1 <= 6 Then
                                 h1 = 0
                             End If
@@ -1537,7 +1537,7 @@ L2:
                             If (GR(i, j - 1, 1) > 6 And GR(i, j - 1, 2) > 0 And GR(i, j - 1, 2) < 49) Then
                                 CHotA = GR(i, j - 1, 2) - GR(i, j - 1, 1)
                                 VSso = GR(i, j - 1, 3) - GR(i, j - 1, 2)
-                                If VSso < 12 And VSso < CHotA * 2 Then w2 = 2
+                                If VSso < 12 Or VSso < CHotA * 2 Then w2 = 2
                             End If
 
                             If GR(i, j - 1, 1) < -5 Then
