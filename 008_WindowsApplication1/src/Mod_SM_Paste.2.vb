@@ -302,11 +302,11 @@ Partial Module Mod_SM_Paste
                         
 292:                     If even(col1) Then
                             
-294:                         NFicon = LTrim(Str(GR(row1, col1 - 1, 1))) & "U_" & LTrim(Str(GR(row1, col1 - 1, 3))) & "D.ico"
+294:                         NFicon = LTrim(Str(GR(row1, col1 - 1, 1))) & "D_" & LTrim(Str(GR(row1, col1 - 1, 3))) & "U.ico"
                             
 295:                     Else
                             
-297:                         NFicon = LTrim(Str(GR(row1, col1 - 1, 1))) & "D_" & LTrim(Str(GR(row1, col1 - 1, 3))) & "U.ico"
+297:                         NFicon = LTrim(Str(GR(row1, col1 - 1, 1))) & "U_" & LTrim(Str(GR(row1, col1 - 1, 3))) & "D.ico"
                             
 298:                     End If
                         
