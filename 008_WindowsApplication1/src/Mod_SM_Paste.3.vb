@@ -30,7 +30,7 @@ Partial Module Mod_SM_Paste
             End If
         End If
         '_____________________  в  выходных днях и при 24 чесовом дне ставим Профактор 1
-        If SM1 > 6 And SM2 > 12 And SM2 < 21 Or SM1 = 50 And SM2 = 50 Or SM1 = 51 And SM2 = 51 Or SM1 = 52 And SM2 = 52 Or SM1 = 54 And SM2 = 54 Or SM1 = 55 And SM2 = 55 Or SM0 = 1 And SM1 = 0 And SM2 = 0 Then
+        If SM1 > 6 And SM2 > 12 And SM2 <= 21 Or SM1 = 50 And SM2 = 50 Or SM1 = 51 And SM2 = 51 Or SM1 = 52 And SM2 = 52 Or SM1 = 54 And SM2 = 54 Or SM1 = 55 And SM2 = 55 Or SM0 = 1 And SM1 = 0 And SM2 = 0 Then
             stat = False
             ' VB And and Or evaluate every operand. The GR(col1 - 1) and GR(col1 + 1) reads in the
             ' branches below therefore rely on this separate range check. Folding it into the same
@@ -198,7 +198,7 @@ Partial Module Mod_SM_Paste
                     NFicon = "Z.ico" : col1 = col1 - 1 : colIm = col1 : PICT_View()
                     Exit Sub
                 ElseIf GR(row1, col1, 1) < 0 And GR(row1, col1 - 1, 3) > 0 And GR(row1, col1 - 1, 3) < 25 And GR(row1, col1, 3) = 0 And GR(row1, col1 - 1, 1) < 0 Then
-                    GR(row1, col1 - 1, 3) = 0
+                    GR(row1, col1 - 1, 3) = 0 : GR(row1, col1 - 1, 5) = 0
                     arrGRday(SM0, SM1, SM2, SM3)
                     stat = even(col1)
                     If stat = True Then
@@ -219,7 +219,7 @@ Partial Module Mod_SM_Paste
             If col1 = 1 Then
                 If GR(row1, col1, 1) < 0 And GR(row1, col1, 3) = 0 Then
                     arrGRday(SM0, SM1, SM2, SM3) : Exit Sub
-                ElseIf GR(row1, col1, 1) < 0 And GR(row1, col1, 3) > 0 And GR(row1, col1, 3) < 50 And GR(row1, col1 + 1, 1) < 0 Then
+                ElseIf GR(row1, col1, 1) < 0 And GR(row1, col1, 3) > 0 And GR(row1, col1, 3) < 50 And GR(row1, col1 + 1, 1) < 0 And GR(row1, col1 + 1, 3) = 0 Then
                     GR(row1, col1 + 1, 1) = 0 ' значит справа пустой
                     arrGRday(SM0, SM1, SM2, SM3)
                     NFicon = "Z.ico" : col1 = col1 + 1 : colIm = col1 : PICT_View() : Exit Sub
