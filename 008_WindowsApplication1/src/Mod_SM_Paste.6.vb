@@ -295,7 +295,7 @@ Partial Module Mod_SM_Paste
 
     Sub MET2(ByVal r As Integer, ByVal c As Integer)
         Try
-            If 0 < c > LearnMonth(intMonth) Then Exit Sub               '  Проверка размера таблицы c=0 рабочий день с=24 календаный день
+            If c <= 0 Or c > LearnMonth(intMonth) Then Exit Sub               '  Проверка размера таблицы c=0 рабочий день с=24 календаный день
             If BD_RU(r, 1) = "Вакансия" Then Exit Sub                    '       6.11.12     
             Dim d As Single
             d = GR(r, c, 6)
