@@ -3,7 +3,7 @@ Partial Module Mod_SM_Paste
 
     Sub MET(ByVal r As Integer, ByVal c As Integer)
 
-        If 0 < c > LearnMonth(intMonth) Then
+        If c <= 0 Or c > LearnMonth(intMonth) Then
         Else
             If BD_RU(r, 1) = "Вакансия" Then Exit Sub
             ' A 9 in slot 6 marks a locked cell; this routine writes only 0 to 8 there, so the
