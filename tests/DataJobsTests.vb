@@ -294,6 +294,19 @@ Public Class DataJobsTests
             Dim tp = File.ReadAllLines(GData("TYTPData.tdbx"), Encoding.GetEncoding(1251))
             Assert.Equal({"1", "основной"}, {tp(1 + 5 * 11 * 1025 + 0 * 1025 + 3), tp(1 + 41 * 11 * 1025 + 31 * 11 + 2)})
             Assert.Equal(1 + 11 * 13 * 1025 * 33, File.ReadLines(GData("MyYTPData.tdbx")).Count())
+
+            ' Cancelled at the folder, the transfer does not restart the program.
+            restart = Nothing
+            Behind.OnDialog = Sub(d)
+                                  Behind.OnDialog = Sub(folder) folder.DialogResult = DialogResult.Cancel
+                                  Try
+                                      Raise(CType(d, D_SetData).Btn7_9, "OnClick", EventArgs.Empty)
+                                  Catch ex As TargetInvocationException
+                                      restart = ex.InnerException
+                                  End Try
+                              End Sub
+            Raise(f.btnBasaData, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+            Assert.Null(restart)
         End Using
         Behind.Answer = DialogResult.OK
         Directory.Delete(v7, True)

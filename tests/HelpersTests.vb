@@ -64,6 +64,14 @@ Public Class HelpersTests
         Assert.Equal({"9,0", "45,0"}, {sums(5), sums(9)})
         p = Row(t, "2", "Петров П.П.")
         Assert.Equal({"4,0", "8,0"}, {t(Array.IndexOf(t, p) + 2)(6), t(Array.IndexOf(t, p) + 2)(7)})
+
+        ' Saturday the 7th 8-22, an end that no hour rule takes: no hours, as the main program counts
+        ' it; Sunday the 8th 10-17 with a night at 24 is no leave.
+        GR(1, 7, 1) = 8 : GR(1, 7, 2) = 22 : GR(1, 8, 1) = 10 : GR(1, 8, 2) = 17 : GR(1, 8, 3) = 24
+        t = Print(10, "mGRprint5.exe")
+        r = Row(t, "1", "Иванов И.И.")
+        Assert.Equal({"0,0", "45,0"}, {t(Array.IndexOf(t, r) + 2)(10), t(Array.IndexOf(t, r) + 3)(10)})
+        Assert.NotEqual("OT", r(11))
     End Sub
 
     ' Job 2, "График (упрощенный) -> Excel": two rows a worker below the title and the day header.
@@ -155,11 +163,14 @@ Public Class HelpersTests
     <Fact>
     Public Sub WorkingTimeToExcel()
         gtP = "" : T_G_P = "0"
-        Dim v1, v3 As String()()
+        Dim v1, v3, v1b As String()()
         Using wm = Process.Start(New ProcessStartInfo("matchbox-window-manager", "-use_titlebar no") With {.UseShellExecute = False})
             Try
                 SSx = "0" : v1 = Print(11, "mXGRprint.exe")
                 SSx = "2" : v3 = Print(11, "mXGRprint.exe")
+                ' Saturday the 7th 8-22, an end that no hour rule takes.
+                GR(1, 7, 1) = 8 : GR(1, 7, 2) = 22
+                SSx = "0" : v1b = Print(11, "mXGRprint.exe")
             Finally
                 wm.Kill()
             End Try
@@ -170,6 +181,9 @@ Public Class HelpersTests
         Dim i = Array.IndexOf(v1, r)
         Assert.Equal({"продолжительность", "9", "9", "9", "45"}, {v1(i + 2)(3), v1(i + 2)(5), v1(i + 3)(5), v1(i + 2)(9), v1(i + 3)(9)})
         Assert.Equal("8-17", Row(v3, "1", "электромеханик")(5))
+        ' No hours for the 7th, as the main program counts them.
+        i = Array.IndexOf(v1b, Row(v1b, "1", "электромеханик"))
+        Assert.Equal({"0", "45"}, {v1b(i + 2)(10), v1b(i + 3)(10)})
     End Sub
 
     ' A crew of two for March 2026 as the staff editor keeps it, the month chosen in the year and

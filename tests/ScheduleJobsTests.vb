@@ -327,6 +327,13 @@ Public Class ScheduleJobsTests
         Assert.Equal(0.0F, GR(3, 32, 1))
         Assert.Equal("ОТПУСК КАЛЕНДАРНЫЕ ДНИ", f.dgv1.Rows(2).Cells(10).ToolTipText)
 
+        ' A day 9-21 entered over the morning of a night replaces the night.
+        Enter(f.rbtn20_8, 3, 21)
+        Raise(f.tsmi9_, "OnDropDownItemClicked", New ToolStripItemClickedEventArgs(f.tsmi9_.DropDownItems(9)))
+        Cell(3, 21)
+        Raise(f.dgv1, "OnDoubleClick", EventArgs.Empty)
+        Assert.Equal({"0/0/0", "9/21/0"}, {Day(3, 20), Day(3, 21)})
+
         ' Deleting the 3rd.
         Enter(f.rbtnDel, 1, 3)
         Assert.Equal("0/0/0", Day(1, 3))
@@ -402,6 +409,20 @@ Public Class ScheduleJobsTests
         Item(f.ContextMenuBtnPaste, 2)
         Shown("ОПЕРАЦИЯ ОТМЕНЕНА!" & vbLf & "По данному околотку на  20 число не возможно ВСТАВИТЬ техпроцесс!")
         Assert.Equal("", M_TP(2, 20, 0, 1))
+
+        ' A tech-process copy in between leaves the copied shift days as they were, and its days
+        ' paste from either menu.
+        M_TP(1, 20, 0, 1) = "Замена ламп"
+        Days(2, 10, 12)
+        Item(f.ContextMenuBtnCopy, 0)
+        Cell(1, 20, MouseButtons.Right)
+        Item(f.ContextMenuStrip1, 7)
+        Days(3, 25, 25)
+        Item(f.ContextMenuBtnPaste, 0)
+        Assert.Equal({"8/17/0", "8/17/0", "8/17/0"}, Enumerable.Range(25, 3).Select(Function(d) Day(3, d)))
+        Days(3, 29, 29)
+        Item(f.ContextMenuBtnPaste, 2)
+        Assert.Equal("Замена ламп", M_TP(3, 29, 0, 1))
     End Sub
 
     <Fact>

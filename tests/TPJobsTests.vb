@@ -375,6 +375,17 @@ Public Class TPJobsTests
         view(f.btnC3, Function(d) {CType(d, D_TPPersonV).DataGridViewO, CType(d, D_TPPersonV).btnOP})
         Assert.Equal({"03.03. 1.1", "03.03. 2.1", "05.03. 2.2", "Черновая печать техпроцесса"}, items())
         Assert.Empty(Behind.Shown)
+
+        ' An item handed to another worker (field 8) is neither listed nor marked by the search,
+        ' also when it is the first of the month.
+        Item(1, 2, 1, 0) : M_TP(1, 2, 1, 8) = "2" : sFind = "1.1" : nFind = 0 : TIi = "все"
+        rows.Clear()
+        view(f.btnC1, Function(d) {CType(d, D_TPMonthV).DataGridViewM, CType(d, D_TPMonthV).btnMP})
+        Assert.Equal({"03.03. 1.1", "03.03. 2.1", "04.03. 1.2", "05.03. 2.2", "Черновая печать техпроцесса"}, items())
+        rows.Clear()
+        view(f.btnC3, Function(d) {CType(d, D_TPPersonV).DataGridViewO, CType(d, D_TPPersonV).btnOP})
+        Assert.Equal({"03.03. 1.1", "03.03. 2.1", "05.03. 2.2", "Черновая печать техпроцесса"}, items())
+        sFind = "-1"
     End Sub
 
     ' Job 8. The quick search marks the days whose ТП holds the item (ИТО mode) or the document
@@ -436,6 +447,12 @@ Public Class TPJobsTests
         Raise(w.Button2, "OnClick", EventArgs.Empty)
         Assert.False(w.Visible)
         Assert.Empty(pink())
+        ' A vacancy's days are not searched.
+        BD_RU(2, 1) = "вакансия"
+        f.findText.Text = "1.1"
+        Raise(f.btnT4, "OnMouseClick", Click())
+        Assert.Equal({"1.3"}, pink())
+        Assert.Equal("Иванов1 - 3-го, ", fFind)
     End Sub
 
     ' Job 9. The ТП variants and the workers with a ТП of their own, set in btnKolTP's dialog
