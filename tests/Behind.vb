@@ -117,7 +117,7 @@ Public Module Behind
         Return GetType(Form2).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance)
     End Function
 
-    ' starT after PRO (Form2.5.vb), without the splash screen's progress.
+    ' starT after PRO (Form2.Startup.vb), without the splash screen's progress.
     Private Sub AfterPro()
         newOFold = CShort(PRO_Reg_A("50-new")) : iICO = 0
         zGR = CShort(PRO_Reg_A("10-загрузка графика"))
@@ -190,7 +190,7 @@ Public Module Behind
         dict.Add("А", "транспортировка Аппаратуры + ")
     End Sub
 
-    ' Form2_Load after starT (Form2.6.vb).
+    ' Form2_Load after starT (Form2.LoadCloseResize.vb).
     Private Sub AfterStarT(f As Form2)
         Dim i, j As Short
         f.ToolTip1.InitialDelay = 500 : f.ToolTip1.ReshowDelay = 100 : f.ToolTip1.AutoPopDelay = 15000

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Цвета меню и панелей инструментов из текущей темы (ColorTheme, Form2.16.vb). The menus keep
+''' Цвета меню и панелей инструментов из текущей темы (ColorTheme, Form2.ThemeSettings.vb). The menus keep
 ''' their black item text, so their surfaces take the light theme colours: the drop-down and its
 ''' image margin those of the statistics panels (colorPS, colorPS2), the highlighted item that of
 ''' the ribbon panels (colorBcC); the borders take the dark colour of the tab bar (colorMB).

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Границы выделения ячеек таблицы (GetSelectInfo, Form2.26.vb): строки и столбцы, Binded - выделение сплошное.
+''' Границы выделения ячеек таблицы (GetSelectInfo, Form2.GridSelection.vb): строки и столбцы, Binded - выделение сплошное.
 ''' </summary>
 Public Class SelectInfo
     Public StartRowIndex As Integer

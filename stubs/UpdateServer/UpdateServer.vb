@@ -1,5 +1,5 @@
 ' Stand-in for the program's update server (the site that btnUPData and btnWWW name in
-' Form2.9.vb), which cannot be had here: a plain HTTP file server. It serves the files under the
+' Form2.HelpCalendarCut.vb), which cannot be had here: a plain HTTP file server. It serves the files under the
 ' folder given as its first argument (the site's root, e.g. FileZ\program\lastversion5.txt) on
 ' port 80, or on the HttpListener prefix given as its second argument; a missing file answers 404.
 ' The run points the site's host name at this machine through the hosts file (see test.sh).
