@@ -129,8 +129,7 @@ Partial Public Class Form1
             ' Only these iniB(3) codes open the finished workbook. Any other value only plays the
             ' sound.
             If iniB(3) = "3" Or iniB(3) = "6" Or iniB(3) = "8" Or iniB(3) = "10" Or iniB(3) = "11" Or iniB(3) = "12" Or iniB(3) = "14" Or iniB(3) = "15" Then
-                Dim kmin As Integer = 3 ' количество минимальных
-                System.Diagnostics.Process.Start(New ProcessStartInfo(sDirName & sWbName & ".xlsx") With {.WindowStyle = kmin})
+                System.Diagnostics.Process.Start(New ProcessStartInfo(sDirName & sWbName & ".xlsx") With {.WindowStyle = ProcessWindowStyle.Maximized})
             Else
                 My.Computer.Audio.Play(My.Application.Info.DirectoryPath & "\x.wav", AudioPlayMode.WaitToComplete)
             End If
