@@ -17,23 +17,23 @@ Partial Public Class Form1
         S = TP_2(d, t, o)
 
         Dim Delims As Char() = New Char(0) {";"c}
-        Dim huy() As String
+        Dim codes() As String
 
         ' Entries are trimmed, then duplicates dropped, keeping the first occurrence in its
         ' original order.
-        huy = S.Split(Delims)
-        Dim huy2 As List(Of String) = New List(Of String)()
+        codes = S.Split(Delims)
+        Dim unique As List(Of String) = New List(Of String)()
         Dim r As String
 
-        For i As Integer = 0 To huy.Length - 1
-            huy(i) = Trim(huy(i))
+        For i As Integer = 0 To codes.Length - 1
+            codes(i) = Trim(codes(i))
         Next i
 
-        For Each r In huy
-            If Not huy2.Contains(r) Then huy2.Add(r)
+        For Each r In codes
+            If Not unique.Contains(r) Then unique.Add(r)
         Next
 
-        Dim s1() As String = huy2.ToArray
+        Dim s1() As String = unique.ToArray
 
         ' Code 31 takes its label from BD_U; every other code takes it from row Val(code) of
         ' RUTPTmp.

@@ -152,16 +152,16 @@ Public Class D_TPMonthV
                         ' '.', and an optional fraction. For example, "ab12.5c" gives "12.5".
                         ' Joining with CrLf and splitting on Cr leaves a line feed at the start of
                         ' every later piece, which Val skips.
-                        Dim s688 As String() = (From x As Match In Regex.Matches(sss8, "[-|\.]*[0-9]+(\.[0-9]+)?") Select x.Groups(0).Value).ToArray 'мин со знаком. и дробные, преобраз в плоский массив стр
-                        Dim ss668 As String = String.Join(vbCrLf, s688) 'Преобраз масс в стр
+                        Dim numbers As String() = (From x As Match In Regex.Matches(sss8, "[-|\.]*[0-9]+(\.[0-9]+)?") Select x.Groups(0).Value).ToArray 'мин со знаком. и дробные, преобраз в плоский массив стр
+                        Dim joined As String = String.Join(vbCrLf, numbers) 'Преобраз масс в стр
                         'добаление разделителя
                         Dim sk As Char() = {vbCr} 'Массив символов
-                        Dim m688 As String() = ss668.Split(sk) 'Массив строк
+                        Dim pieces As String() = joined.Split(sk) 'Массив строк
                         Dim sm1 As Short
-                        For sm1 = 0 To m688.Length - 1
+                        For sm1 = 0 To pieces.Length - 1
                             ' If several pieces match, the last one is kept.
-                            If Val(m688(sm1)) = Val(sFind) Then
-                                s9 = Trim(m688(sm1))
+                            If Val(pieces(sm1)) = Val(sFind) Then
+                                s9 = Trim(pieces(sm1))
                             End If
                         Next sm1
 
