@@ -212,7 +212,7 @@ Partial Public Class Form2
         ' warning.
         If BD_RU(row2, 1) = "вакансия" Or BD_RU(row2, 1) = "Вакансия" Or BD_RU(row2, 1) = "ВАКАНСИЯ" Then Return
         ' Only items 0 and 2 act. Any other item only reaches TABEL_V.
-        Dim n As Short = CShort(ContextMenuBtnCut.Items.IndexOf(DirectCast(e.ClickedItem, ToolStripItem)))
+        Dim n As Short = CShort(ContextMenuBtnCut.Items.IndexOf(e.ClickedItem))
 
         If row2 = 0 Then MsgBox("Вы не выбрали работника", MsgBoxStyle.Exclamation Or MsgBoxStyle.OkOnly, "ПРЕДУПРЕЖДЕНИЕ") : Return
 

@@ -82,18 +82,12 @@ Partial Public Class Form2
             cb = CBool(DataGridView1(e.ColumnIndex, e.RowIndex).FormattedValue)
 
             If cb.HasValue Then
-                Dim v64 As Boolean = CType(cb, Boolean)
-
-
-                isMousePTP = v64
+                isMousePTP = cb.Value
                 riv = e.RowIndex
                 ' 40 px right of the split container's left edge and 150 px above the bottom of
                 ' its first pane.
                 Panel01.Left = SplitContainer3.Left + 40
                 Panel01.Top = SplitContainer3.Top + SplitContainer3.Panel1.Height - 150
-                Dim Dc As Graphics
-                Dc = Panel01.Parent.CreateGraphics
-                Dc.Dispose()
 
                 ' Showing the panel raises Panel01_VisibleChanged, which indexes by riv, row1 and
                 ' col1, so these must already point at this row.
