@@ -81,7 +81,7 @@ Module Mod_File
     Public Sub Write_DISTo()
         Dim i, j, k As Short
         Using Sw As New StreamWriter(My.Application.Info.DirectoryPath & "\GData\DData.tdbx", False, System.Text.Encoding.GetEncoding(1251))
-            Sw.WriteLine("9.22")
+            Sw.WriteLine(vPr)
             For i = 0 To 2
                 For j = 0 To 50
                     Sw.WriteLine(distRu(i, j)) 'Выходной файл
@@ -135,7 +135,7 @@ Module Mod_File
         Catch ex As Exception
             ' The prompt and log entry appear only when the header read was "9.22". A file with
             ' another header, or none, fails silently and leaves the arrays partly filled.
-            If FD_vPr2 = "9.22" Then
+            If FD_vPr2 = vPr Then
                 MsgBox("Произошел сбой чтения файла данных!" & Chr(13) & Chr(10) & "Справочники! ", MsgBoxStyle.Exclamation + MsgBoxStyle.SystemModal, "ВНИМАНИЕ! ")
                 Logi("Событие: " & Format(Now, "yyyy-MM-dd HH-mm-ss") & " sub= Load_DШЫЕщ " & Chr(10) & "Ошибка: " & Chr(10) & ex.ToString & Chr(10) & " ------------------------------------------" & Chr(10))
             End If
@@ -145,7 +145,7 @@ Module Mod_File
     Public Sub Write_DefaultHoliday()
         Dim j, i As Short
         Using SW As New StreamWriter(My.Application.Info.DirectoryPath & "\GData\HData.tdbx", False, System.Text.Encoding.GetEncoding(1251))
-            SW.WriteLine("9.22")
+            SW.WriteLine(vPr)
             For j = 0 To 50
                 For i = 0 To 3
                     SW.WriteLine(ArrayHoliday2(j, i)) 'Выходной файл
@@ -167,7 +167,7 @@ Module Mod_File
                 Next
             End Using
         Catch ex As Exception
-            If FD_vPr2 = "9.22" Then
+            If FD_vPr2 = vPr Then
                 MsgBox("Произошел сбой чтения файла данных!" & Chr(13) & Chr(10) & "Праздники по умолчанию! ", MsgBoxStyle.Exclamation + MsgBoxStyle.SystemModal, "ВНИМАНИЕ! ")
                 Logi("Событие: " & Format(Now, "yyyy-MM-dd HH-mm-ss") & " sub= Load_DefaultHoliday " & Chr(10) & "Ошибка: " & Chr(10) & ex.ToString & Chr(10) & " ------------------------------------------" & Chr(10))
             End If
@@ -191,7 +191,7 @@ Module Mod_File
         Catch ex As Exception
             ' The message and log entry appear only when the header read was "9.22". Here the file
             ' holds 11*51*4 = 2244 holiday lines after the header.
-            If FD_vPr1 = "9.22" Then
+            If FD_vPr1 = vPr Then
                 MsgBox("Произошел сбой чтения файла данных!" & Chr(13) & Chr(10) & "Праздники! ", MsgBoxStyle.Exclamation + MsgBoxStyle.SystemModal, "ВНИМАНИЕ! ")
                 Logi("Событие: " & Format(Now, "yyyy-MM-dd HH-mm-ss") & " sub= Load_MyHoliday " & Chr(10) & "Ошибка: " & Chr(10) & ex.ToString & Chr(10) & " ------------------------------------------" & Chr(10))
             End If
@@ -201,7 +201,7 @@ Module Mod_File
     Public Sub Write_MyHoliday()
         Dim j, i, k As Short
         Using SW As New StreamWriter(My.Application.Info.DirectoryPath & "\GData\MyHData.tdbx", False, System.Text.Encoding.GetEncoding(1251))
-            SW.WriteLine("9.22")
+            SW.WriteLine(vPr)
             For j = 0 To 10
                 For i = 0 To 50
                     For k = 0 To 3
@@ -216,7 +216,7 @@ Module Mod_File
     Public Sub Write_MyNHData()
         Dim j, i, k As Short
         Using SW As New StreamWriter(My.Application.Info.DirectoryPath & "\GData\NHData.tdbx", False, System.Text.Encoding.GetEncoding(1251))
-            SW.WriteLine("9.22")
+            SW.WriteLine(vPr)
             For j = 0 To 10
                 For i = 0 To 12
                     For k = 0 To 2
@@ -245,7 +245,7 @@ Module Mod_File
         Catch ex As Exception
             ' The message and log entry appear only when the header read was "9.22". Here the file
             ' holds 11*13*3 = 429 lines after the header.
-            If FD_vPr3 = "9.22" Then
+            If FD_vPr3 = vPr Then
                 MsgBox("Произошел сбой чтения файла данных!" & Chr(13) & Chr(10) & "Норма часа! ", MsgBoxStyle.Exclamation + MsgBoxStyle.SystemModal, "ВНИМАНИЕ! ")
                 Logi("Событие: " & Format(Now, "yyyy-MM-dd HH-mm-ss") & " sub= Load_MyNHData " & Chr(10) & "Ошибка: " & Chr(10) & ex.ToString & Chr(10) & " ------------------------------------------" & Chr(10))
             End If
@@ -265,7 +265,7 @@ Module Mod_File
         Catch ex As Exception
             ' The message and log entry appear only when the header read was "9.22". Here the file
             ' holds 31*301 = 9331 lines after the header.
-            If FD_vPr = "9.22" Then
+            If FD_vPr = vPr Then
                 MsgBox("Произошел сбой чтения файла данных!" & Chr(13) & Chr(10) & "FIRST! ", MsgBoxStyle.Exclamation + MsgBoxStyle.SystemModal, "ВНИМАНИЕ! ")
                 Logi("Событие: " & Format(Now, "yyyy-MM-dd HH-mm-ss") & " sub= Load_MyFirstData " & Chr(10) & "Ошибка: " & Chr(10) & ex.ToString & Chr(10) & " ------------------------------------------" & Chr(10))
             End If
@@ -275,7 +275,7 @@ Module Mod_File
     Public Sub Write_MyFirstData()
         Try
             Using SW As New StreamWriter(My.Application.Info.DirectoryPath & "\GData\FData.tdbx", False, System.Text.Encoding.GetEncoding(1251))
-                SW.WriteLine("9.22")
+                SW.WriteLine(vPr)
                 For u = 0 To 30
                     For n = 0 To 300
                         SW.WriteLine(BD_U(u, n)) 'Выходной файл
@@ -291,7 +291,7 @@ Module Mod_File
     Public Sub Write_BaseData()
         Try
             Using Sw As New StreamWriter(My.Application.Info.DirectoryPath & "\GData\FDRData.tdbx", False, System.Text.Encoding.GetEncoding(1251))
-                Sw.WriteLine("9.22")
+                Sw.WriteLine(vPr)
                 Dim j, i As Short
                 For j = 0 To 30
                     For i = 0 To 300
@@ -319,7 +319,7 @@ Module Mod_File
         Catch ex As Exception
             ' The message and log entry appear only when the header read was "9.22". The file
             ' holds 31*301 = 9331 staff lines.
-            If FD_vPr4 = "9.22" Then
+            If FD_vPr4 = vPr Then
                 MsgBox("Произошел сбой чтения файла данных!" & Chr(13) & Chr(10) & "Базовых данных работников! ", MsgBoxStyle.Exclamation + MsgBoxStyle.SystemModal, "ВНИМАНИЕ! ")
                 Logi("Событие: " & Format(Now, "yyyy-MM-dd HH-mm-ss") & " sub= Open_BaseData " & Chr(10) & "Ошибка: " & Chr(10) & ex.ToString & Chr(10) & " ------------------------------------------" & Chr(10))
             End If
@@ -359,7 +359,7 @@ Module Mod_File
     Public Sub Write_TP()
         Try
             Using SW As New StreamWriter(My.Application.Info.DirectoryPath & "\GData\TPData.tdbx", False, System.Text.Encoding.GetEncoding(1251))
-                SW.WriteLine("9.22")
+                SW.WriteLine(vPr)
                 Dim j, i As Short
                 For j = 0 To 1024
                     For i = 0 To 32
@@ -442,7 +442,7 @@ Module Mod_File
         Try
             Using SW As New StreamWriter(My.Application.Info.DirectoryPath & "\GData\" & NameTP, False, System.Text.Encoding.GetEncoding(1251))
 
-                SW.WriteLine("9.22")
+                SW.WriteLine(vPr)
                 For n = 0 To 10
                     For m = 0 To 12
                         For d = 0 To 1024
@@ -484,7 +484,7 @@ Module Mod_File
         Dim n, m, d, o As Short
         Try
             Using SW As New StreamWriter(My.Application.Info.DirectoryPath & "\GData\" & NameTP, False, System.Text.Encoding.GetEncoding(1251))
-                SW.WriteLine("9.22")
+                SW.WriteLine(vPr)
                 For n = 0 To 10
                     For m = 0 To 12
                         For d = 0 To 1024
@@ -552,7 +552,7 @@ Module Mod_File
         Catch ex As Exception
             ' The message and log entry appear only when the header read was "9.22". The file
             ' holds 1001 device lines.
-            If FD_vPr7 = "9.22" Then
+            If FD_vPr7 = vPr Then
                 MsgBox("Произошел сбой чтения файла данных!" & Chr(13) & Chr(10) & "База устройств! ", MsgBoxStyle.Exclamation + MsgBoxStyle.SystemModal, "ВНИМАНИЕ! ")
                 Logi("Событие: " & Format(Now, "yyyy-MM-dd HH-mm-ss") & " sub= Load_UU " & Chr(10) & "Ошибка: " & Chr(10) & ex.ToString & Chr(10) & " ------------------------------------------" & Chr(10))
             End If
@@ -579,7 +579,7 @@ L0:
     Public Sub Write_UU()
         Try
             Using Sw As New StreamWriter(My.Application.Info.DirectoryPath & "\GData\UData.tdbx", False, System.Text.Encoding.GetEncoding(1251))
-                Sw.WriteLine("9.22")
+                Sw.WriteLine(vPr)
                 Dim j As Short
                 For j = 0 To 1000
                     Sw.WriteLine(BD_UU(j)) 'Выходной файл
@@ -634,7 +634,7 @@ L0:
 
 
         Catch ex As Exception
-            If FD_vPr8 = "9.22" Then
+            If FD_vPr8 = vPr Then
                 MsgBox("Произошел сбой чтения файла данных!" & Chr(13) & Chr(10) & "Шаблон годового техпроцесса! ", MsgBoxStyle.Exclamation + MsgBoxStyle.SystemModal, "ВНИМАНИЕ! ")
                 Logi("Событие: " & Format(Now, "yyyy-MM-dd HH-mm-ss") & " sub= Open_My_TPT " & Chr(10) & "Ошибка: " & Chr(10) & ex.ToString & Chr(10) & " ------------------------------------------" & Chr(10))
             End If
@@ -651,7 +651,7 @@ L0:
             ' The layout must match Open_My_TPT: header, then yTPTmp at 41*11*1025, then RUTPTmp
             ' at 41*11, then tpTXT_ at 1025*4.
             Using SW As New StreamWriter(My.Application.Info.DirectoryPath & "\GData\TYTPData.tdbx", False, System.Text.Encoding.GetEncoding(1251))
-                SW.WriteLine("9.22")
+                SW.WriteLine(vPr)
                 Dim j, i, k As Short
                 For k = 0 To 40
                     For i = 0 To 10
@@ -1254,7 +1254,7 @@ L0:
         Catch ex As Exception
             ' Only with header "9.22" are all 1025*4 print settings cleared and ERRzGR set to 1.
             ' With any other header, the values read before the error stay as they are.
-            If FD_vPr9 = "9.22" Then
+            If FD_vPr9 = vPr Then
                 For j = 0 To 1024
                     For i = 0 To 3
                         iniG(j, i) = ""
@@ -1272,7 +1272,7 @@ L0:
     Public Sub Write_Gr_ini()
         Try
             Using SW As New StreamWriter(My.Application.Info.DirectoryPath & "\GData\GPData.tdbx", False, System.Text.Encoding.GetEncoding(1251))
-                SW.WriteLine("9.22")
+                SW.WriteLine(vPr)
                 Dim j, i As Short
                 For j = 0 To 1024
                     For i = 0 To 3
