@@ -41,7 +41,7 @@ Public Class HelpersTests
         f.DGV1_View()
     End Sub
 
-    ' Job 1, "График (упрощенный) -> Word" and, with the hours rows, "График табель -> Word", also
+    ' "График (упрощенный) -> Word" and, with the hours rows, "График табель -> Word", also
     ' before the summing setting (gtP) was ever saved.
     <Fact>
     Public Sub ScheduleToWord()
@@ -74,7 +74,7 @@ Public Class HelpersTests
         Assert.NotEqual("OT", r(11))
     End Sub
 
-    ' Job 2, "График (упрощенный) -> Excel": two rows a worker below the title and the day header.
+    ' "График (упрощенный) -> Excel": two rows a worker below the title and the day header.
     <Fact>
     Public Sub ScheduleToExcel()
         Dim t = Print(1, "mXGRprintO.exe")
@@ -85,7 +85,7 @@ Public Class HelpersTests
         Assert.Equal({" 20", "-8"}, {Below(t, p)(6), Below(t, p)(7)})
     End Sub
 
-    ' Job 3, "ШУ-ВР (Ф-Ш-3) Участок -> Excel": one row a day TP item, with its worker.
+    ' "ШУ-ВР (Ф-Ш-3) Участок -> Excel": one row a day TP item, with its worker.
     <Fact>
     Public Sub SectionPlanToExcel()
         Dim t = Print(6, "oXTPprint.exe")
@@ -94,7 +94,7 @@ Public Class HelpersTests
         Assert.Equal("Петров П.П.", Row(t, "3/ 4." & MonthName(3, True), "")(5))
     End Sub
 
-    ' Job 4, "Техпроцесс на месяц -> Excel": the same program started as mXTPprint.exe builds the
+    ' "Техпроцесс на месяц -> Excel": the same program started as mXTPprint.exe builds the
     ' month's TP plan, a row a day item with its work and worker, also after a print of the
     ' working-time schedule has left its shift view in the settings passed on.
     <Fact>
@@ -109,7 +109,7 @@ Public Class HelpersTests
         Assert.Equal("Петров П.П.", Row(t, "4." & MonthName(3, True), "")(5))
     End Sub
 
-    ' Job 5, "Персональный ШУ-ВР (Ф-Ш-3) -> Excel", for the workers marked in the grid: in one
+    ' "Персональный ШУ-ВР (Ф-Ш-3) -> Excel", for the workers marked in the grid: in one
     ' workbook a sheet each; printed again, the workbook is opened and the sheet filled afresh.
     ' With "one file per worker" (iniB(9) "1") a workbook each.
     <Fact>
@@ -157,7 +157,7 @@ Public Class HelpersTests
         Assert.DoesNotContain(t, Function(l) l.Contains("Иванов И.И."))
     End Sub
 
-    ' Job 6, "График рабочего времени -> Excel" (007), which starts when its window is activated,
+    ' "График рабочего времени -> Excel" (007), which starts when its window is activated,
     ' so a window manager runs meanwhile. The shift display chosen in the settings (iniB(5)) picks
     ' the renderer: variant 1 start above end, variant 3 "start-end" in one cell.
     <Fact>

@@ -57,7 +57,7 @@ Public Class TPJobsTests
         GetType(Form2).GetField("edcls", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, 0S)
     End Sub
 
-    ' Job 1. Every shift entered or deleted recounts the worker's hours (Rasthet) against the month's
+    ' Every shift entered or deleted recounts the worker's hours (Rasthet) against the month's
     ' norm; the statistics, the dgv1 total, the Табель tab and the worker panel follow the click.
     <Fact>
     Public Sub TimesheetCountsHoursAgainstTheNormAfterEveryChange()
@@ -127,7 +127,7 @@ Public Class TPJobsTests
         Assert.Empty(Behind.Shown)
     End Sub
 
-    ' Job 2. The automatic checks report or refuse a shift that breaks the labour code; the full check
+    ' The automatic checks report or refuse a shift that breaks the labour code; the full check
     ' (BtnTK) reports what the month holds; the mode chosen on Panel_TK_set and saved with the
     ' settings (registry 13/14/15) decides which of them speak, and the status-bar sign tells it.
     <Fact>
@@ -186,7 +186,7 @@ Public Class TPJobsTests
         Assert.Equal({": Cannot find the specified file"}, Behind.Shown)
     End Sub
 
-    ' Job 3. Shift days of a worker without ТП, and ТП on days without a shift, are painted and
+    ' Shift days of a worker without ТП, and ТП on days without a shift, are painted and
     ' listed; with neither, the list reads "все ОК!".
     <Fact>
     Public Sub TPAgainstShiftsListsTheDaysThatDoNotMatch()
@@ -212,7 +212,7 @@ Public Class TPJobsTests
         Assert.NotEqual(Color.Pink, f.dgv1(10, 0).Style.BackColor)
     End Sub
 
-    ' Job 4. The yearly plan's items of the month, from the chosen periodicity level up, that no
+    ' The yearly plan's items of the month, from the chosen periodicity level up, that no
     ' worker has on any day: listed in a message and on TabPage2.
     <Fact>
     Public Sub YearlyPlanCoverageListsTheUnplannedItems()
@@ -242,7 +242,7 @@ Public Class TPJobsTests
         Assert.False(f.tsmiPL1.Checked)
     End Sub
 
-    ' Job 5. DataGridView1 lists the ТП of the selected day: one worker's, or all the selected
+    ' DataGridView1 lists the ТП of the selected day: one worker's, or all the selected
     ' workers'. The template box chooses the variant, whose yearly plan is read; with btnT1 the
     ' variant follows the clicked worker.
     <Fact>
@@ -290,7 +290,7 @@ Public Class TPJobsTests
         Assert.Equal({"Годовой Техпроцесс запланирован: Хотя бы у одного работника запланировано!"}, Behind.Shown)
     End Sub
 
-    ' Job 6. A tick in DataGridView1 opens Panel01 with the item's last date from the variant's
+    ' A tick in DataGridView1 opens Panel01 with the item's last date from the variant's
     ' yearly file; OK marks it done in M_TP and writes the chosen date to that file, "Отменить"
     ' clears both, closing the panel puts the tick back. A tick under another variant is refused.
     <Fact>
@@ -338,7 +338,7 @@ Public Class TPJobsTests
         Raise(f.TSCB_KU, "OnSelectionChangeCommitted", EventArgs.Empty)
     End Sub
 
-    ' Job 7. The ТП views of the month (btnC1), the selected day (btnC2) and the selected worker
+    ' The ТП views of the month (btnC1), the selected day (btnC2) and the selected worker
     ' (btnC3) list the items of the schedule; their find button opens the search window and their
     ' print button the draft print's dialog.
     <Fact>
@@ -388,7 +388,7 @@ Public Class TPJobsTests
         sFind = "-1"
     End Sub
 
-    ' Job 8. The quick search marks the days whose ТП holds the item (ИТО mode) or the document
+    ' The quick search marks the days whose ТП holds the item (ИТО mode) or the document
     ' number (ТД mode, btnT2) in pink and keeps the list; btnT3 clears it. "Расширенный Поиск"
     ' (btnFind) does the same from its first tab, and its other two tabs list the month's planned
     ' items and all items, from which a chosen one is found.
@@ -455,7 +455,7 @@ Public Class TPJobsTests
         Assert.Equal("Иванов1 - 3-го, ", fFind)
     End Sub
 
-    ' Job 9. The ТП variants and the workers with a ТП of their own, set in btnKolTP's dialog
+    ' The ТП variants and the workers with a ТП of their own, set in btnKolTP's dialog
     ' (D_TPU), are written to TYTPData.tdbx and listed in the template box.
     <Fact>
     Public Sub VariantsAndOwnTPsAreWrittenToTheTemplateFile()
@@ -481,7 +481,7 @@ Public Class TPJobsTests
         Assert.Empty(Behind.Shown)
     End Sub
 
-    ' Job 10. The template editor (btnTempTP → D_TPTemp) ticks the items a template keeps for the
+    ' The template editor (btnTempTP → D_TPTemp) ticks the items a template keeps for the
     ' year (and the years after it) and rewrites an item's ТД text from the numbers of its sections;
     ' OK writes both to TYTPData.tdbx, and the day list shows the new ТД text.
     <Fact>
@@ -526,7 +526,7 @@ Public Class TPJobsTests
         Assert.Empty(Behind.Shown)
     End Sub
 
-    ' Job 11. The device and station base (btnBasaUstr → D_BUstr): added, moved, renamed and
+    ' The device and station base (btnBasaUstr → D_BUstr): added, moved, renamed and
     ' deleted entries are written to UData.tdbx and read back.
     <Fact>
     Public Sub DeviceBaseIsWrittenAndReadBack()
@@ -553,7 +553,7 @@ Public Class TPJobsTests
         Assert.Empty(Behind.Shown)
     End Sub
 
-    ' Job 12. btnWarmTP reads the base ТП list again from TPData.tdbx.
+    ' btnWarmTP reads the base ТП list again from TPData.tdbx.
     <Fact>
     Public Sub ReloadingTheBaseListReadsTPData()
         Base()
