@@ -20,10 +20,10 @@ Partial Public Class Form2
         iniB(2) = T_G_P
         iniB(4) = Debil
         iniB(5) = SSx
-        iniB(6) = Trim("1")
+        iniB(6) = "1"
         iniB(7) = SHx
         iniB(8) = Debil24
-        If gtP = "1" Then : iniB(9) = Trim("1") : Else : iniB(9) = Trim("0")
+        If gtP = "1" Then : iniB(9) = "1" : Else : iniB(9) = "0"
         End If
         If BD_U(1, 7) = "ШЧИТ" Then : UHK = "0" : End If
         ' UHK keeps its previous value when BD_U(1, 7) matches neither string.

@@ -386,7 +386,7 @@ Partial Public Class Form2
         iniB(1) = NameFiGrC
         iniB(2) = TSLBrg.Text
         ' The same mGRprint5.exe is launched by btnGT_W with iniB(6) set to "1" instead.
-        iniB(6) = Trim("0")
+        iniB(6) = "0"
         write_base_ini()
         Process.Start(My.Application.Info.DirectoryPath & "\" & "Resurse\" & "mGRprint5.exe")
 
@@ -397,8 +397,8 @@ Partial Public Class Form2
         iniB(0) = NameFiGrT
         iniB(1) = NameFiGrC
         iniB(2) = TSLBrg.Text
-        iniB(6) = Trim("0")
-        iniB(9) = Trim("0")
+        iniB(6) = "0"
+        iniB(9) = "0"
         write_base_ini()
         Process.Start(My.Application.Info.DirectoryPath & "\" & "Resurse\" & "mXGRprintO.exe")
 
@@ -422,7 +422,7 @@ Partial Public Class Form2
         iniB(0) = NameFiGrT
         iniB(1) = NameFiGrC
         iniB(2) = TSLBrg.Text
-        iniB(5) = Trim("0") ' the TP plan's first variant, not the shift view left by mXGRprint
+        iniB(5) = "0" ' the TP plan's first variant, not the shift view left by mXGRprint
         write_base_ini()
         Process.Start(My.Application.Info.DirectoryPath & "\" & "Resurse\" & "mXTPprint.exe")
 
@@ -534,12 +534,12 @@ Partial Public Class Form2
         iniB(0) = NameFiGrT
         iniB(1) = NameFiGrC
         iniB(2) = TSLBrg.Text
-        iniB(6) = Trim("1")
+        iniB(6) = "1"
         ' iniB(9) passes gtP as "1" or "0".
         If gtP = "1" Then
-            iniB(9) = Trim("1")
+            iniB(9) = "1"
         Else
-            iniB(9) = Trim("0")
+            iniB(9) = "0"
         End If
 
 

@@ -28,8 +28,8 @@ Partial Public Class Form2
                 ' iniB is not cleared between clicks. Slots a case does not assign keep whatever
                 ' an earlier print wrote, e.g. slot 8 here still holds txtRJ from a previous
                 ' journal print.
-                iniB(6) = Trim("0")  ' 1 - U4Eb
-                iniB(9) = Trim("0") ' 1 - ЕЖЕМЕСЯЧНИКИ
+                iniB(6) = "0"  ' 1 - U4Eb
+                iniB(9) = "0" ' 1 - ЕЖЕМЕСЯЧНИКИ
                 write_base_ini()
                 Process.Start(My.Application.Info.DirectoryPath & "\Resurse\" & "mGRprint5.exe")
 
@@ -38,8 +38,8 @@ Partial Public Class Form2
                 iniB(0) = NameFiGrT 'print GR
                 iniB(1) = NameFiGrC 'print GR
                 iniB(2) = TSLBrg.Text  'PRINT строка
-                iniB(6) = Trim("0")  ' 1 - U4Eb
-                iniB(9) = Trim("0") ' 1 - ЕЖЕМЕСЯЧНИКИ
+                iniB(6) = "0"  ' 1 - U4Eb
+                iniB(9) = "0" ' 1 - ЕЖЕМЕСЯЧНИКИ
                 write_base_ini()
                 Process.Start(My.Application.Info.DirectoryPath & "\Resurse\" & "mXGRprintO.exe")
 
@@ -60,7 +60,7 @@ Partial Public Class Form2
                 iniB(0) = NameFiGrT
                 iniB(1) = NameFiGrC
                 iniB(2) = TSLBrg.Text  'PRINT строка
-                iniB(5) = Trim("0") ' the TP plan's first variant, not the shift view left by mXGRprint
+                iniB(5) = "0" ' the TP plan's first variant, not the shift view left by mXGRprint
                 iniB(8) = txtRJ
                 iniB(9) = OaRJ
                 write_base_ini()
@@ -144,12 +144,12 @@ Partial Public Class Form2
                 iniB(0) = NameFiGrT 'print GR
                 iniB(1) = NameFiGrC 'print GR
                 iniB(2) = TSLBrg.Text  'PRINT строка
-                iniB(6) = Trim("1")  ' 1 - U4Eb
+                iniB(6) = "1"  ' 1 - U4Eb
                 ' Slot 9 mirrors gtP: "1" only when gtP is "1", otherwise "0", also while it is empty.
                 If gtP = "1" Then
-                    iniB(9) = Trim("1")
+                    iniB(9) = "1"
                 Else
-                    iniB(9) = Trim("0")
+                    iniB(9) = "0"
                 End If
                 write_base_ini()
                 Process.Start(My.Application.Info.DirectoryPath & "\Resurse\" & "mGRprint5.exe")
@@ -164,13 +164,13 @@ Partial Public Class Form2
                 iniB(2) = T_G_P  'PRINT строка
                 iniB(4) = Debil  'перекидываем тип графика
                 iniB(5) = SSx
-                iniB(6) = Trim("1")
+                iniB(6) = "1"
                 iniB(7) = SHx
                 iniB(8) = Debil24
                 If gtP = "1" Then
-                    iniB(9) = Trim("1")
+                    iniB(9) = "1"
                 Else
-                    iniB(9) = Trim("0")
+                    iniB(9) = "0"
                 End If
                 ' UHK is set only for these two values of BD_U(1, 7); for any other value slot 10
                 ' gets whatever UHK held before.

@@ -51,14 +51,14 @@ Partial Public Class Form2
                 ' Rows run from 0 to Int(BD_U(1,13)), so the clipGR and clipM_TP bounds must cover
                 ' that range. If that value is 10, one slot copy moves 11*51*11 = 6171 GR cells
                 ' and 11*33*11*33 = 131769 M_TP cells, and the shift repeats this 29 times.
-                For j = 0 To Int(Int(BD_U(1, 13)))
+                For j = 0 To Int(BD_U(1, 13))
                     For k = 0 To 50
                         For L = 0 To 10
                             clipGR(i, j, k, L) = clipGR(i + 1, j, k, L)
                         Next
                     Next
                 Next
-                For j = 0 To Int(Int(BD_U(1, 13)))
+                For j = 0 To Int(BD_U(1, 13))
                     For k = 0 To 32
                         For L = 0 To 10
                             For M = 0 To 32
@@ -71,14 +71,14 @@ Partial Public Class Form2
             Next
         End If
         ' The snapshot goes into slot cl as it stands after the increment and any shift above.
-        For j = 0 To Int(Int(BD_U(1, 13)))
+        For j = 0 To Int(BD_U(1, 13))
             For k = 0 To 50
                 For L = 0 To 10
                     clipGR(cl, j, k, L) = GR(j, k, L)
                 Next
             Next
         Next
-        For j = 0 To Int(Int(BD_U(1, 13)))
+        For j = 0 To Int(BD_U(1, 13))
             For k = 0 To 32
                 For L = 0 To 10
                     For M = 0 To 32

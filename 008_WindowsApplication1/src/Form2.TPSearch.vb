@@ -22,15 +22,15 @@ Partial Public Class Form2
                         ' an empty slot or a value of 0 ends that day's list.
                         Kscan = Val(M_TP(j, kTP, Ltp, 1) - 1)
                         If Kscan < 0 Then Exit For
-                        str2 = LTrim(Trim(TP(Kscan, 2)))
+                        str2 = Trim(TP(Kscan, 2))
                         ' The match is on the exact trimmed text of TP column 2, so "9.10" does
                         ' not match "9.1".
                         If str2 = str0 Then
                             k = k + 1
                             If k Mod 5 = 0 Then
-                                tpicp(j, kTP) = BD_RU(j, 2) & " - " & LTrim(Trim(Str(kTP))) & "-го, " & vbLf
+                                tpicp(j, kTP) = BD_RU(j, 2) & " - " & Trim(Str(kTP)) & "-го, " & vbLf
                             Else
-                                tpicp(j, kTP) = BD_RU(j, 2) & " - " & LTrim(Trim(Str(kTP))) & "-го, "
+                                tpicp(j, kTP) = BD_RU(j, 2) & " - " & Trim(Str(kTP)) & "-го, "
                             End If
                         End If
                     Next
@@ -241,7 +241,7 @@ Partial Public Class Form2
                         If Kscan < 0 Then Exit For
 
                         If nFind = 0 Then
-                            str2 = LTrim(Trim(TP(Kscan, 2)))
+                            str2 = Trim(TP(Kscan, 2))
                         Else
                             ' The card number is taken from TP column 3: 5 characters starting
                             ' where the search text occurs, e.g. "ТК 12345/6" searched with
@@ -293,9 +293,9 @@ Partial Public Class Form2
                                 ' ends with a line break, so the list shows four names per line (k
                                 ' = 4, 8, ...).
                                 If k / 4 = Int(k / 4) Then
-                                    tpicp(i, j) = BD_RU(i, 2) & " - " & LTrim(Trim(Str(j))) & "-го, " & vbCrLf
+                                    tpicp(i, j) = BD_RU(i, 2) & " - " & Trim(Str(j)) & "-го, " & vbCrLf
                                 Else
-                                    tpicp(i, j) = BD_RU(i, 2) & " - " & LTrim(Trim(Str(j))) & "-го, "
+                                    tpicp(i, j) = BD_RU(i, 2) & " - " & Trim(Str(j)) & "-го, "
                                 End If
 
                             End If
@@ -307,9 +307,9 @@ Partial Public Class Form2
                                 dgv1.Rows(i - 1).Cells(j).Style.BackColor = Color.DeepPink
                                 k = k + 1
                                 If k / 4 = Int(k / 4) Then
-                                    tpicp(i, j) = BD_RU(i, 2) & " - " & LTrim(Trim(Str(j))) & "-го, " & vbCrLf
+                                    tpicp(i, j) = BD_RU(i, 2) & " - " & Trim(Str(j)) & "-го, " & vbCrLf
                                 Else
-                                    tpicp(i, j) = BD_RU(i, 2) & " - " & LTrim(Trim(Str(j))) & "-го, "
+                                    tpicp(i, j) = BD_RU(i, 2) & " - " & Trim(Str(j)) & "-го, "
                                 End If
                             End If
 

@@ -299,10 +299,10 @@ Partial Public Class Form2
         If cbtnboxVid1.Checked = False Then iVID2 = 0 Else iVID2 = 1
         PRO_RegS_A("12-при загрузке:только график", Trim(Str(iVID2)))
         If cbtnboxM.CheckState = CheckState.Unchecked Then
-            PRO_RegS_A("30-масштаб", Trim("0"))
+            PRO_RegS_A("30-масштаб", "0")
         End If
         If cbtnboxM.CheckState = CheckState.Checked Then
-            PRO_RegS_A("30-масштаб", Trim("1"))
+            PRO_RegS_A("30-масштаб", "1")
         End If
 
         If cbtnboxWHL.Checked = True Then PRO_RegS_A("28-WHXY", "1") Else PRO_RegS_A("28-WHXY", "0")

@@ -210,7 +210,7 @@ Partial Public Class Form2
 
         ' With cl at 0 nothing is restored; only the counters, list and controls change.
         If cl >= 1 Then
-            For i = 0 To Int(Int(BD_U(1, 13)))
+            For i = 0 To Int(BD_U(1, 13))
                 For j = 0 To 50
                     For v = 0 To 10
                         GR(i, j, v) = clipGR(cl, i, j, v)
@@ -218,7 +218,7 @@ Partial Public Class Form2
                 Next j
             Next i
 
-            For i = 0 To Int(Int(BD_U(1, 13)))
+            For i = 0 To Int(BD_U(1, 13))
                 For j = 0 To 32
                     For v = 0 To 10
                         For n = 0 To 32
@@ -292,7 +292,7 @@ Partial Public Class Form2
         ClipDo()
 
         If cl >= 1 Then
-            For i = 0 To Int(Int(BD_U(1, 13)))
+            For i = 0 To Int(BD_U(1, 13))
                 For j = 0 To 50
                     For v = 0 To 10
                         GR(i, j, v) = clipGR(cl, i, j, v)
@@ -300,7 +300,7 @@ Partial Public Class Form2
                 Next j
             Next i
 
-            For i = 0 To Int(Int(BD_U(1, 13)))
+            For i = 0 To Int(BD_U(1, 13))
                 For j = 0 To 32
                     For v = 0 To 10
                         For n = 0 To 32
@@ -372,7 +372,7 @@ Partial Public Class Form2
         '*************************************************
         If cl < 29 And cl > -1 Then
             cl = cl + 1
-            For i = 0 To Int(Int(BD_U(1, 13)))
+            For i = 0 To Int(BD_U(1, 13))
                 For j = 0 To 50
                     For v = 0 To 10
                         GR(i, j, v) = clipGR(cl + 1, i, j, v)
@@ -380,7 +380,7 @@ Partial Public Class Form2
                 Next j
             Next i
 
-            For i = 0 To Int(Int(BD_U(1, 13)))
+            For i = 0 To Int(BD_U(1, 13))
                 For j = 0 To 32
                     For v = 0 To 10
                         For n = 0 To 32
@@ -454,7 +454,7 @@ Partial Public Class Form2
         Dim v As Int16
         Dim n As Integer
 
-        For i = 0 To Int(Int(BD_U(1, 13)))
+        For i = 0 To Int(BD_U(1, 13))
             For j = 0 To 50
                 For v = 0 To 10
                     clipGR(cl + 1, i, j, v) = GR(i, j, v)
@@ -462,7 +462,7 @@ Partial Public Class Form2
             Next j
         Next i
 
-        For i = 0 To Int(Int(BD_U(1, 13)))
+        For i = 0 To Int(BD_U(1, 13))
             For j = 0 To 32
                 For v = 0 To 10
                     For n = 0 To 32

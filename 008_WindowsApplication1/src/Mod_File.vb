@@ -697,7 +697,7 @@ L0:
 
                 ' Open_MyGRAFIC2 compares this header to decide whether a file uses an older
                 ' layout.
-                SW.WriteLine(Trim("9250119"))
+                SW.WriteLine("9250119")
                 SW.WriteLine(Trim(strMonth))
                 SW.WriteLine(Trim(strYear)) 'Выходной файл
 
@@ -1408,7 +1408,7 @@ L0:
         NameFiGrT = My.Application.Info.DirectoryPath & "\графики\tempprint.grft"
         Using SW As New StreamWriter(NameFiGrT, False, System.Text.Encoding.GetEncoding(1251))
 
-            SW.WriteLine(Trim("9250119"))
+            SW.WriteLine("9250119")
             SW.WriteLine(Trim(strMonth))
             SW.WriteLine(Trim(strYear)) 'Выходной файл
 
@@ -1515,7 +1515,7 @@ L0:
 
         Using SW As New StreamWriter(NameFiGrT, False, System.Text.Encoding.GetEncoding(1251))
 
-            SW.WriteLine(Trim("9250119"))
+            SW.WriteLine("9250119")
             SW.WriteLine(Trim(strMonth))
             SW.WriteLine(Trim(D_TPYear.CboxY.Text)) 'Выходной файл
             For u = 0 To 30
