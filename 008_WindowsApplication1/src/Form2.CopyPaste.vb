@@ -27,8 +27,8 @@ Partial Public Class Form2
 
             Case 0
                 edcls = 1
-                ' colM1 is also the end day of a tech-process copy (case 2), so a shift copy
-                ' changes the source range of a later tech-process paste.
+                ' colM1..colM2 is the shift clipboard range; a tech-process copy keeps its end in
+                ' colTPend.
                 colM1 = Ncol
                 colM2 = Kcol
                 If colM1 < 1 Then
