@@ -9,12 +9,8 @@ Public Class D_TPDayV
             ' Hotkeys are polled by Timer1 through GetAsyncKeyState, so Ctrl+F and Ctrl+P work
             ' only while the timer runs. Each fires once when both keys go down while this form
             ' is active.
-            Dim fWas As Boolean = fPrev
-            fPrev = Form.ActiveForm Is Me AndAlso GetAsyncKeyState(Keys.LControlKey) < 0 AndAlso GetAsyncKeyState(Keys.F) < 0
-            If fPrev And Not fWas Then findd()
-            Dim pWas As Boolean = pPrev
-            pPrev = Form.ActiveForm Is Me AndAlso GetAsyncKeyState(Keys.LControlKey) < 0 AndAlso GetAsyncKeyState(Keys.P) < 0
-            If pPrev And Not pWas Then btnDP_Click(sender, e)
+            If KeysWentDown(Me, GetAsyncKeyState(Keys.LControlKey), GetAsyncKeyState(Keys.F), fPrev) Then findd()
+            If KeysWentDown(Me, GetAsyncKeyState(Keys.LControlKey), GetAsyncKeyState(Keys.P), pPrev) Then btnDP_Click(sender, e)
         Catch ex As Exception
         End Try
     End Sub

@@ -7,14 +7,10 @@ Public Class D_TPMonthV
 
     Private Sub Timer1_Tick_1(sender As Object, e As EventArgs) Handles Timer1.Tick
         Try
-            ' The high bit of a state means the key is down now. Each shortcut fires once when
-            ' both keys go down while this form is active. Only left Ctrl counts.
-            Dim fWas As Boolean = fPrev
-            fPrev = Form.ActiveForm Is Me AndAlso GetAsyncKeyState(Keys.LControlKey) < 0 AndAlso GetAsyncKeyState(Keys.F) < 0
-            If fPrev And Not fWas Then findd()
-            Dim pWas As Boolean = pPrev
-            pPrev = Form.ActiveForm Is Me AndAlso GetAsyncKeyState(Keys.LControlKey) < 0 AndAlso GetAsyncKeyState(Keys.P) < 0
-            If pPrev And Not pWas Then btnMP_Click(sender, e)
+            ' Each shortcut fires once when both keys go down while this form is active. Only left
+            ' Ctrl counts.
+            If KeysWentDown(Me, GetAsyncKeyState(Keys.LControlKey), GetAsyncKeyState(Keys.F), fPrev) Then findd()
+            If KeysWentDown(Me, GetAsyncKeyState(Keys.LControlKey), GetAsyncKeyState(Keys.P), pPrev) Then btnMP_Click(sender, e)
         Catch ex As Exception
 
         End Try

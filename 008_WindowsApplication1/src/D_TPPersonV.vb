@@ -11,15 +11,11 @@ Public Class D_TPPersonV
             ' The timer polls the keys so that Ctrl+F and Ctrl+P work whichever control has focus.
             ' Each shortcut fires once when both keys go down while this form is active.
             ' Only the left Ctrl key is checked.
-            Dim fWas As Boolean = fPrev
-            fPrev = Form.ActiveForm Is Me AndAlso GetAsyncKeyState(Keys.LControlKey) < 0 AndAlso GetAsyncKeyState(Keys.F) < 0
-            If fPrev And Not fWas Then
+            If KeysWentDown(Me, GetAsyncKeyState(Keys.LControlKey), GetAsyncKeyState(Keys.F), fPrev) Then
                 findd()
             End If
 
-            Dim pWas As Boolean = pPrev
-            pPrev = Form.ActiveForm Is Me AndAlso GetAsyncKeyState(Keys.LControlKey) < 0 AndAlso GetAsyncKeyState(Keys.P) < 0
-            If pPrev And Not pWas Then
+            If KeysWentDown(Me, GetAsyncKeyState(Keys.LControlKey), GetAsyncKeyState(Keys.P), pPrev) Then
                 btnOP_Click(sender, e)
             End If
 

@@ -32,6 +32,16 @@ Module Mod_Base1
     Public Const HT_CAPTION As Integer = &H2
     Public Declare Function GetKeyboardState Lib "user32" (ByRef pbKeyState As Byte) As Integer
     ''' <summary>
+    ''' True once when Ctrl and a key, as their GetAsyncKeyState results (the high bit set while a key
+    ''' is down), go down together while form f is active. down keeps the pair's state between the
+    ''' polling timer's ticks, so holding the keys fires a shortcut only once.
+    ''' </summary>
+    Public Function KeysWentDown(f As Form, ctrlState As Short, keyState As Short, ByRef down As Boolean) As Boolean
+        Dim was As Boolean = down
+        down = Form.ActiveForm Is f AndAlso ctrlState < 0 AndAlso keyState < 0
+        Return down And Not was
+    End Function
+    ''' <summary>
     ''' This Declare has no Auto or Unicode, so strings are marshalled as ANSI. The timeout is in
     ''' milliseconds. The texts are passed in only (LPStr): Mono copies a plain ByVal String of a
     ''' Declare back after the call and fails on Cyrillic text.
