@@ -127,6 +127,7 @@ Public Class D_TPMonthV
                                 DataGridViewM.Rows(DataGridViewM.Rows.Count - 1).Cells(9).Style.BackColor = Color.White
                             End If
                         End If
+                        If Val(M_TP(i, t, k, 8)) <> 0 Then Continue For
                         Dim k8 As Short = 0
                         Dim s8 As String = ""
                         Dim ss As String = sFind
@@ -166,7 +167,7 @@ Public Class D_TPMonthV
                         If TIi = "все" Or TIi = "" Then
                             ' nFind 0 compares TP(n, 2) exactly with sFind. nFind 1 compares
                             ' numerically with the number found in the description.
-                            If Val(M_TP(i, t, k, 8)) = 0 And ((nFind = 0 And TP(n, 2) = sFind) Or (nFind = 1 And s9 <> "" And Val(s9) = Val(sFind))) Then
+                            If ((nFind = 0 And TP(n, 2) = sFind) Or (nFind = 1 And s9 <> "" And Val(s9) = Val(sFind))) Then
                                 DataGridViewM.Rows(DataGridViewM.Rows.Count - 1).Cells(0).Style.BackColor = Color.LightPink
                                 ' The date cell gets LightCoral rather than LightPink, and the
                                 ' default-colour pass below relies on that difference.
@@ -182,7 +183,7 @@ Public Class D_TPMonthV
                                 DataGridViewM.Rows(DataGridViewM.Rows.Count - 1).Cells(10).Style.BackColor = Color.LightPink
                             End If
                         Else
-                            If Val(M_TP(i, t, k, 8)) = 0 And TP(n, 8) = TIi And ((nFind = 0 And TP(n, 2) = sFind) Or (nFind = 1 And s9 <> "" And Val(s9) = Val(sFind))) Then
+                            If TP(n, 8) = TIi And ((nFind = 0 And TP(n, 2) = sFind) Or (nFind = 1 And s9 <> "" And Val(s9) = Val(sFind))) Then
                                 DataGridViewM.Rows(DataGridViewM.Rows.Count - 1).Cells(0).Style.BackColor = Color.LightPink
                                 DataGridViewM.Rows(DataGridViewM.Rows.Count - 1).Cells(1).Style.BackColor = Color.LightCoral
                                 DataGridViewM.Rows(DataGridViewM.Rows.Count - 1).Cells(2).Style.BackColor = Color.LightPink
