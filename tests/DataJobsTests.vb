@@ -84,17 +84,23 @@ Public Class DataJobsTests
         Using New Kept({"FDRData.tdbx", "TYTPData.tdbx"}, BD_U, BD_RU, T_RU, GR, M_TP, tM_TP, yTPTmp, t_yTPTmp, RUTPTmp, tRUTPTmp, distRa)
             BD_U(1, 13) = "3" : distRa(1, 0) = "ШН" : distRa(2, 0) = "электромеханик"
             GR(3, 5, 0) = 8 : M_TP(3, 5, 0, 1) = "ТО-2" : yTPTmp(3, 0, 7) = 1 : RUTPTmp(3, 2) = "стрелки"
+            ' The offered processes: rows 32 and 33 of the list, row 31 not flagged.
+            RUTPTmp(40, 1) = "2" : RUTPTmp(31, 1) = "0" : RUTPTmp(32, 1) = "1" : RUTPTmp(32, 2) = "пути" : RUTPTmp(33, 1) = "1" : RUTPTmp(33, 2) = "светофоры"
             sog = 0 : Behind.Answer = DialogResult.Yes
             Behind.OnDialog = Sub(d)
                                   Dim b = CType(d, D_Brigada2)
-                                  Dim confirm = Sub(row As Integer, family As String, lunch As Integer)
+                                  Dim confirm = Sub(row As Integer, family As String, lunch As Integer, process As String)
                                                     b.ListBr1.SelectedIndex = row - 1
                                                     b.TBox_Family1.Text = family : b.TBox_Name1.Text = "Иван" : b.TBox_Otches1.Text = "Ильич"
                                                     b.CBoxDolg.Text = "ШН" : b.RButton_Smena2.Checked = True : b.CBox_Obed.SelectedIndex = lunch
+                                                    b.TSCB_KU.SelectedItem = process
                                                     b.Button_IZ.PerformClick()
                                                 End Sub
-                                  confirm(2, "Петров", 0)
-                                  confirm(3, "Сидоров", 3)
+                                  ' A worker saved with no process chosen, then one whose process is
+                                  ' read back for him after the save.
+                                  confirm(2, "Петров", 0, Nothing)
+                                  confirm(3, "Сидоров", 3, "светофоры")
+                                  Assert.Equal({2, "светофоры"}, {b.ListBr1.SelectedIndex, b.TSCB_KU.SelectedItem})
                                   b.ListBr1.SelectedIndex = 2
                                   b.Button_UP.PerformClick()
                                   Assert.Equal(1, b.ListBr1.SelectedIndex)

@@ -219,8 +219,8 @@ Public Class D_Brigada2
         End If
         TTT = Val(T_RU(ListBr1.SelectedIndex + 1, 31))
 
-        ' Column 31 holds the TSCB_KU index saved by Button_IZ. The process name is looked up in
-        ' RUTPTmp at row 31 plus that index.
+        ' Column 31 holds the offset from row 31 saved by Button_IZ. The process name is looked up
+        ' in RUTPTmp at row 31 plus that offset.
         TSCB_KU.SelectedItem = RUTPTmp(31 + TTT, 2) ' ISPOLZUEMIY TEHPROCESS WORKER
         TBox_Night1.Text = T_RU(ListBr1.SelectedIndex + 1, 24)
         TBox_nSMENA.Text = T_RU(ListBr1.SelectedIndex + 1, 56)
@@ -424,7 +424,12 @@ Public Class D_Brigada2
             ' Str puts a leading space before non-negative numbers, so 2 becomes " 2". Val in
             ' ListBr1_SelectedIndexChanged reads it back.
             T_RU(i2, 31) = Str(TSCB_KU.SelectedIndex) ' ISPOLZUEMIY TEHPROCESS WORKER 
-            T_RU(i2, 32) = TSCB_KU.SelectedItem.ToString ' Передача выбранного техпроцесса рабочему
+            ' The list offers only the flagged rows 31 to 39, so the chosen name's own row is stored
+            ' as its offset from 31, which the main window and ListBr1 read back.
+            For kk = 1 To 9 Step 1
+                If RUTPTmp(30 + kk, 1) = "1" And RUTPTmp(30 + kk, 2) = TSCB_KU.SelectedItem Then T_RU(i2, 31) = Str(kk - 1)
+            Next kk
+            T_RU(i2, 32) = Convert.ToString(TSCB_KU.SelectedItem) ' Передача выбранного техпроцесса рабочему
 
             T_RU(i2, 39) = TBox_OkN.Text
             T_RU(i2, 40) = TBox_OkName.Text
@@ -466,8 +471,9 @@ Public Class D_Brigada2
 
         End If
 
-        ' Rebuilds the list so the edited name shows.
+        ' Rebuilds the list so the edited name shows, and keeps the edited worker selected.
         LIST_Load()
+        ListBr1.SelectedIndex = i2 - 1
 
     End Sub
 
