@@ -169,6 +169,8 @@ Public Class DataJobsTests
                                   Dim r = CType(d, D_Sprav)
                                   Assert.Equal({1, year}, {r.DataGridView1.RowCount, r.ComboBox1.SelectedIndex})
                                   r.DataGridView1.Rows.Add("Иванов И.И.", "начальник участка")
+                                  r.DataGridView1.Rows.Add("Петров П.П.", "мастер")
+                                  r.DataGridView1.Rows.Add("Сидоров С.С.", "мастер")
                                   r.BtnSru.PerformClick()
                                   r.TabControl1.SelectedTab = r.TabPage5
                                   r.DataGridView5.Item(3, 1).Value = "12"
@@ -183,8 +185,13 @@ Public Class DataJobsTests
             Behind.OnDialog = Sub(d)
                                   Dim r = CType(d, D_Sprav)
                                   Assert.Equal({"Иванов И.И.", "начальник участка", "12"}, {r.DataGridView1.Item(0, 0).Value, r.DataGridView1.Item(1, 0).Value, r.DataGridView5.Item(3, 1).Value})
+                                  ' Two names deleted and the list saved again.
+                                  r.TabControl1.SelectedTab = r.TabPage1
+                                  r.DataGridView1.Rows.RemoveAt(0) : r.DataGridView1.Rows.RemoveAt(0)
+                                  r.BtnSru.PerformClick()
                               End Sub
             Raise(f.Button2, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+            Assert.Equal({"Сидоров С.С.", ""}, {distRu(1, 0), distRu(1, 2)})
             Assert.Empty(Behind.Shown)
         End Using
     End Sub

@@ -38,6 +38,11 @@ Public Class D_Sprav
                 TdistRu(1, i) = .Item(0, i).Value
                 TdistRu(2, i) = .Item(1, i).Value
             Next
+            ' Slots past the rows left are emptied, so deleted rows are not saved again.
+            For i = .RowCount To 50
+                TdistRu(1, i) = ""
+                TdistRu(2, i) = ""
+            Next
         End With
         ' The shared array is updated before Write_DISTo is called, so the file write comes after
         ' the edit is committed.
@@ -51,6 +56,10 @@ Public Class D_Sprav
                 TdistRa(1, i) = .Item(0, i).Value
                 TdistRa(2, i) = .Item(1, i).Value
             Next
+            For i = .RowCount To 50
+                TdistRa(1, i) = ""
+                TdistRa(2, i) = ""
+            Next
         End With
         save_DistRa()
         Mod_File.Write_DISTo()
@@ -61,6 +70,9 @@ Public Class D_Sprav
             For i = 0 To .RowCount - 1
                 TdistRr(1, i) = .Item(0, i).Value
             Next
+            For i = .RowCount To 50
+                TdistRr(1, i) = ""
+            Next
         End With
         save_DistRr()
         Mod_File.Write_DISTo()
@@ -70,6 +82,9 @@ Public Class D_Sprav
         With DataGridView4
             For i = 0 To .RowCount - 1
                 TdistRk(1, i) = .Item(0, i).Value
+            Next
+            For i = .RowCount To 50
+                TdistRk(1, i) = ""
             Next
         End With
         save_DistRk()
