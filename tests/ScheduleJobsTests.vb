@@ -423,6 +423,18 @@ Public Class ScheduleJobsTests
         Days(3, 29, 29)
         Item(f.ContextMenuBtnPaste, 2)
         Assert.Equal("Замена ламп", M_TP(3, 29, 0, 1))
+
+        ' A copy that starts on a night's evening keeps the target's own day on that date, and the
+        ' next paste still takes the days as copied.
+        Enter(f.rbtn20_8, 1, 16)
+        Days(1, 15, 16)
+        Item(f.ContextMenuBtnCopy, 0)
+        GR(2, 15, 1) = 7 : GR(2, 15, 2) = 11
+        Days(2, 15, 15)
+        Item(f.ContextMenuBtnPaste, 0)
+        Days(3, 15, 15)
+        Item(f.ContextMenuBtnPaste, 0)
+        Assert.Equal({"7/11/20", "0/0/20", "-8/0/0"}, {Day(2, 15), Day(3, 15), Day(3, 16)})
     End Sub
 
     <Fact>

@@ -243,7 +243,7 @@ Partial Public Class Form2
     Public Sub N_pPASTE(ByVal r As Integer, ByVal aP As Integer, ByVal bP As Integer, ByVal aC As Integer, ByVal bC As Integer)
         Dim i, g As Integer
         Dim y As Int16
-        Dim pD, vD As Integer
+        Dim pD, vD, kD As Integer
         Dim logCS As String
 
         Try
@@ -256,6 +256,7 @@ Partial Public Class Form2
 
             pD = 0
             vD = 0
+            kD = 0
 
             colR1 = bC - aC
             ' When the copied first day has a negative field 1, the target's previous day gets
@@ -283,12 +284,11 @@ Partial Public Class Form2
             End If
 
 
-            ' The copy buffer itself is changed here, so every later paste from the same copy also
-            ' carries the target's fields 1 and 2.
+            ' The target's fields 1 and 2 are written back from Tgr after the copy loop, so the
+            ' copy buffer stays as copied for the next paste.
             If aP >= 1 And GRt(1, aC, 1) = 0 And GRt(1, aC, 3) > 0 And GRt(1, aC, 3) < 25 Then
                 If (GR(r, aP, 2) < 12 And GR(r, aP, 2) > 9) Then
-                    GRt(1, aC, 1) = GR(r, aP, 1)
-                    GRt(1, aC, 2) = GR(r, aP, 2)
+                    kD = 1
                 End If
                 ' The target's negative field 1 is kept in GRt(0,0,1) and written back after the
                 ' copy loop overwrites day aP.
@@ -335,6 +335,10 @@ Partial Public Class Form2
 
             Next
 
+            If kD = 1 Then
+                GR(r, aP, 1) = Tgr(0, aP, 1)
+                GR(r, aP, 2) = Tgr(0, aP, 2)
+            End If
             If pD = 1 Then
                 GR(r, aP, 1) = GRt(0, 0, 1)
             End If
