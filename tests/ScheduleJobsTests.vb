@@ -326,6 +326,14 @@ Public Class ScheduleJobsTests
         Assert.Equal(1.0F, GR(3, 34, 1))
         Assert.Equal(0.0F, GR(3, 32, 1))
         Assert.Equal("ОТПУСК КАЛЕНДАРНЫЕ ДНИ", f.dgv1.Rows(2).Cells(10).ToolTipText)
+        ' With lunch code 3 each leave day counts its weekday's hours (Thursday 6th 8.3, Friday 7th
+        ' 6.8, Monday 10th 8.3); with no norm entered the leave asks for a count by hand.
+        BD_RU(3, 23) = "3"
+        Enter(f.rbtnOTK, 3, 6)
+        Enter(f.rbtnOTK, 3, 7)
+        Assert.Equal(23.4, Math.Round(GR(3, 37, 3), 1))
+        Assert.True(f.Lab_rabt.Visible)
+        Assert.Equal("требуется ручной подсчет часов при отпуске", f.Lab_rabt.Text)
 
         ' A day 9-21 entered over the morning of a night replaces the night.
         Enter(f.rbtn20_8, 3, 21)

@@ -14,6 +14,7 @@ Partial Public Class Form2
             Dim Hn_r As Single
             Dim nRab As Single = 0
             Dim nORV As Single = 0
+            Dim leaveHours As Boolean = False
 
 
             ' Every value goes to a label and its twin with suffix 1; both must be changed
@@ -113,6 +114,7 @@ Partial Public Class Form2
                     If Format(dayOT(sS), "0.0") <> Format(HTemp, "0.0") Then
                         Lab_rabt.Text = "требуется ручной подсчет часов при отпуске"
                         Lab_rabt.Visible = True
+                        leaveHours = True
                     Else : Lab_rabt.Visible = False
                     End If
 
@@ -139,12 +141,12 @@ Partial Public Class Form2
             Raz_q = Math.Abs(Raz_d - Raz_r)
 
             ' Raz_d and Raz_r reach the balance two ways; a gap over 0.1 shows "*". Example:
-            ' 167.95 against 168.0 gives 0.05, so the label is hidden. Lab_rabt's final state is
-            ' set here, after the leave check above.
-            If Raz_q > 0.1 Then
+            ' 167.95 against 168.0 gives 0.05, so the label is hidden. The leave warning above
+            ' keeps the label when it is set.
+            If Raz_q > 0.1 And Not leaveHours Then
                 Lab_rabt.Visible = True
                 Lab_rabt.Text = "*"
-            Else : Lab_rabt.Visible = False
+            Else : Lab_rabt.Visible = leaveHours
             End If
 
             Dim nR As Single

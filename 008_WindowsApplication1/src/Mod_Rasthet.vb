@@ -243,15 +243,8 @@ Module Mod_Rasthet
             SOFR_N = Math.Round(SOFR_N, 1) + NH199DV
             SOFR_S += NH199EV
             SROD_H1 = TR_h + SR_H_BD
-            If Val(BD_RU(row1, 23)) = 3 Then
-                If GR(row1, NNNN, 3) = 50 Or GR(row1, NNNN, 3) = 52 Or GR(row1, NNNN, 3) = 55 Then ' отпуск  OR больничный
-                    If Mod_Days_of_year.HATemp(NNNN, 0) = 5 And Mod_Days_of_year.HATemp(NNNN, 1) = 0 Then
-                        SROT_D = TR_h * 6.8
-                    ElseIf Mod_Days_of_year.HATemp(NNNN, 0) < 5 And Mod_Days_of_year.HATemp(NNNN, 1) = 0 Then
-                        SROT_D = TR_h * 8.3
-                    End If
-                End If
-            Else
+            ' For BD_RU(row1, 23) = 3, SROT_D is the sum of each leave day's own rate, added above.
+            If Val(BD_RU(row1, 23)) <> 3 Then
                 ' Recomputed from the running counts on every day, so only the value after the
                 ' last day matters. For example, TR_h = 3 and SR_H_BD = 2 give SROT_D 17.13,
                 ' SROT_S 13.32 and SROD_H 30.45.
